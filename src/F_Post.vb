@@ -54,7 +54,7 @@ Public Class F_Post
             End If
             Meldung_Warten.Show()
 
-            Shell(bpp5 + " " + Eingabedatei + " -Profile=" + My.Settings.BPP5_ini + " -context=CadCam1 -convert=1", AppWinStyle.MinimizedFocus, WaitOnReturn:=False, Timeout:=-1)
+            Shell(bpp5 + " " + Eingabedatei + " -Profile=" + My.Settings.BPP5_ini + " -context=CadCam1 -convert=1", AppWinStyle.MinimizedFocus, Wait:=False, Timeout:=-1)
             ' Shell returns at once, so this pause in milliseconds is all that lets Bpp5 write
             ' tmp.mpr before it is read; too short and Einlesen may find a missing or partial
             ' file.
@@ -71,11 +71,11 @@ Public Class F_Post
                 ThisDrawing.SaveAs(Eingabedatei, Autodesk.AutoCAD.Interop.Common.AcSaveAsType.ac2013_dxf)
             End If
 
-            Shell(bpp5 + " " + Eingabedatei + " -Profile=" + My.Settings.BPP5_ini + " -context=CadCam -convert=1", AppWinStyle.MinimizedFocus, WaitOnReturn:=False, Timeout:=-1)
+            Shell(bpp5 + " " + Eingabedatei + " -Profile=" + My.Settings.BPP5_ini + " -context=CadCam -convert=1", AppWinStyle.MinimizedFocus, Wait:=False, Timeout:=-1)
 
         ElseIf Programm_hinzufügen.Checked Then
             ThisDrawing.SaveAs(Eingabedatei, Autodesk.AutoCAD.Interop.Common.AcSaveAsType.ac2013_dxf)
-            Shell(bpp5 + " " + Eingabedatei + " -Profile=" + My.Settings.BPP5_ini + " -context=hinzufügen -convert=1", AppWinStyle.MinimizedFocus, WaitOnReturn:=False, Timeout:=-1)
+            Shell(bpp5 + " " + Eingabedatei + " -Profile=" + My.Settings.BPP5_ini + " -context=hinzufügen -convert=1", AppWinStyle.MinimizedFocus, Wait:=False, Timeout:=-1)
         End If
     End Sub
 

@@ -1,0 +1,6 @@
+''' <summary>
+''' Shown by F_Post while Bpp5 converts the drawing.
+''' </summary>
+Public Class F_Meldung_Warten
+
+End Class
