@@ -19,6 +19,41 @@ Module Drawing
         Return acad.ModelSpace.OfType(Of T)().Where(Function(e) e.Layer = layer).ToList()
     End Function
 
+    ''' <summary>
+    ''' Runs the action while closing each message box and modal dialog that it shows, as a user
+    ''' would; returns their texts (a message box's message, else the dialog's title).
+    ''' </summary>
+    Function Messages(action As Action) As List(Of String)
+        Dim texts As New List(Of String)
+        Using timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick,
+                Sub()
+                    For Each shown In System.Windows.Forms.Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+                        Dim message = shown.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                        texts.Add(If(message Is Nothing, shown.Text, CStr(message.GetValue(shown))))
+                        shown.Close()
+                    Next
+                End Sub
+            timer.Start()
+            action()
+        End Using
+        Return texts
+    End Function
+
+    ''' <summary>The plug-in's settings (My.Settings of NorraRix).</summary>
+    ReadOnly Property Settings As Global.NorraRix.My.MySettings
+        Get
+            Return Global.NorraRix.My.MySettings.Default
+        End Get
+    End Property
+
+    ''' <summary>A new empty folder, its path ending with a separator as the settings' paths do.</summary>
+    Function NewFolder() As String
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "norrarix-" & Guid.NewGuid().ToString("N")) & IO.Path.DirectorySeparatorChar
+        IO.Directory.CreateDirectory(path)
+        Return path
+    End Function
+
     ''' <summary>The distinct values, rounded to 6 places, in order.</summary>
     Function Spots(values As IEnumerable(Of Double)) As Double()
         Return values.Select(Function(v) Math.Round(v, 6)).Distinct().OrderBy(Function(v) v).ToArray()
