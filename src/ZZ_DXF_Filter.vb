@@ -91,7 +91,9 @@ Public Class ZZ_DXF_Filter
 
         On Error Resume Next
         If Err.Number <> 0 Then prompt_result = ed.GetSelection(filter)
+        ThisDrawing.SelectionSets.Add("Koordinaten")
         On Error GoTo 0
+        ss = ThisDrawing.SelectionSets.Item("Koordinaten")
 
         ss.Clear()
 
@@ -113,7 +115,7 @@ Public Class ZZ_DXF_Filter
             ReDim Punkt(0 To L1)
 
 
-            Koordinatentext.Clear()
+            Koordinatentext = ""
 
             For k = 1 To L1 - 1
 
@@ -130,6 +132,7 @@ Public Class ZZ_DXF_Filter
             Punkt(L1).Rechtswert = Koordinaten(0)
             Punkt(L1).Hochwert = Koordinaten(1)
         End If
+        sw.Close()
 
     End Sub
     Function Textschreiben(ByVal text1, ByVal Koordinaten)
