@@ -124,10 +124,11 @@ Namespace Autodesk.AutoCAD.Interop.Common
             End Set
         End Property
 
-        Friend Sub Attach(db As Database)
+        ''' <summary>Adds the entity to model space, on the current layer unless a layer is given.</summary>
+        Friend Sub Attach(db As Database, Optional layer As String = Nothing)
             Me.Db = db
             EntityHandle = db.NextHandle()
-            LayerName = db.ActiveLayer.Name
+            LayerName = If(layer, db.ActiveLayer.Name)
             db.ModelSpace.Items.Add(Me)
             Database.Echo("added " & Describe())
         End Sub
@@ -142,10 +143,7 @@ Namespace Autodesk.AutoCAD.Interop.Common
         ''' <summary>A copy on the same layer, added to model space.</summary>
         Public Function Copy() As Object
             Dim twin = DirectCast(MemberwiseClone(), AcadEntity)
-            Dim layerOfThis = LayerName
-            twin.Attach(Db)
-            twin.LayerName = layerOfThis
-            Database.Echo("changed " & twin.Describe())
+            twin.Attach(Db, LayerName)
             Return twin
         End Function
 
