@@ -70,11 +70,11 @@ Public Class F_Saege
             Earth = 60
             Gefahr = 4
         End If
-        If Moserie <> 0 Then Verfahren = Verfahren & "Vo" & Moserie
-        If Nutbreite <> 0 Then Verfahren = Verfahren & "Nb" & Nutbreite
-        If Vorritztiefe <> 0 Then Verfahren = Verfahren & "VTi" & Vorritztiefe
+        If Me.Vorschub.Text <> 0 Then Verfahren = Verfahren & "Vo" & Moserie
+        If Me.Nutbreite.Text <> 0 Then Verfahren = Verfahren & "Nb" & Nutbreite
+        If Me.Vorritztiefe.Text <> 0 Then Verfahren = Verfahren & "VTi" & Vorritztiefe
         If Me.Zustellung.Text <> 0 Then Verfahren = Verfahren & "Zu" & Me.Zustellung.Text
-        If Abstand <> 0 Then Verfahren = Verfahren & "Ab" & Abstand
+        If Me.Abstand.Text <> 0 Then Verfahren = Verfahren & "Ab" & Abstand
 
         Layername = "CNC_NC" & Nuttiefe & "AG" & Me.Aggregat.Text & Verfahren & "Mo" & Radstufe & "GL" & Gefahr & Art
 
