@@ -64,12 +64,13 @@ Public Class F_Werkstueck
             Name &= ("FY" & FY)
 
             ' The three branches append the same text, so the RX/RY/RZ part is added once if any
-            ' of the three differs from zero, and omitted when all are zero.
-            If RX <> 0 Then 'Neuer Layer
+            ' of the three differs from zero, and omitted when all are zero. Compared with the
+            ' string "0" as in OK: a decimal value such as "2_5" is no number.
+            If RX <> CStr("0") Then 'Neuer Layer
                 Name &= ("RX" & RX & "RY" & RY & "RZ" & RZ)
-            ElseIf RY <> 0 Then 'Neuer Layer
+            ElseIf RY <> CStr("0") Then 'Neuer Layer
                 Name &= ("RX" & RX & "RY" & RY & "RZ" & RZ)
-            ElseIf RZ <> 0 Then 'Neuer Layer
+            ElseIf RZ <> CStr("0") Then 'Neuer Layer
                 Name &= ("RX" & RX & "RY" & RY & "RZ" & RZ)
             End If
 
@@ -141,7 +142,7 @@ Public Class F_Werkstueck
             Name &= ("FX" & FX)
             Name &= ("FY" & FY)
 
-            ' Unlike Ändern, the values here are compared with the string "0".
+            ' As in Ändern, the values are compared with the string "0".
             If RX <> CStr("0") Then 'Neuer Layer
                 Name &= ("RX" & RX & "RY" & RY & "RZ" & RZ)
             ElseIf RY <> CStr("0") Then 'Neuer Layer
