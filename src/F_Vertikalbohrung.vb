@@ -63,6 +63,8 @@ Public Class F_Vertikalbohrung
                     Layeranlegen("CNC_Lo" & Layer, "Rot")
                     PbohrungX = ThisDrawing.Utility.GetPoint(, Fehler)
                     Int1 = ThisDrawing.Utility.GetDistance(PbohrungX, ZP2)
+                    ' Each row starts from the field's offset again, as centring a row changes AnfangD.
+                    AnfangD = Me.AnfangD.Text
                     ' This is the number of spacings that fit between the two start offsets.
                     ' Example: length 600, offset 20 and spacing 32 give Int((600 - 40) / 32) =
                     ' 17.
