@@ -8,6 +8,7 @@ Public Class F_Pfade
         DXF_Import.Text = My.Settings.DXF_Import
         Cad_Cam.Text = My.Settings.Cad_Cam
         DXFOrdner.Text = My.Settings.DXFOrdner
+        CNCProgrammordner.Text = My.Settings.CNCProgrammordner
         Werkzeugvar.Text = My.Settings.Werkzeugvar
         Werkzeuge.Text = My.Settings.Werkzeuge
         Komponente.Text = My.Settings.Komponente
@@ -20,6 +21,7 @@ Public Class F_Pfade
         My.Settings.DXF_Import = DXF_Import.Text
         My.Settings.Cad_Cam = Cad_Cam.Text
         My.Settings.DXFOrdner = DXFOrdner.Text
+        My.Settings.CNCProgrammordner = CNCProgrammordner.Text
         My.Settings.Werkzeugvar = Werkzeugvar.Text
         My.Settings.Werkzeuge = Werkzeuge.Text
         My.Settings.Komponente = Komponente.Text
