@@ -58,4 +58,47 @@ Module Drawing
     Function Spots(values As IEnumerable(Of Double)) As Double()
         Return values.Select(Function(v) Math.Round(v, 6)).Distinct().OrderBy(Function(v) v).ToArray()
     End Function
+
+    ''' <summary>The form that Formular shows, as the commands VTasche, Falz etc. open it.</summary>
+    Function ByFormular(Of T As Form)() As T
+        Formular(GetType(T).Name)
+        Return System.Windows.Forms.Application.OpenForms.OfType(Of T)().Last()
+    End Function
+
+    ''' <summary>What the action wrote on the command line (the stand-in echoes there).</summary>
+    Function CommandEcho(action As Action) As String
+        Dim saved = Console.Out, echo As New IO.StringWriter
+        Console.SetOut(echo)
+        Try
+            action()
+        Finally
+            Console.SetOut(saved)
+        End Try
+        Return echo.ToString()
+    End Function
+
+    ''' <summary>The next pick on the command line selects these objects.</summary>
+    Sub Pick(ParamArray picked As AcadEntity())
+        Console.SetIn(New IO.StringReader(String.Join(" ", picked.Select(Function(e) e.Handle)) & vbLf))
+    End Sub
+
+    ''' <summary>Checks (or clears) the radio button or check box of that name on the form.</summary>
+    Sub Check(form As Form, name As String, Optional value As Boolean = True)
+        Dim box As Object = form.Controls.Find(name, True).Single()
+        box.Checked = value
+    End Sub
+
+    ''' <summary>Each block reference as "name layer x,y,z rotation° xscale,yscale".</summary>
+    Function Blocks(acad As AcadDocument) As String()
+        Return acad.ModelSpace.OfType(Of AcadBlockReference)().Select(
+            Function(b) String.Join(" ", b.Name, b.Layer, N(b.InsertionPoint), N(b.Rotation * 180 / Math.PI), N(b.XScaleFactor, b.YScaleFactor))).ToArray()
+    End Function
+
+    Private Function N(ParamArray values As Double()) As String
+        Return String.Join(",", values.Select(Function(v) (Math.Round(v, 6) + 0.0).ToString(Globalization.CultureInfo.InvariantCulture)))
+    End Function
+
+    Function LayerColor(acad As AcadDocument, layer As String) As AcColor
+        Return acad.Layers.Item(layer).color
+    End Function
 End Module

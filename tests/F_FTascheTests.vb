@@ -2,7 +2,7 @@ Public Class F_FTascheTests
     <Fact>
     Sub OK_makes_the_coded_pocket_layer_current_and_draws_the_outline_on_it()
         Dim doc = NewDrawing("0,0", "200,0", "200,100", "")
-        Using form = FormularShown(Of F_FTasche)("F_FTasche")
+        Using form = ByFormular(Of F_FTasche)()
             form.Tiefe.Text = "10" : form.WerkzeugFreiform.Text = "148" : form.Abstand.Text = "2" : form.Anfahrabstand.Text = "1"
             form.Zustelltiefe.Text = "5" : form.CheckBox_Z_Start.Checked = True : form.ZStart.Text = "20"
             form.OK.PerformClick()
@@ -19,7 +19,7 @@ Public Class F_FTascheTests
     Sub Zu_and_XYZu_stay_at_0_the_others_drop_out_and_Ellipse_sends_its_command()
         Dim doc = NewDrawing()
         Dim echo As String
-        Using form = FormularShown(Of F_FTasche)("F_FTasche")
+        Using form = ByFormular(Of F_FTasche)()
             form.Tiefe.Text = "10" : form.WerkzeugFreiform.Text = "148" : form.Anfahrabstand.Text = "0"
             form.XYZustellung.Text = "0" : form.VorschubZustellung.Text = "0"
             ' Unchecking Z-Start sets it back to 0.
@@ -40,7 +40,7 @@ Public Class F_FTascheTests
         Dim picked = doc.ModelSpace.AddCircle(New Double() {10, 10, 0}, 5)
         Dim other = doc.ModelSpace.AddCircle(New Double() {50, 10, 0}, 5)
         Pick(picked)
-        Using form = FormularShown(Of F_FTasche)("F_FTasche")
+        Using form = ByFormular(Of F_FTasche)()
             form.Tiefe.Text = "10" : form.WerkzeugFreiform.Text = "148" : form.Anfahrabstand.Text = "0"
             form.Ändern.PerformClick()
         End Using

@@ -10,7 +10,7 @@ Public Class F_KonturTests
     Sub OK_makes_the_coded_layer_with_colour_and_milling_linetype_current_and_draws_on_it()
         Settings.Fraeslinieverwenden = True
         Dim doc = NewDrawing("0,0", "0,200", "")
-        Using form = FormularShown(Of F_Kontur)("F_Kontur")
+        Using form = ByFormular(Of F_Kontur)()
             form.CNCZAchse.Text = "-5" : form.WerkzeugKontur.Text = "148" : form.CNCFliegend.Checked = True
             form.CNCAbstand.Text = "2"
             form.OK.PerformClick()
@@ -31,7 +31,7 @@ Public Class F_KonturTests
         Dim old = doc.Layers.Add("CNC_FZ@0We148Vo5St1Zu3ZSt40AA2N")
         old.Linetype = "CNCFraesen"
         Dim echo As String
-        Using form = FormularShown(Of F_Kontur)("F_Kontur")
+        Using form = ByFormular(Of F_Kontur)()
             form.WerkzeugKontur.Text = "148" : form.CNCStufen.Checked = True : form.CNCZustellungen.Text = "3"
             form.TanAnfahren.Checked = True : form.SeiAbfahren.Checked = True
             ' Mitte sets the Abstand back to 0, so it drops out of the name.
@@ -53,7 +53,7 @@ Public Class F_KonturTests
         Dim picked = doc.ModelSpace.AddCircle(New Double() {10, 10, 0}, 5)
         Dim other = doc.ModelSpace.AddCircle(New Double() {50, 10, 0}, 5)
         Pick(picked)
-        Using form = FormularShown(Of F_Kontur)("F_Kontur")
+        Using form = ByFormular(Of F_Kontur)()
             form.WerkzeugKontur.Text = "148" : form.Links.Checked = True
             form.Ändern.PerformClick()
         End Using

@@ -2,7 +2,7 @@ Public Class F_PolygonzugTests
     <Fact>
     Sub OK_makes_the_coded_layer_current_and_draws_the_polyline_on_it()
         Dim doc = NewDrawing("0,0", "300,0", "300,40", "")
-        Using form = FormularShown(Of F_Polygonzug)("F_Polygonzug")
+        Using form = ByFormular(Of F_Polygonzug)()
             form.CNCTiefe.Text = "8" : form.WerkzeugPolygon.Text = "146" : form.CNCVorschub.Text = "4" : form.CNCName.Text = "12"
             form.Links.Checked = True
             form.OK.PerformClick()
@@ -19,7 +19,7 @@ Public Class F_PolygonzugTests
         Dim doc = NewDrawing()
         doc.Layers.Add("CNC_Fp3We146Vo5Na7N").color = AcColor.acGreen
         Dim echo As String
-        Using form = FormularShown(Of F_Polygonzug)("F_Polygonzug")
+        Using form = ByFormular(Of F_Polygonzug)()
             form.CNCTiefe.Text = "3" : form.WerkzeugPolygon.Text = "146" : form.CNCName.Text = "7"
             form.Spline1.Checked = True
             echo = CommandEcho(AddressOf form.OK.PerformClick)
@@ -36,7 +36,7 @@ Public Class F_PolygonzugTests
         Dim picked = doc.ModelSpace.AddCircle(New Double() {10, 10, 0}, 5)
         Dim other = doc.ModelSpace.AddCircle(New Double() {50, 10, 0}, 5)
         Pick(picked)
-        Using form = FormularShown(Of F_Polygonzug)("F_Polygonzug")
+        Using form = ByFormular(Of F_Polygonzug)()
             form.CNCTiefe.Text = "8" : form.WerkzeugPolygon.Text = "146" : form.CNCName.Text = "12"
             form.Rechts.Checked = True
             form.Ändern.PerformClick()

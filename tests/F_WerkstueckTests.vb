@@ -42,19 +42,14 @@ Public Class F_WerkstueckTests
         Assert.Equal({10, 20, 0, 610, 20, 0, 610, 420, 0, 10, 420, 0, 10, 20, 0}, outline.Coordinates.Select(Function(v) Math.Round(v, 6)))
 
         Dim doc = NewDrawing()
-        Dim echo As New IO.StringWriter, console0 = Console.Out
-        Console.SetOut(echo)
-        Try
-            Using form As New F_Werkstueck
-                form.Show()
-                form.PLBox.Checked = True
-                form.OK.PerformClick()
-            End Using
-        Finally
-            Console.SetOut(console0)
-        End Try
+        Dim echo As String
+        Using form As New F_Werkstueck
+            form.Show()
+            form.PLBox.Checked = True
+            echo = CommandEcho(AddressOf form.OK.PerformClick)
+        End Using
         Assert.Equal("CNC_S_19AX0AY0FX0FY0", doc.ActiveLayer.Name)
-        Assert.Contains("Befehl: plbox", echo.ToString())
+        Assert.Contains("Befehl: plbox", echo)
         Assert.Empty(doc.ModelSpace)
     End Sub
 End Class

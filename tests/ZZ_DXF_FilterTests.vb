@@ -3,14 +3,7 @@ Imports Autodesk.AutoCAD.Runtime
 Public Class ZZ_DXF_FilterTests
     ''' <summary>Runs a command as AutoCAD does and returns what it printed.</summary>
     Private Shared Function Run(command As String) As String
-        Dim output As New IO.StringWriter, before = Console.Out
-        Console.SetOut(output)
-        Try
-            CommandTable.Run(command)
-        Finally
-            Console.SetOut(before)
-        End Try
-        Return output.ToString()
+        Return CommandEcho(Sub() CommandTable.Run(command))
     End Function
 
     <Fact>
