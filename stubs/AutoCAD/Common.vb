@@ -24,7 +24,6 @@ Namespace Autodesk.AutoCAD.Interop.Common
 
     Public Enum AcRegenType
         acActiveViewport = 0
-        acAllViewports = 1
     End Enum
 
     Public Class AcadLayer
@@ -257,16 +256,6 @@ Namespace Autodesk.AutoCAD.Interop.Common
                 .XScaleFactor = Xscale, .YScaleFactor = Yscale, .Rotation = Rotation}
             made.Attach(Db)
             Return made
-        End Function
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return Items.Count
-            End Get
-        End Property
-
-        Public Function Item(Index As Integer) As AcadEntity
-            Return Items(Index)
         End Function
 
         Public Function GetEnumerator() As IEnumerator(Of AcadEntity) Implements IEnumerable(Of AcadEntity).GetEnumerator

@@ -185,16 +185,10 @@ Namespace Autodesk.AutoCAD.Interop
             Me.Name = name
         End Sub
 
-        ''' <summary>Adds the objects whose handles are typed; FilterType/FilterData hold DXF codes and values.</summary>
-        Public Sub SelectOnScreen(Optional FilterType As Object = Nothing, Optional FilterData As Object = Nothing)
+        ''' <summary>Adds the objects whose handles are typed.</summary>
+        Public Sub SelectOnScreen()
             For Each e In CommandLine.PickHandles(CommandLine.AskOptional("Objekte wählen (Referenzen):"))
-                Dim passes = True
-                If CommandLine.IsGiven(FilterType) Then
-                    For i = 0 To UBound(FilterType)
-                        passes = passes AndAlso CommandLine.Matches(e, FilterType(i), FilterData(i))
-                    Next
-                End If
-                If passes AndAlso Not Items.Contains(e) Then Items.Add(e)
+                If Not Items.Contains(e) Then Items.Add(e)
             Next
         End Sub
 

@@ -12,13 +12,12 @@ Namespace Autodesk.AutoCAD.Runtime
     Public NotInheritable Class CommandMethodAttribute
         Inherits Attribute
         Public ReadOnly Property GlobalName As String
-        Public ReadOnly Property Flags As CommandFlags
         Public Sub New(globalName As String)
             Me.GlobalName = globalName
         End Sub
+        ''' <summary>The flags make no difference in the stand-in.</summary>
         Public Sub New(globalName As String, flags As CommandFlags)
             Me.New(globalName)
-            Me.Flags = flags
         End Sub
     End Class
 
