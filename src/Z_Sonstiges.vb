@@ -66,7 +66,7 @@ Module Z_Sonstiges
         'Punkt und Komma ersetzen
         '************************
         Dim AlleZeichen As Double
-        Dim Punkt As Double
+        Dim Punkt As String
         Punkt = Trim(Text)
         AlleZeichen = Len(Text)
         For AnzahlZeichen = 1 To AlleZeichen

@@ -4,7 +4,8 @@ Public Class Z_SonstigesTests
         Dim culture = Threading.Thread.CurrentThread.CurrentCulture
         Try
             Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.InvariantCulture
-            Assert.Equal({"9_5", "112_25", "19", "14_5"}, {Unterstrich("9.5"), Unterstrich("112.25"), Unterstrich("19"), Unterstrich(14.5)})
+            Assert.Equal({"9_5", "112_25", "19", "14_5", "18_0", "_5", "013_50"},
+                         {Unterstrich("9.5"), Unterstrich("112.25"), Unterstrich("19"), Unterstrich(14.5), Unterstrich("18.0"), Unterstrich(".5"), Unterstrich("013.50")})
             Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
             Assert.Equal({"9_5", "14_5"}, {Unterstrich("9,5"), Unterstrich(14.5)})
         Finally
