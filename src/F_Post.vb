@@ -54,28 +54,30 @@ Public Class F_Post
             End If
             Meldung_Warten.Show()
 
-            Shell(bpp5 + " " + Eingabedatei + " -Profile=" + My.Settings.BPP5_ini + " -context=CadCam1 -convert=1", AppWinStyle.MinimizedFocus, Wait:=False, Timeout:=-1)
-            ' Shell returns at once, so this pause in milliseconds is all that lets Bpp5 write
-            ' tmp.mpr before it is read; too short and Einlesen may find a missing or partial
-            ' file.
-            Threading.Thread.Sleep(My.Settings.WarteZeit)
-            Z_Horizontalfräsen.Einlesen(Ausgabedatei1, Ausgabedatei)
-            ' Opens the finished program with the application Windows associates with .mpr.
-            Process.Start(Ausgabedatei)
-            Meldung_Warten.Close()
+            ' Closed in Finally, also when Bpp5, Einlesen or the opening of the program fails.
+            Try
+                ' Each path is quoted, as a folder may hold a space.
+                Shell("""" + bpp5 + """ """ + Eingabedatei + """ ""-Profile=" + My.Settings.BPP5_ini + """ -context=CadCam1 -convert=1", AppWinStyle.MinimizedFocus, Wait:=True, Timeout:=-1)
+                ' Shell waits until Bpp5 has written tmp.mpr and ended; this pause in milliseconds
+                ' comes on top.
+                Threading.Thread.Sleep(My.Settings.WarteZeit)
+                Z_Horizontalfräsen.Einlesen(Ausgabedatei1, Ausgabedatei)
+                ' Opens the finished program with the application Windows associates with .mpr.
+                Process.Start(Ausgabedatei)
+            Finally
+                Meldung_Warten.Close()
+            End Try
         ElseIf Programm_Neu.Checked Then 'normal Programm neu
 
-            ' With an empty name nothing is saved here, and Bpp5 gets whatever tmp.dxf is already
-            ' on disk.
-            If dxfname1.Text <> "" Then
-                ThisDrawing.SaveAs(Eingabedatei, Autodesk.AutoCAD.Interop.Common.AcSaveAsType.ac2013_dxf)
-            End If
+            ' Saved with or without a name, which this choice does not use, so Bpp5 never gets an
+            ' older tmp.dxf.
+            ThisDrawing.SaveAs(Eingabedatei, Autodesk.AutoCAD.Interop.Common.AcSaveAsType.ac2013_dxf)
 
-            Shell(bpp5 + " " + Eingabedatei + " -Profile=" + My.Settings.BPP5_ini + " -context=CadCam -convert=1", AppWinStyle.MinimizedFocus, Wait:=False, Timeout:=-1)
+            Shell("""" + bpp5 + """ """ + Eingabedatei + """ ""-Profile=" + My.Settings.BPP5_ini + """ -context=CadCam -convert=1", AppWinStyle.MinimizedFocus, Wait:=False, Timeout:=-1)
 
         ElseIf Programm_hinzufügen.Checked Then
             ThisDrawing.SaveAs(Eingabedatei, Autodesk.AutoCAD.Interop.Common.AcSaveAsType.ac2013_dxf)
-            Shell(bpp5 + " " + Eingabedatei + " -Profile=" + My.Settings.BPP5_ini + " -context=hinzufügen -convert=1", AppWinStyle.MinimizedFocus, Wait:=False, Timeout:=-1)
+            Shell("""" + bpp5 + """ """ + Eingabedatei + """ ""-Profile=" + My.Settings.BPP5_ini + """ -context=hinzufügen -convert=1", AppWinStyle.MinimizedFocus, Wait:=False, Timeout:=-1)
         End If
     End Sub
 

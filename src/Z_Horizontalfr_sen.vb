@@ -42,12 +42,11 @@ Module Z_Horizontalfräsen
                 Breite = Mid(ReadLine, 5, Len(ReadLine) - 5)
                 ' Len > 2 keeps the lengths given to Left below at Len − 3 ≥ 0.
                 If Len(Breite) > 2 Then
-                    ' Only two characters are tested: the point fourth from the end and the digit
-                    ' after it. If that digit is 0, everything from the point on is cut, so
-                    ' "400.000" and also "400.012" become "400", while "400.05" stays. Länge and
-                    ' Dicke are never trimmed this way.
+                    ' With a point fourth from the end and only zeros after it, everything from the
+                    ' point on is cut, so "400.000" becomes "400", while "400.012" and "400.05"
+                    ' stay. Länge and Dicke are never trimmed this way.
                     If Right(Left(Breite, Len(Breite) - 3), 1) = "." _
-                        AndAlso Right(Left(Breite, Len(Breite) - 2), 1) = "0" Then
+                        AndAlso Right(Breite, 3) = "000" Then
                         Breite = Left(Breite, Len(Breite) - 4)
                     End If
                 End If

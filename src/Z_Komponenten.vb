@@ -122,10 +122,11 @@ Module Z_Komponenten
         Dim h As String
         ' FileMode.Open throws if the source file under My.Settings.Dat does not exist.
         Dim fs As New FileStream(My.Settings.Dat & Komponente, FileMode.Open)
-        Dim sr As StreamReader = New StreamReader(fs)
+        ' Read and written in the system's code page, as Schreiben reads Beschlag_Ein.txt, so
+        ' umlauts pass unchanged.
+        Dim sr As StreamReader = New StreamReader(fs, Text.Encoding.Default)
 
-        ' ASCII encoding writes every non-ASCII character as "?".
-        Dim fp As StreamWriter = New StreamWriter(My.Settings.Komponente & "Beschlag_Ein.txt", True, Text.Encoding.ASCII)
+        Dim fp As StreamWriter = New StreamWriter(My.Settings.Komponente & "Beschlag_Ein.txt", True, Text.Encoding.Default)
 
         ' Copies line by line. WriteLine ends every line with CRLF, whatever line breaks the
         ' source used.

@@ -21,12 +21,14 @@ Public Class F_PostTests
         Using kommentar As New F_Grafischer_Kommentar
             kommentar.Show() : kommentar.Unten.Checked = True : kommentar.OK.PerformClick()
         End Using
-        Dim cnc = NewFolder()
-        Settings.DXFOrdner = NewFolder() : Settings.CNCProgrammordner = cnc : Settings.DXF_Import = Bpp5Folder
+        ' Folders with a space, as under the program files folder; no pause after Bpp5.
+        Dim cnc = IO.Directory.CreateDirectory(NewFolder() & "CNC Programme").FullName & "/"
+        Settings.DXFOrdner = IO.Directory.CreateDirectory(NewFolder() & "DXF Ordner").FullName & "/"
+        Settings.CNCProgrammordner = cnc : Settings.DXF_Import = Bpp5Folder
         Settings.BPP5_ini = cnc & "Bpp5.ini" : IO.File.WriteAllText(Settings.BPP5_ini, "Ausgabeordner=" & cnc)
         Settings.Werkzeugvar = NewFolder() : Settings.Komponente = NewFolder() : Settings.Dat = NewFolder()
-        Settings.WarteZeit = 3000
-        IO.File.WriteAllLines(Settings.Dat & "Inserta.dat", {"[K Inserta]", "KM=""Topfband"""})
+        Settings.WarteZeit = 0
+        IO.File.WriteAllLines(Settings.Dat & "Inserta.dat", {"[K Inserta]", "KM=""Türscharnier"""})
 
         Using form As New F_Post
             form.Show()
@@ -53,8 +55,23 @@ Public Class F_PostTests
         Assert.Contains(Lines("DP=""1""", "<139", "EM=""1""", "MNM=""Blum Inserta""", "IN=""Beschlag\Inserta.mpr"""), text)
         ' The grafic comment in front of "!", then the fitting's data from Beschlag_Ein.txt, which is gone.
         Assert.Contains(Lines("NM=""Grafische Kommentare""", "DP=""1""", "<152", "NM=""Unten.ply"""), text)
-        Assert.EndsWith(Lines("ENDLOCAL", "!", "[K Inserta]", "KM=""Topfband"""), text)
+        Assert.EndsWith(Lines("ENDLOCAL", "!", "[K Inserta]", "KM=""Türscharnier"""), text)
         Assert.False(IO.File.Exists(Settings.Komponente & "Beschlag_Ein.txt"))
+    End Sub
+
+    <Fact>
+    Sub Programm_neu_saves_the_drawing_for_Bpp5_also_without_a_name()
+        Dim doc = NewDrawing()
+        doc.ModelSpace.AddCircle({10.0, 10, 0}, 4)
+        Dim folder = NewFolder()
+        Settings.DXFOrdner = folder : Settings.DXF_Import = Bpp5Folder
+        Settings.BPP5_ini = folder & "Bpp5.ini" : IO.File.WriteAllText(Settings.BPP5_ini, "Ausgabeordner=" & folder)
+        Using form As New F_Post
+            form.Show()
+            form.dxfname1.Text = "" : form.Programm_Neu.Checked = True
+            form.OK.PerformClick()
+        End Using
+        Assert.Contains("CIRCLE", IO.File.ReadAllText(folder & "tmp.dxf"))
     End Sub
 
     ''' <summary>Writes tmp.mpr as Bpp5 would and runs Einlesen on it; returns the final program.</summary>
@@ -80,9 +97,9 @@ Public Class F_PostTests
     End Sub
 
     <Fact>
-    Sub Einlesen_trims_BR_only_where_a_point_and_a_0_stand_fourth_and_third_from_the_end()
+    Sub Einlesen_trims_BR_only_where_a_point_and_three_zeros_end_it()
         NewDrawing()
-        For Each size In New String()() {({"400.012", "400"}), ({"400.120", "400.120"}), ({"400.05", "400.05"}), ({"12", "12"})}
+        For Each size In New String()() {({"400.000", "400"}), ({"400.012", "400.012"}), ({"400.120", "400.120"}), ({"400.05", "400.05"}), ({"12", "12"})}
             Dim mpr = Einlesen("<100", "LA=""600.000""", "BR=""" & size(0) & """", "DI=""19.000""", "!")
             Assert.Equal({"l=""600.000""", "b=""" & size(1) & """", "d=""19.000"""}, {mpr(1), mpr(3), mpr(5)})
         Next
