@@ -50,6 +50,8 @@ Public Class F_Werkzeug
             Auswahl = Strings.Left(Auswahl, 3)
             Dim Dateiname As String
             Dateiname = My.Settings.Werkzeuge & Auswahl & ".bmp"
+            ' The earlier picture is disposed, so its file is not kept open.
+            If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
             PictureBox1.Image = Image.FromFile(Dateiname)
             PictureBox1.Refresh()
             PictureBox1.SizeMode = PictureBoxSizeMode.Zoom

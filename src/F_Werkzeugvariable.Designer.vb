@@ -53,6 +53,7 @@ Partial Class F_Werkzeugvariable
         '
         Me.Wz2.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Wz2.Location = New System.Drawing.Point(58, 84)
+        Me.Wz2.MaxLength = 3
         Me.Wz2.Name = "Wz2"
         Me.Wz2.Size = New System.Drawing.Size(61, 27)
         Me.Wz2.TabIndex = 2
@@ -72,6 +73,7 @@ Partial Class F_Werkzeugvariable
         '
         Me.Wz1.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Wz1.Location = New System.Drawing.Point(58, 51)
+        Me.Wz1.MaxLength = 3
         Me.Wz1.Name = "Wz1"
         Me.Wz1.Size = New System.Drawing.Size(61, 27)
         Me.Wz1.TabIndex = 0
@@ -171,6 +173,7 @@ Partial Class F_Werkzeugvariable
         '
         Me.Wz3.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Wz3.Location = New System.Drawing.Point(58, 117)
+        Me.Wz3.MaxLength = 3
         Me.Wz3.Name = "Wz3"
         Me.Wz3.Size = New System.Drawing.Size(61, 27)
         Me.Wz3.TabIndex = 4
@@ -210,6 +213,7 @@ Partial Class F_Werkzeugvariable
         '
         Me.Wz4.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Wz4.Location = New System.Drawing.Point(58, 150)
+        Me.Wz4.MaxLength = 3
         Me.Wz4.Name = "Wz4"
         Me.Wz4.Size = New System.Drawing.Size(61, 27)
         Me.Wz4.TabIndex = 6
@@ -249,6 +253,7 @@ Partial Class F_Werkzeugvariable
         '
         Me.Wz5.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Wz5.Location = New System.Drawing.Point(58, 183)
+        Me.Wz5.MaxLength = 3
         Me.Wz5.Name = "Wz5"
         Me.Wz5.Size = New System.Drawing.Size(61, 27)
         Me.Wz5.TabIndex = 8

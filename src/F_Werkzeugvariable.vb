@@ -55,24 +55,25 @@ Public Class F_Werkzeugvariable
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
         Try
             ' FileMode.Create truncates the file. Rows whose number is empty are not written, so a
-            ' cleared row drops out of the file, and a comment without a number is lost.
+            ' cleared row drops out of the file, and a comment without a number is lost. A number
+            ' is written with three digits (12 as 012), as Load reads it.
             Dim fs As New FileStream(My.Settings.Werkzeugvar & "Werzeugvariable.txt", FileMode.Create)
             Dim dataFile As StreamWriter = New StreamWriter(fs)
             If Wz1.Text <> "" Then
 
-                dataFile.WriteLine("W1" & vbTab & Wz1.Text & vbTab & Wz1kom.Text)
+                dataFile.WriteLine("W1" & vbTab & Strings.Right("00" & Wz1.Text, 3) & vbTab & Wz1kom.Text)
             End If
             If Wz2.Text <> "" Then
-                dataFile.WriteLine("W2" & vbTab & Wz2.Text & vbTab & Wz2kom.Text)
+                dataFile.WriteLine("W2" & vbTab & Strings.Right("00" & Wz2.Text, 3) & vbTab & Wz2kom.Text)
             End If
             If Wz3.Text <> "" Then
-                dataFile.WriteLine("W3" & vbTab & Wz3.Text & vbTab & Wz3kom.Text)
+                dataFile.WriteLine("W3" & vbTab & Strings.Right("00" & Wz3.Text, 3) & vbTab & Wz3kom.Text)
             End If
             If Wz4.Text <> "" Then
-                dataFile.WriteLine("W4" & vbTab & Wz4.Text & vbTab & Wz4kom.Text)
+                dataFile.WriteLine("W4" & vbTab & Strings.Right("00" & Wz4.Text, 3) & vbTab & Wz4kom.Text)
             End If
             If Wz5.Text <> "" Then
-                dataFile.WriteLine("W5" & vbTab & Wz5.Text & vbTab & Wz5kom.Text)
+                dataFile.WriteLine("W5" & vbTab & Strings.Right("00" & Wz5.Text, 3) & vbTab & Wz5kom.Text)
             End If
             dataFile.Close()
         Catch

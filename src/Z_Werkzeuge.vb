@@ -30,7 +30,7 @@ Module Z_Werkzeuge
     End Function
 
     Function WerkzeugWahl()
-        Dim F_WerkzeugvariableWahl1 As F_WerkzeugvariableWahl
+        Static F_WerkzeugvariableWahl1 As F_WerkzeugvariableWahl
 
         If F_WerkzeugvariableWahl1 IsNot Nothing Then
             F_WerkzeugvariableWahl1.Dispose()
@@ -45,7 +45,7 @@ Module Z_Werkzeuge
         Return ""
     End Function
     Function Werkzeugansicht()
-        Dim F_Werkzeug2 As F_Werkzeug
+        Static F_Werkzeug2 As F_Werkzeug
         If F_Werkzeug2 IsNot Nothing Then
             F_Werkzeug2.Dispose()
             F_Werkzeug2 = Nothing

@@ -4,9 +4,10 @@ Public Class F_WerkzeugvariableTests
         Settings.Werkzeugvar = NewFolder()
         Using form As New F_Werkzeugvariable
             Assert.Equal({"Keine Variable zum Einlesen vorhanden."}, Messages(Sub() form.Show()))
-            form.Wz1.Text = "012" : form.Wz1kom.Text = "Bohrer 12"
+            ' Numbers of one or two digits are written with three, as Load reads them.
+            form.Wz1.Text = "12" : form.Wz1kom.Text = "Bohrer 12"
             form.Wz2.Text = "146" : form.Wz2kom.Text = "Fraeser"
-            form.Wz5.Text = "005" : form.Wz5kom.Text = "Saege"
+            form.Wz5.Text = "5" : form.Wz5kom.Text = "Saege"
             form.W2Loe.PerformClick()
             form.OK.PerformClick()
             Assert.False(form.Visible)
