@@ -26,9 +26,9 @@ Public Class ZZ_DXF_Filter
 
     <CommandMethod("dxffilter")>
     Public Sub dxffilter()
-        ' FileMode.Create empties an existing file on every run. The setting is joined without a
+        ' FileMode.OpenOrCreate keeps what Textsch wrote. The setting is joined without a
         ' separator, so it must end with one.
-        Dim fs As New FileStream(My.Settings.Komponente & "Koordinaten.txt", FileMode.Create)
+        Dim fs As New FileStream(My.Settings.Komponente & "Koordinaten.txt", FileMode.OpenOrCreate)
         Dim sw As New StreamWriter(fs)
 
         Dim ed As Editor
@@ -60,6 +60,7 @@ Public Class ZZ_DXF_Filter
               Application.ShowAlertDialog( _
               "Es wurden 0 Objekte ausgewählt.")
         End If
+        sw.Close()
 
     End Sub
 
@@ -92,7 +93,8 @@ Public Class ZZ_DXF_Filter
         On Error Resume Next
         If Err.Number <> 0 Then prompt_result = ed.GetSelection(filter)
         ThisDrawing.SelectionSets.Add("Koordinaten")
-        On Error GoTo 0
+        ' An error from here on closes the file before it goes on to the caller.
+        On Error GoTo Schliessen
         ss = ThisDrawing.SelectionSets.Item("Koordinaten")
 
         ss.Clear()
@@ -133,6 +135,10 @@ Public Class ZZ_DXF_Filter
             Punkt(L1).Hochwert = Koordinaten(1)
         End If
         sw.Close()
+        Exit Sub
+Schliessen:
+        sw.Close()
+        Throw Err.GetException()
 
     End Sub
     Function Textschreiben(ByVal text1, ByVal Koordinaten)

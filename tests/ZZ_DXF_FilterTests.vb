@@ -30,8 +30,11 @@ Public Class ZZ_DXF_FilterTests
         Dim second = acad.ModelSpace.AddLightWeightPolyline(New Double() {0, 5, 10, 5})
         Dim circle = acad.ModelSpace.AddCircle(New Double() {0, 0, 0}, 3)
         Console.SetIn(New IO.StringReader(String.Join(" ", first.Handle, circle.Handle, second.Handle) & vbLf & vbLf))
+        IO.File.WriteAllLines(Settings.Komponente & "Koordinaten.txt", {"0.000 / 0.000"})
 
         Assert.Contains("Es wurde(n) 2 Objekte ausgewählt.", Run("dxffilter"))
         Assert.Contains("Es wurden 0 Objekte ausgewählt.", Run("dxffilter"))
+        ' What Textsch wrote stays.
+        Assert.Equal({"0.000 / 0.000"}, IO.File.ReadAllLines(Settings.Komponente & "Koordinaten.txt"))
     End Sub
 End Class
