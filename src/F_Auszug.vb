@@ -29,7 +29,7 @@ Public Class F_Auszug
         Richtung = ""
         Blockdatei = ""
         ActiveAngle = ""
-        Abstand = CDbl(Me.Abstand.Text)
+        Abstand = Zahl(Me.Abstand.Text)
         Hide()
 
         Try
@@ -93,7 +93,7 @@ Public Class F_Auszug
         With Me.Abstand
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57
                 Case 46, 8

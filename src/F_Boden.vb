@@ -51,24 +51,24 @@ Public Class F_Boden
         Schlitzmit = ""
         Blocktext = ""
 
-        ' Implicit conversions: each field must hold a number. They run before the Try, so a bad
-        ' value throws while the form is still shown.
-        dLaenge = Laenge.Text
-        dBreite = Breite.Text
-        dDicke = Dicke.Text
+        ' Each field is read as a number, before the Try; a field without one counts as 0.
+        dLaenge = Zahl(Laenge.Text)
+        dBreite = Zahl(Breite.Text)
+        dDicke = Zahl(Dicke.Text)
         ' The drill layer is named from half the thickness, e.g. Dicke 19 gives Unterstrich(9.5).
         Layer = Unterstrich(dDicke / 2)
         H = Unterstrich(Dicke.Text)
-        dDurchD = DurchD.Text
-        dTiefeD = TiefeD.Text
-        dAnfangD = AnfangD.Text
-        dRasterD = RasterD.Text
+        dDurchD = Zahl(DurchD.Text)
+        dTiefeD = Zahl(TiefeD.Text)
+        dAnfangD = Zahl(AnfangD.Text)
+        dRasterD = Zahl(RasterD.Text)
 
 
         ' Holes per row are count + 1. Breite 500, Anfang 20, Raster 96: Int(460 / 96) = 4, so
         ' holes at 20, 116, 212, 308 and 404. If Breite is below twice Anfang, count is negative
-        ' and no holes are placed.
+        ' and no holes are placed. Raster 0 gives one hole per row, not an endless row.
         count = Int((dBreite - dAnfangD * 2) / dRasterD)
+        If dRasterD = 0 And count > 0 Then count = 0
 
         ' Hidden so the point can be picked in the drawing. OK never shows the form again.
         Me.Hide()
@@ -185,13 +185,13 @@ Public Class F_Boden
         Try
             Me.Hide()
 
-            ' One decimal place. Show runs only after a distance was read.
+            ' One decimal place. If the pick is cancelled, the Catch shows the form again.
             Laenge.Text = Format(Me.ThisDrawing.Utility.GetDistance(, "ersten Punkt angeben: "), "#0.0")
 
             Me.Show()
 
         Catch
-
+            Me.Show()
         End Try
     End Sub
 
@@ -205,19 +205,19 @@ Public Class F_Boden
             Me.Show()
 
         Catch
-
+            Me.Show()
         End Try
     End Sub
 
     ''' <summary>
-    ''' A comma is turned into "." appended at the end, not at the caret. Keys.Delete is 46, the
+    ''' A comma is turned into "." typed at the caret. Keys.Delete is 46, the
     ''' code of ".", so a typed period passes too. A minus sign is blocked.
     ''' </summary>
     Private Sub Laenge_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Laenge.KeyPress
         With Laenge
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case Is < CInt(Keys.D0), Is > CInt(Keys.D9)
                     Select Case Asc(e.KeyChar)
@@ -233,7 +233,7 @@ Public Class F_Boden
         With Breite
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case Is < CInt(Keys.D0), Is > CInt(Keys.D9)
                     Select Case Asc(e.KeyChar)
@@ -250,7 +250,7 @@ Public Class F_Boden
         With Dicke
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case Is < CInt(Keys.D0), Is > CInt(Keys.D9)
                     Select Case Asc(e.KeyChar)
@@ -266,7 +266,7 @@ Public Class F_Boden
         With DurchD
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case Is < CInt(Keys.D0), Is > CInt(Keys.D9)
                     Select Case Asc(e.KeyChar)
@@ -282,7 +282,7 @@ Public Class F_Boden
         With TiefeD
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case Is < CInt(Keys.D0), Is > CInt(Keys.D9)
                     Select Case Asc(e.KeyChar)
@@ -298,7 +298,7 @@ Public Class F_Boden
         With AnfangD
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case Is < CInt(Keys.D0), Is > CInt(Keys.D9)
                     Select Case Asc(e.KeyChar)
@@ -314,7 +314,7 @@ Public Class F_Boden
         With RasterD
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case Is < CInt(Keys.D0), Is > CInt(Keys.D9)
                     Select Case Asc(e.KeyChar)

@@ -58,7 +58,7 @@ Public Class F_Einzelbohrung
             bohrZ = Z_Sonstiges.Unterstrich(Bohrtiefe.Text)
             Dim bohrD As Double
             ' AddCircle takes a radius, so a diameter of 8 gives 4.
-            bohrD = CDbl(Bohrdurchmesser.Text) / 2
+            bohrD = Z_Sonstiges.Zahl(Bohrdurchmesser.Text) / 2
             Dim LayerString
             ' The depth goes through Unterstrich before it becomes part of the layer name.
             LayerString = "CNC_Z_" & bohrZ
@@ -87,10 +87,9 @@ Public Class F_Einzelbohrung
     Private Sub Bohrtiefe_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Bohrtiefe.KeyPress
         With Bohrtiefe
             Select Case Asc(e.KeyChar)
-                ' A comma key is suppressed and a period is appended at the end of the text
-                ' instead.
+                ' A comma key is suppressed and a period is typed at the caret instead.
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57    '0-Tasten
                 Case 46  'Punkt
@@ -106,7 +105,7 @@ Public Class F_Einzelbohrung
         With Bohrdurchmesser
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57    '0-Tasten
                 Case 46  'Punkt

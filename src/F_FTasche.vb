@@ -44,35 +44,34 @@ Public Class F_FTasche
         VorschubZustellung1 = Z_Sonstiges.Unterstrich(VorschubZustellung.Text)
         ZStart1 = Z_Sonstiges.Unterstrich(ZStart.Text)
 
-        ' Each field is converted to a number for this comparison, so an empty or unparsable entry
-        ' raises an exception here before any layer is touched.
-        If Abstand.Text <> 0 Then
+        ' Each field is converted to a number for this comparison; an empty entry counts as 0.
+        If Z_Sonstiges.Zahl(Abstand.Text) <> 0 Then
             Hilf = "Ab" & Abstand1
         End If
-        If Anfahrabstand.Text <> 0 Then
+        If Z_Sonstiges.Zahl(Anfahrabstand.Text) <> 0 Then
             Hilf = Hilf & "An" & Anfahrabstand1
         End If
 
 
-        If Zustelltiefe.Text <> 0 Then
+        If Z_Sonstiges.Zahl(Zustelltiefe.Text) <> 0 Then
             Hilf = Hilf & "Zu" & Zustelltiefe1
         Else
             Hilf = Hilf & "Zu" & "0"
         End If
 
-        If XYZustellung.Text <> 0 Then
+        If Z_Sonstiges.Zahl(XYZustellung.Text) <> 0 Then
             Hilf = Hilf & "XYZu" & XYZustellung.Text
         Else
             Hilf = Hilf & "XYZu" & "0"
         End If
 
 
-        If VorschubZustellung.Text <> 0 Then
+        If Z_Sonstiges.Zahl(VorschubZustellung.Text) <> 0 Then
             Hilf = Hilf & "VoZu" & VorschubZustellung1
 
         End If
 
-        If ZStart.Text <> 0 Then
+        If Z_Sonstiges.Zahl(ZStart.Text) <> 0 Then
             Hilf = Hilf & "ZSt" & ZStart1
         End If
 
@@ -126,33 +125,33 @@ Public Class F_FTasche
         VorschubZustellung1 = Z_Sonstiges.Unterstrich(VorschubZustellung.Text)
         ZStart1 = Z_Sonstiges.Unterstrich(ZStart.Text)
 
-        If Abstand.Text <> 0 Then
+        If Z_Sonstiges.Zahl(Abstand.Text) <> 0 Then
             Hilf = "Ab" & Abstand1
         End If
-        If Anfahrabstand.Text <> 0 Then
+        If Z_Sonstiges.Zahl(Anfahrabstand.Text) <> 0 Then
             Hilf = Hilf & "An" & Anfahrabstand1
         End If
 
 
-        If Zustelltiefe.Text <> 0 Then
+        If Z_Sonstiges.Zahl(Zustelltiefe.Text) <> 0 Then
             Hilf = Hilf & "Zu" & Zustelltiefe1
         Else
             Hilf = Hilf & "Zu" & "0"
         End If
 
-        If XYZustellung.Text <> 0 Then
+        If Z_Sonstiges.Zahl(XYZustellung.Text) <> 0 Then
             Hilf = Hilf & "XYZu" & XYZustellung.Text
         Else
             Hilf = Hilf & "XYZu" & "0"
         End If
 
 
-        If VorschubZustellung.Text <> 0 Then
+        If Z_Sonstiges.Zahl(VorschubZustellung.Text) <> 0 Then
             Hilf = Hilf & "VoZu" & VorschubZustellung1
 
         End If
 
-        If ZStart.Text <> 0 Then
+        If Z_Sonstiges.Zahl(ZStart.Text) <> 0 Then
             Hilf = Hilf & "ZSt" & ZStart1
         End If
 
@@ -192,7 +191,7 @@ Public Class F_FTasche
     End Sub
 
     ''' <summary>
-    ''' A comma is turned into a point appended at the end of the text, wherever the caret is. Only
+    ''' A comma is turned into a point typed at the caret. Only
     ''' Abstand also accepts the minus sign. Digits, point and backspace pass through; other keys
     ''' are swallowed. Pasted text does not go through this filter.
     ''' </summary>
@@ -200,7 +199,7 @@ Public Class F_FTasche
         With Abstand
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57, 45, 46, 8
 
@@ -214,7 +213,7 @@ Public Class F_FTasche
         With Anfahrabstand
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57, 46, 8
 
@@ -228,7 +227,7 @@ Public Class F_FTasche
         With ZStart
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57, 46, 8
 
@@ -242,7 +241,7 @@ Public Class F_FTasche
         With Tiefe
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57, 46, 8
 
@@ -256,7 +255,7 @@ Public Class F_FTasche
         With Zustelltiefe
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57, 46, 8
 
@@ -292,7 +291,7 @@ Public Class F_FTasche
         With Vorschub
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57, 46, 8
 
@@ -306,7 +305,7 @@ Public Class F_FTasche
         With VorschubZustellung
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57, 46, 8
 

@@ -64,15 +64,15 @@ Public Class F_Falz
         farbe = 11
 
         'übernimmt eingegebene Maße zur Berechnung weiter
-        EMass1da = EMass1.Text
-        EMass2da = EMass2.Text
-        FalzBreitede = FBreite.Text
+        EMass1da = Zahl(EMass1.Text)
+        EMass2da = Zahl(EMass2.Text)
+        FalzBreitede = Zahl(FBreite.Text)
 
         Dim FalzZAchse As Double
-        FalzZAchse = CNCZAchse.Text
+        FalzZAchse = Zahl(CNCZAchse.Text)
 
         Dim FalzVorschub As Double
-        FalzVorschub = CNCVorschub.Text
+        FalzVorschub = Zahl(CNCVorschub.Text)
         Dim FalzWerkzeug As String
         FalzWerkzeug = WerkzeugFalz.Text
 
@@ -329,7 +329,7 @@ Public Class F_Falz
 
         ' The CNC data is written before the layer and polyline are made, so it exists even if
         ' drawing fails afterwards. Name selects one output file per rebate side.
-        Call Falzfräsen(Str(FBreite.Text), Str(CNCZAchse.Text), Str(EMass1.Text), Str(EMass2.Text), WerkzeugFalz.Text, Str(CNCVorschub.Text), Bearbeitung, Name)
+        Call Falzfräsen(Str(FalzBreitede), Str(FalzZAchse), Str(EMass1da), Str(EMass2da), WerkzeugFalz.Text, Str(FalzVorschub), Bearbeitung, Name)
 
 
         ' erstelle Layer um die Linie drauf zu legen
@@ -374,10 +374,9 @@ Public Class F_Falz
         'diese Eventprozedur ermöglicht nur Eingabe von Zahlenwerten
         With FBreite
             Select Case Asc(e.KeyChar)
-                ' A comma is replaced by a period appended at the end of the text, wherever the
-                ' caret is. Code 8 is backspace.
+                ' A comma is replaced by a period typed at the caret. Code 8 is backspace.
                 Case Asc(",")
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57, Asc("."), 8
                     ' Zahlen 0 bis 9 und Dezimalpunkt zulassen
@@ -394,7 +393,7 @@ Public Class F_Falz
         With CNCZAchse
             Select Case Asc(e.KeyChar)
                 Case Asc(",")
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 ' Unlike the width and feed fields, the Z value also accepts a minus sign (45).
                 Case 48 To 57, 45, Asc("."), 8
@@ -412,7 +411,7 @@ Public Class F_Falz
         With EMass1
             Select Case Asc(e.KeyChar)
                 Case Asc(",")
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 ' E-Maß values may be negative, which moves the rebate ends past the picked
                 ' corners.
@@ -431,7 +430,7 @@ Public Class F_Falz
         With EMass2
             Select Case Asc(e.KeyChar)
                 Case Asc(",")
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57, 45, Asc("."), 8
                     ' Zahlen 0 bis 9, Minus und Dezimalpunkt zulassen
@@ -462,7 +461,7 @@ Public Class F_Falz
         With CNCVorschub
             Select Case Asc(e.KeyChar)
                 Case Asc(",")
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 ' Feed, like the width, accepts no minus sign.
                 Case 48 To 57, Asc("."), 8

@@ -43,7 +43,8 @@ Public Class F_Format
             CopyFormat("CNC_Formatieren")
 
         Catch ex As Exception
-
+            ' CopyFormat ends a cancelled pick itself, so only a real error comes here.
+            MsgBox("Fehler aufgetreten: " & vbCrLf & ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -73,10 +74,9 @@ Public Class F_Format
             ' Keys.D0 to Keys.D9 are 48 to 57 and Keys.Back is 8, the same codes as the characters
             ' '0' to '9' and backspace, so they can be compared with Asc.
             Select Case Asc(e.KeyChar)
-                ' A typed comma becomes a dot, always appended at the end of the text, whatever
-                ' the caret position.
+                ' A typed comma becomes a dot, typed at the caret.
                 Case Asc(",")
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case Keys.D0 To Keys.D9, Asc("."), Keys.Back
                 Case Else
@@ -89,7 +89,7 @@ Public Class F_Format
         With ZMass
             Select Case Asc(e.KeyChar)
                 Case Asc(",")
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
 
                 ' Only ZMass and Abstand accept a minus sign; the other boxes take no sign.
@@ -104,7 +104,7 @@ Public Class F_Format
         With Abstand
             Select Case Asc(e.KeyChar)
                 Case Asc(",")
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
 
                 Case Keys.D0 To Keys.D9, Asc("-"), Asc("."), Keys.Back
@@ -129,7 +129,7 @@ Public Class F_Format
         With Vorschub
             Select Case Asc(e.KeyChar)
                 Case Asc(",")
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
 
                 Case Keys.D0 To Keys.D9, Asc("."), Keys.Back
@@ -143,7 +143,7 @@ Public Class F_Format
         With Vorsch_T
             Select Case Asc(e.KeyChar)
                 Case Asc(",")
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
 
                 Case Keys.D0 To Keys.D9, Asc("."), Keys.Back

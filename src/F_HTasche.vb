@@ -23,9 +23,8 @@ Public Class F_HTasche
         ' The form is TopMost, so it is hidden before points are picked in the drawing.
         Me.Hide()
 
-        ' These conversions run outside the Try, so an empty field or a lone dot throws out of
-        ' this handler.
-        Dim Laenge As Double = CDbl(Me.Laenge.Text)
+        ' These conversions run outside the Try; an empty field or a lone dot counts as 0.
+        Dim Laenge As Double = Zahl(Me.Laenge.Text)
         Dim HTaschenhoehe, Eckenradius, RadHTasche, Vorschub, Anfahrabstand
         Dim Zustellungen
         Dim Tiefe As Double
@@ -34,9 +33,9 @@ Public Class F_HTasche
         Dim Einfuegepunkt
         Dim HTaschenblock As AcadBlockReference
 
-        Tiefe = CDbl(Me.Tiefe.Text)
+        Tiefe = Zahl(Me.Tiefe.Text)
 
-        Winkel = CDbl(Me.Winkel.Text)
+        Winkel = Zahl(Me.Winkel.Text)
 
         Try
 
@@ -91,9 +90,9 @@ NeuanfangHTasche:
     Private Sub ZAchse_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ZAchse.KeyPress
         With ZAchse
             Select Case Asc(e.KeyChar)
-                ' A typed comma is swallowed and a dot is appended at the end of the text instead.
+                ' A typed comma is swallowed and a dot is typed at the caret instead.
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 ' Only Z-Achse and Winkel accept a minus sign.
                 Case 48 To 57, 45, 46, 8
@@ -107,7 +106,7 @@ NeuanfangHTasche:
         With Laenge
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57, 46, 8
                 Case Else
@@ -120,7 +119,7 @@ NeuanfangHTasche:
         With Hoehe
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57, 46, 8
                 Case Else
@@ -133,7 +132,7 @@ NeuanfangHTasche:
         With Winkel
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57, 45, 46, 8
                 Case Else
@@ -146,7 +145,7 @@ NeuanfangHTasche:
         With Anfahrabstand
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57, 46, 8
                 Case Else
@@ -159,7 +158,7 @@ NeuanfangHTasche:
         With Tiefe
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57, 46, 8
                 Case Else
@@ -172,7 +171,7 @@ NeuanfangHTasche:
         With Zustelltiefe
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57, 46, 8
                 Case Else
@@ -185,7 +184,7 @@ NeuanfangHTasche:
         With Eckenradius
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57, 46, 8
                 Case Else
@@ -207,7 +206,7 @@ NeuanfangHTasche:
         With Vorschub
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57, 46, 8
                 Case Else

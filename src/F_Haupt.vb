@@ -32,47 +32,51 @@ Public Class F_Haupt
         Dim Meldung As String
         Dim p2, p3, p4 As Object
         Dim Punkte(14) As Double
-        ' Empty or non-numeric text throws here, before the Try below, so nothing is drawn.
-        LaengeWst = CDbl(Laenge.Text)
-        BreiteWst = CDbl(Breite.Text)
-        DickeWst = CDbl(Dicke.Text)
-        Lichte = CDbl(LichteM.Text)
-        BreiteMitte = CDbl(BreiteM.Text)
+        ' Read before the Try below; text without a number counts as 0.
+        LaengeWst = Zahl(Laenge.Text)
+        BreiteWst = Zahl(Breite.Text)
+        DickeWst = Zahl(Dicke.Text)
+        Lichte = Zahl(LichteM.Text)
+        BreiteMitte = Zahl(BreiteM.Text)
         Dim WX As Object
         Dim RasterDuebel As Double
-        Dim RasterMitte As Double = CDbl(RasterM.Text)
-        DurchmesserD = CDbl(DurchD.Text)
-        AnfangDuebel = CDbl(AnfangD.Text)
-        RasterDuebel = CDbl(RasterD.Text)
-        Durchmesser = CDbl(DurchR.Text)
-        Dim Abstand As Double = CDbl(RasterR.Text)
+        Dim RasterMitte As Double = Zahl(RasterM.Text)
+        DurchmesserD = Zahl(DurchD.Text)
+        AnfangDuebel = Zahl(AnfangD.Text)
+        RasterDuebel = Zahl(RasterD.Text)
+        Durchmesser = Zahl(DurchR.Text)
+        Dim Abstand As Double = Zahl(RasterR.Text)
         MaxTiefe = Unterstrich(Dicke.Text)
         Dim W0 As Double
         ' Dowel holes go on a layer named from thickness minus 5 (19 gives 14), while the outline
         ' uses the thickness text.
-        Dim MinTiefe As Object = Unterstrich(CDbl(Dicke.Text) - 5)
+        Dim MinTiefe As Object = Unterstrich(Zahl(Dicke.Text) - 5)
         Dim Kantenabstand As Double
         Try
             If AnzahlR.Checked = False Then
                 ' In length mode the row is cut down to whole steps. Example: 100 at 32 gives
                 ' length 96 and 4 holes; the default 5 gives length 0 and a single hole.
-                LaengeReihe = Int(CDbl(LaengeR.Text) / Abstand) * Abstand
-                AnzahlReihe = Int(CDbl(LaengeR.Text) / Abstand) + 1
+                LaengeReihe = Int(Zahl(LaengeR.Text) / Abstand) * Abstand
+                AnzahlReihe = Int(Zahl(LaengeR.Text) / Abstand) + 1
+                ' Raster 0 gives a single hole, not an endless row.
+                If Abstand = 0 And AnzahlReihe > 1 Then LaengeReihe = 0 : AnzahlReihe = 1
             Else
                 ' In count mode the same box holds the hole count. Example: 5 holes at 32 span
                 ' 128.
-                AnzahlReihe = CDbl(LaengeR.Text)
+                AnzahlReihe = Zahl(LaengeR.Text)
                 LaengeReihe = (AnzahlReihe - 1) * Abstand
             End If
-            Anfang = CDbl(AnfangR.Text)
-            Kantenabstand = CDbl(vonKanteR.Text)
+            Anfang = Zahl(AnfangR.Text)
+            Kantenabstand = Zahl(vonKanteR.Text)
             ' The loops below run 0 To AnzahlD, so they draw one more hole than this quotient.
             ' Example: width 500, start 20, step 96 gives Int(460/96) = 4, so 5 holes at 20, 116,
             ' 212, 308 and 404.
             AnzahlD = Int((BreiteWst - AnfangDuebel * 2) / RasterDuebel)
+            If RasterDuebel = 0 And AnzahlD > 0 Then AnzahlD = 0
             ' The divider row uses the dowel start but its own width and step. With width 0, Int
             ' rounds -0.625 down to -1 and its loop draws nothing.
             AnzahlM = Int((BreiteMitte - AnfangDuebel * 2) / RasterMitte)
+            If RasterMitte = 0 And AnzahlM > 0 Then AnzahlM = 0
             ' LaengeR2 is the gap between the rear and front rows of shelf-pin holes, kept on a
             ' fixed 32 grid whatever RasterR says. Example: width 300, edge 38 gives
             ' Int(224/32)*32 = 224; width 560 gives 480, and above 350 one step comes off, so 448.
@@ -250,10 +254,10 @@ Public Class F_Haupt
         ' leaves the value. Example: length 800, clear width 400 and thickness 19 give 190.5.
         If MitteR.Checked = True Then
             AnfangReihenloch.Text = "Mitte:"
-            If CDbl(LichteM.Text) < 20 Then
-                AnfangR.Text = (CDbl(Laenge.Text)) / 2
+            If Zahl(LichteM.Text) < 20 Then
+                AnfangR.Text = (Zahl(Laenge.Text)) / 2
             Else
-                AnfangR.Text = (CDbl(Laenge.Text) - CDbl(LichteM.Text) - CDbl(Dicke.Text)) / 2
+                AnfangR.Text = (Zahl(Laenge.Text) - Zahl(LichteM.Text) - Zahl(Dicke.Text)) / 2
             End If
         Else
             AnfangReihenloch.Text = "Anfang:"
@@ -265,10 +269,11 @@ Public Class F_Haupt
         Try
             Hide()
             ' GetDistance asks for two points, and "#0.0" keeps one decimal, so 523.46 becomes
-            ' 523.5. If the pick is cancelled, Show is skipped and the form stays hidden.
+            ' 523.5. If the pick is cancelled, the Catch shows the form again.
             Laenge.Text = Format(ThisDrawing.Utility.GetDistance(, "ersten Punkt angeben: "), "#0.0")
             Show()
         Catch
+            Show()
         End Try
     End Sub
 
@@ -278,17 +283,18 @@ Public Class F_Haupt
             Breite.Text = Format(ThisDrawing.Utility.GetDistance(, "ersten Punkt angeben: "), "#0.0")
             Show()
         Catch
+            Show()
         End Try
     End Sub
     ''' <summary>
-    ''' Lets through digits, point and backspace only. A comma becomes a point added at the end of
-    ''' the text, not at the caret. Pasted text and repeated points are not filtered.
+    ''' Lets through digits, point and backspace only. A comma becomes a point typed at the caret.
+    ''' Pasted text and repeated points are not filtered.
     ''' </summary>
     Private Sub Laenge_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Laenge.KeyPress
         Dim tb As TextBox = sender
         Dim keyascii As Integer = Asc(e.KeyChar)
         If keyascii = 44 Then
-            tb.AppendText(".")
+            tb.SelectedText = "."
             e.Handled = True
         ElseIf keyascii < 48 OrElse keyascii > 57 Then
             If keyascii <> 46 AndAlso keyascii <> 8 Then
@@ -300,7 +306,7 @@ Public Class F_Haupt
         Dim tb As TextBox = sender
         Dim keyascii As Integer = Asc(e.KeyChar)
         If keyascii = 44 Then
-            tb.AppendText(".")
+            tb.SelectedText = "."
             e.Handled = True
         ElseIf keyascii < 48 OrElse keyascii > 57 Then
             If keyascii <> 46 AndAlso keyascii <> 8 Then
@@ -312,7 +318,7 @@ Public Class F_Haupt
         Dim tb As TextBox = sender
         Dim keyascii As Integer = Asc(e.KeyChar)
         If keyascii = 44 Then
-            tb.AppendText(".")
+            tb.SelectedText = "."
             e.Handled = True
         ElseIf keyascii < 48 OrElse keyascii > 57 Then
             If keyascii <> 46 AndAlso keyascii <> 8 Then
@@ -328,7 +334,7 @@ Public Class F_Haupt
         Dim keyascii As Integer = Asc(e.KeyChar)
         Select Case keyascii
             Case 44
-                tb.AppendText(".")
+                tb.SelectedText = "."
                 e.Handled = True
             Case 8, 46, 48 To 57
             Case Else
@@ -339,7 +345,7 @@ Public Class F_Haupt
         Dim tb As TextBox = sender
         Dim keyascii As Integer = Asc(e.KeyChar)
         If keyascii = 44 Then
-            tb.AppendText(".")
+            tb.SelectedText = "."
             e.Handled = True
         ElseIf keyascii < 48 OrElse keyascii > 57 Then
             If keyascii <> 46 AndAlso keyascii <> 8 Then
@@ -351,7 +357,7 @@ Public Class F_Haupt
         Dim tb As TextBox = sender
         Dim keyascii As Integer = Asc(e.KeyChar)
         If keyascii = 44 Then
-            tb.AppendText(".")
+            tb.SelectedText = "."
             e.Handled = True
         ElseIf keyascii < 48 OrElse keyascii > 57 Then
             If keyascii <> 46 AndAlso keyascii <> 8 Then
@@ -363,7 +369,7 @@ Public Class F_Haupt
         Dim tb As TextBox = sender
         Dim keyascii As Integer = Asc(e.KeyChar)
         If keyascii = 44 Then
-            tb.AppendText(".")
+            tb.SelectedText = "."
             e.Handled = True
         ElseIf keyascii < 48 OrElse keyascii > 57 Then
             If keyascii <> 46 AndAlso keyascii <> 8 Then
@@ -375,7 +381,7 @@ Public Class F_Haupt
         Dim tb As TextBox = sender
         Dim keyascii As Integer = Asc(e.KeyChar)
         If keyascii = 44 Then
-            tb.AppendText(".")
+            tb.SelectedText = "."
             e.Handled = True
         ElseIf keyascii < 48 OrElse keyascii > 57 Then
             If keyascii <> 46 AndAlso keyascii <> 8 Then
@@ -387,7 +393,7 @@ Public Class F_Haupt
         Dim tb As TextBox = sender
         Dim keyascii As Integer = Asc(e.KeyChar)
         If keyascii = 44 Then
-            tb.AppendText(".")
+            tb.SelectedText = "."
             e.Handled = True
         ElseIf keyascii < 48 OrElse keyascii > 57 Then
             If keyascii <> 46 AndAlso keyascii <> 8 Then
@@ -399,7 +405,7 @@ Public Class F_Haupt
         Dim tb As TextBox = sender
         Dim keyascii As Integer = Asc(e.KeyChar)
         If keyascii = 44 Then
-            tb.AppendText(".")
+            tb.SelectedText = "."
             e.Handled = True
         ElseIf keyascii < 48 OrElse keyascii > 57 Then
             If keyascii <> 46 AndAlso keyascii <> 8 Then
@@ -411,7 +417,7 @@ Public Class F_Haupt
         Dim tb As TextBox = sender
         Dim keyascii As Integer = Asc(e.KeyChar)
         If keyascii = 44 Then
-            tb.AppendText(".")
+            tb.SelectedText = "."
             e.Handled = True
         ElseIf keyascii < 48 OrElse keyascii > 57 Then
             If keyascii <> 46 AndAlso keyascii <> 8 Then
@@ -423,7 +429,7 @@ Public Class F_Haupt
         Dim tb As TextBox = sender
         Dim keyascii As Integer = Asc(e.KeyChar)
         If keyascii = 44 Then
-            tb.AppendText(".")
+            tb.SelectedText = "."
             e.Handled = True
         ElseIf keyascii < 48 OrElse keyascii > 57 Then
             If keyascii <> 46 AndAlso keyascii <> 8 Then
@@ -436,7 +442,7 @@ Public Class F_Haupt
         Dim keyascii As Integer = Asc(e.KeyChar)
         Select Case keyascii
             Case 44
-                tb.AppendText(".")
+                tb.SelectedText = "."
                 e.Handled = True
             Case 8, 46, 48 To 57
             Case Else
@@ -447,7 +453,7 @@ Public Class F_Haupt
         Dim tb As TextBox = sender
         Dim keyascii As Integer = Asc(e.KeyChar)
         If keyascii = 44 Then
-            tb.AppendText(".")
+            tb.SelectedText = "."
             e.Handled = True
         ElseIf keyascii < 48 OrElse keyascii > 57 Then
             If keyascii <> 46 AndAlso keyascii <> 8 Then

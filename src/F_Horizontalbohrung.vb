@@ -22,11 +22,11 @@ Public Class F_Horizontalbohrung
         Dim Lochpunkt As Object
         Dim i, j As Double
         Dim Punkt As Object
-        Anfang = CDbl(AnfangD.Text)
-        Durchmesser = CDbl(DurchD.Text)
-        Tiefe = CDbl(Trim(Str(TiefeD.Text)))
-        ZAchseWert = CDbl(Trim(Str(ZAchse.Text)))
-        Raster = CDbl(RasterD.Text)
+        Anfang = Z_Sonstiges.Zahl(AnfangD.Text)
+        Durchmesser = Z_Sonstiges.Zahl(DurchD.Text)
+        Tiefe = Z_Sonstiges.Zahl(TiefeD.Text)
+        ZAchseWert = Z_Sonstiges.Zahl(ZAchse.Text)
+        Raster = Z_Sonstiges.Zahl(RasterD.Text)
         Zwischken = Z_Sonstiges.Unterstrich(ZAchse.Text)
         ' The form is TopMost, so it is hidden before points are picked in the drawing.
         Me.Hide()
@@ -104,14 +104,14 @@ Public Class F_Horizontalbohrung
     End Sub
 
     ''' <summary>
-    ''' A comma is turned into a dot added at the end of the text. Digits, the dot and Backspace
+    ''' A comma is turned into a dot typed at the caret. Digits, the dot and Backspace
     ''' pass through, and every other key is blocked. The other four boxes use the same filter.
     ''' </summary>
     Private Sub DurchD_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DurchD.KeyPress
         With DurchD
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57, 46, 8
                 Case Else
@@ -124,7 +124,7 @@ Public Class F_Horizontalbohrung
         With TiefeD
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57, 46, 8
                 Case Else
@@ -137,7 +137,7 @@ Public Class F_Horizontalbohrung
         With ZAchse
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57, 46, 8
                 Case Else
@@ -150,7 +150,7 @@ Public Class F_Horizontalbohrung
         With AnfangD
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57, 46, 8
                 Case Else
@@ -163,7 +163,7 @@ Public Class F_Horizontalbohrung
         With RasterD
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57, 46, 8
                 Case Else

@@ -289,11 +289,11 @@ Public Class F_Horizontalfraesen
     Private Sub CNCAbstand_KeyPress(sender As Object, e As KeyPressEventArgs) Handles CNCAbstand.KeyPress
         With CNCAbstand
             ' Comma is rewritten as a point, so decimals are entered with a point whatever the
-            ' keyboard layout; AppendText always adds it at the end of the text, not at the caret.
+            ' keyboard layout; it is typed at the caret.
             ' Digits, minus, point and backspace pass unchanged; text pasted in is not filtered.
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57
                 Case 45, 46, 8
@@ -307,7 +307,7 @@ Public Class F_Horizontalfraesen
         With CNCZAchse
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57
                 Case 45, 46, 8
@@ -321,7 +321,7 @@ Public Class F_Horizontalfraesen
         With CNCVorschub
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57
                 ' Feed accepts no minus, unlike distance and Z depth.

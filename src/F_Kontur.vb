@@ -125,9 +125,9 @@ Public Class F_Kontur
          AktuellLayer = AktuellLayer & "ZSt" & (CNCZStart.Text)
       End If
 
-      ' The text is converted to a number for this comparison, so the field must hold a parseable
-      ' value. "0", which Mitte forces, leaves the Ab part out.
-      If (CNCAbstand.Text <> 0) Then
+      ' The text is converted to a number for this comparison. "0", which Mitte forces, or an
+      ' empty field leaves the Ab part out.
+      If (Zahl(CNCAbstand.Text) <> 0) Then
          AktuellLayer = AktuellLayer & "Ab" & abstand
       End If
 
@@ -266,7 +266,7 @@ LinieOK:
          AktuellLayer = AktuellLayer & "ZSt" & (CNCZStart.Text)
       End If
 
-      If (CNCAbstand.Text <> 0) Then
+      If (Zahl(CNCAbstand.Text) <> 0) Then
          AktuellLayer = AktuellLayer & "Ab" & abstand
       End If
 
@@ -406,9 +406,9 @@ LinieOK:
 
          Select Case Asc(e.KeyChar)
             ' A typed comma is turned into a dot, so the decimal separator in the layer name is
-            ' always ".". AppendText adds it at the end of the text, not at the caret.
+            ' always ".". It is typed at the caret.
             Case 44
-               .AppendText(".")
+               .SelectedText = "."
                e.Handled = True
             Case 48 To 57
             Case 46
@@ -426,7 +426,7 @@ LinieOK:
 
          Select Case Asc(e.KeyChar)
             Case 44
-               .AppendText(".")
+               .SelectedText = "."
                e.Handled = True
             Case 48 To 57
             ' The minus sign is accepted only here and in the Z field. The tooltip allows negative
@@ -447,7 +447,7 @@ LinieOK:
 
          Select Case Asc(e.KeyChar)
             Case 44
-               .AppendText(".")
+               .SelectedText = "."
                e.Handled = True
             Case 48 To 57
             Case 45
@@ -466,7 +466,7 @@ LinieOK:
 
          Select Case Asc(e.KeyChar)
             Case 44
-               .AppendText(".")
+               .SelectedText = "."
                e.Handled = True
             Case 48 To 57
             Case 46

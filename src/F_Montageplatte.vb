@@ -28,9 +28,8 @@ Public Class F_Montageplatte
         Dim Platte As Object = ""
         Dim Montageplatte_Layer As String = ""
 
-        ' This conversion runs outside the Try and before Hide, so text that is not a number
-        ' raises here while the dialog is still shown.
-        Dim AbstandsMass As Double = Abstand.Text
+        ' This conversion runs outside the Try and before Hide; text without a number counts as 0.
+        Dim AbstandsMass As Double = Zahl(Abstand.Text)
         ' The dialog is hidden so the user can pick points in the drawing.
         Me.Hide()
 
@@ -141,7 +140,7 @@ Public Class F_Montageplatte
             Select Case Asc(e.KeyChar)
                 ' A typed comma is inserted as a point instead.
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 ' Only digits, the point and backspace get through.
                 Case 48 To 57, 46, 8

@@ -26,9 +26,8 @@ Public Class F_Pfade
         My.Settings.Werkzeuge = Werkzeuge.Text
         My.Settings.Komponente = Komponente.Text
         My.Settings.Dat = Dat.Text
-        ' CInt throws on empty or non-numeric text, so Save below is skipped while the values
-        ' assigned above stay in memory.
-        My.Settings.WarteZeit = CInt(WarteZeit.Text)
+        ' Empty or non-numeric text is saved as 0.
+        My.Settings.WarteZeit = CInt(Zahl(WarteZeit.Text))
         My.Settings.Save()
         Me.Hide()
     End Sub

@@ -158,8 +158,8 @@ Public Class F_Polygonzug
     End Sub
 
     ''' <summary>
-    ''' A comma becomes a period, and AppendText always adds it at the end of the text, not at the
-    ''' caret. Digits, period and backspace (8) pass; every other key is dropped.
+    ''' A comma becomes a period typed at the caret. Digits, period and backspace (8) pass; every
+    ''' other key is dropped.
     ''' </summary>
     Private Sub CNCTiefe_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles CNCTiefe.KeyPress
 
@@ -168,7 +168,7 @@ Public Class F_Polygonzug
             Select Case Asc(e.KeyChar)
 
                 Case Asc(",")
-                    .AppendText(".")
+                    .SelectedText = "."
 
                     e.Handled = True
 
@@ -203,7 +203,7 @@ Public Class F_Polygonzug
             Select Case Asc(e.KeyChar)
 
                 Case Asc(",")
-                    .AppendText(".")
+                    .SelectedText = "."
 
                     e.Handled = True
 

@@ -70,11 +70,11 @@ Public Class F_Saege
             Earth = 60
             Gefahr = 4
         End If
-        If Me.Vorschub.Text <> 0 Then Verfahren = Verfahren & "Vo" & Moserie
-        If Me.Nutbreite.Text <> 0 Then Verfahren = Verfahren & "Nb" & Nutbreite
-        If Me.Vorritztiefe.Text <> 0 Then Verfahren = Verfahren & "VTi" & Vorritztiefe
-        If Me.Zustellung.Text <> 0 Then Verfahren = Verfahren & "Zu" & Me.Zustellung.Text
-        If Me.Abstand.Text <> 0 Then Verfahren = Verfahren & "Ab" & Abstand
+        If Z_Sonstiges.Zahl(Me.Vorschub.Text) <> 0 Then Verfahren = Verfahren & "Vo" & Moserie
+        If Z_Sonstiges.Zahl(Me.Nutbreite.Text) <> 0 Then Verfahren = Verfahren & "Nb" & Nutbreite
+        If Z_Sonstiges.Zahl(Me.Vorritztiefe.Text) <> 0 Then Verfahren = Verfahren & "VTi" & Vorritztiefe
+        If Z_Sonstiges.Zahl(Me.Zustellung.Text) <> 0 Then Verfahren = Verfahren & "Zu" & Me.Zustellung.Text
+        If Z_Sonstiges.Zahl(Me.Abstand.Text) <> 0 Then Verfahren = Verfahren & "Ab" & Abstand
 
         Layername = "CNC_NC" & Nuttiefe & "AG" & Me.Aggregat.Text & Verfahren & "Mo" & Radstufe & "GL" & Gefahr & Art
 
@@ -140,12 +140,12 @@ Public Class F_Saege
         End If
 
         ' Each tag is added only when its field is not 0, in the fixed order Vo, Nb, VTi, Zu, Ab.
-        ' An empty field cannot be converted for the comparison with 0 and raises an exception.
-        If Me.Vorschub.Text <> 0 Then Verfahren = Verfahren & "Vo" & Moserie
-        If Me.Nutbreite.Text <> 0 Then Verfahren = Verfahren & "Nb" & Nutbreite
-        If Me.Vorritztiefe.Text <> 0 Then Verfahren = Verfahren & "VTi" & Vorritztiefe
-        If Me.Zustellung.Text <> 0 Then Verfahren = Verfahren & "Zu" & Me.Zustellung.Text
-        If Me.Abstand.Text <> 0 Then Verfahren = Verfahren & "Ab" & Abstand
+        ' An empty field counts as 0.
+        If Z_Sonstiges.Zahl(Me.Vorschub.Text) <> 0 Then Verfahren = Verfahren & "Vo" & Moserie
+        If Z_Sonstiges.Zahl(Me.Nutbreite.Text) <> 0 Then Verfahren = Verfahren & "Nb" & Nutbreite
+        If Z_Sonstiges.Zahl(Me.Vorritztiefe.Text) <> 0 Then Verfahren = Verfahren & "VTi" & Vorritztiefe
+        If Z_Sonstiges.Zahl(Me.Zustellung.Text) <> 0 Then Verfahren = Verfahren & "Zu" & Me.Zustellung.Text
+        If Z_Sonstiges.Zahl(Me.Abstand.Text) <> 0 Then Verfahren = Verfahren & "Ab" & Abstand
         ' With the defaults (Vorschub 5, Nutbreite 4, Zustellung 80, Aggregat 40, Modus 1, both
         ' Gleichlauf, Mitte), the name reads CNC_NC, then Nuttiefe, then AG40, Vo, Nb and Zu80
         ' tags, then Mo1GL1N.
@@ -221,11 +221,10 @@ Public Class F_Saege
 
     Private Sub Nutbreite_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Nutbreite.KeyPress
         With Nutbreite
-            ' A comma is turned into a point, but AppendText puts it at the end of the text, not
-            ' at the caret.
+            ' A comma is turned into a point typed at the caret.
             Select Case Asc(e.KeyChar)
                 Case 44 'Komma
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                     '48 - 57 Ziffern 0 bis 9
                 Case 48 To 57
@@ -240,7 +239,7 @@ Public Class F_Saege
         With Abstand
             Select Case Asc(e.KeyChar)
                 Case 44 'Komma
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                     '48 - 57 Ziffern 0 bis 9
                 Case 48 To 57
@@ -257,7 +256,7 @@ Public Class F_Saege
         With Vorritztiefe
             Select Case Asc(e.KeyChar)
                 Case 44 'Komma
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                     '48 - 57 Ziffern 0 bis 9
                 Case 48 To 57
@@ -272,7 +271,7 @@ Public Class F_Saege
         With Nuttiefe
             Select Case Asc(e.KeyChar)
                 Case 44 'Komma
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                     '48 - 57 Ziffern 0 bis 9
                 Case 48 To 57
@@ -308,7 +307,7 @@ Public Class F_Saege
         With Vorschub
             Select Case Asc(e.KeyChar)
                 Case 44 'Komma
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                     '48 - 57 Ziffern 0 bis 9
                 Case 48 To 57

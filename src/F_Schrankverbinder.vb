@@ -65,11 +65,11 @@ Public Class F_Schrankverbinder
 
     Private Sub Abstand_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Abstand.KeyPress
         With Abstand
-            ' A comma becomes a period added at the end of the text, not at the caret. Digits,
+            ' A comma becomes a period typed at the caret. Digits,
             ' period and backspace pass, everything else is blocked.
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57
                 Case 46
@@ -87,7 +87,7 @@ Public Class F_Schrankverbinder
         With Durchmesser
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57
                 Case 46
@@ -105,7 +105,7 @@ Public Class F_Schrankverbinder
         With Tiefe
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57
                 Case 46
@@ -123,7 +123,7 @@ Public Class F_Schrankverbinder
         With ZAchse
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57
                 Case 46

@@ -29,8 +29,8 @@ Public Class F_Topfband
         Richtung = ""
         Blockdatei = ""
         ActiveAngle = ""
-        ' A non-numeric entry throws here, before Hide and outside the Try.
-        Abstand = CDbl(Me.Abstand.Text)
+        ' Read before Hide and outside the Try; an entry without a number counts as 0.
+        Abstand = Zahl(Me.Abstand.Text)
         Hide()
 
         Try
@@ -107,7 +107,7 @@ Public Class F_Topfband
     End Sub
 
     ''' <summary>
-    ''' A comma becomes a period appended at the end of the text. Digits, period and backspace pass,
+    ''' A comma becomes a period typed at the caret. Digits, period and backspace pass,
     ''' and all other keys are blocked.
     ''' </summary>
     Private Sub Abstand_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Abstand.KeyPress
@@ -116,7 +116,7 @@ Public Class F_Topfband
 
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57
                 Case 46, 8

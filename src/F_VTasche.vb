@@ -27,11 +27,10 @@ Partial Public Class F_VTasche
             Dim WinkelRad As Object
             Dim CNC_Dreieck As String
             If RechteckQuadrat.Checked = True Then
-                ' Empty or malformed text fails to convert and jumps to Catch, so no block is
-                ' placed.
-                Laenge1 = Laenge.Text
-                Breite1 = Breite.Text
-                Dim Winkel1 As Double = Winkel.Text
+                ' Text without a number counts as 0.
+                Laenge1 = Zahl(Laenge.Text)
+                Breite1 = Zahl(Breite.Text)
+                Dim Winkel1 As Double = Zahl(Winkel.Text)
                 ' Shifts the typed angle by 180° and converts it to radians. Winkel 0 gives -π,
                 ' and Winkel 90 gives -π/2.
                 WinkelRad = (Winkel1 - 180) * Math.PI / 180
@@ -39,12 +38,12 @@ Partial Public Class F_VTasche
                 ' Clamping runs before Eckenradius is read into the layer name, so the layer
                 ' carries the clamped radius. Example: Länge 40, Breite 30, radius 20 gives 20,
                 ' then 15.
-                If Eckenradius.Text > Laenge.Text / 2 Then Eckenradius.Text = Laenge.Text / 2
-                If Eckenradius.Text > Breite.Text / 2 Then Eckenradius.Text = Breite.Text / 2
+                If Zahl(Eckenradius.Text) > Laenge1 / 2 Then Eckenradius.Text = Laenge1 / 2
+                If Zahl(Eckenradius.Text) > Breite1 / 2 Then Eckenradius.Text = Breite1 / 2
             Else
                 ' A round pocket is scaled by its diameter in X and Y. Radius 10 gives scale 20.
-                Laenge1 = Eckenradius.Text * 2
-                Breite1 = Eckenradius.Text * 2
+                Laenge1 = Zahl(Eckenradius.Text) * 2
+                Breite1 = Zahl(Eckenradius.Text) * 2
                 WinkelRad = 0
                 CNC_Dreieck = "V_Tasche_rund.dwg"
             End If
@@ -78,8 +77,8 @@ ErsterPunkt:
     End Sub
 
     Private Sub LaengeMessen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LaengeMessen.Click
-        ' If the pick is cancelled, Show is skipped and the dialog stays hidden.
-        On Error GoTo Fehler
+        ' If the pick is cancelled, the text stays as it was and the dialog is shown again.
+        On Error Resume Next
         Me.Hide()
         ' Distance rounded to one decimal. For example, 12.345 becomes 12.3.
         Me.Laenge.Text = (Format(ThisDrawing.Utility.GetDistance(, "ersten Punkt angeben: "), "#0.0"))
@@ -87,21 +86,21 @@ ErsterPunkt:
 Fehler:
     End Sub
     Private Sub BreiteMessen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BreiteMessen.Click
-        On Error GoTo Fehler
+        On Error Resume Next
         Me.Hide()
         Me.Breite.Text = (Format(ThisDrawing.Utility.GetDistance(, "ersten Punkt angeben: "), "#0.0"))
         Me.Show()
 Fehler:
     End Sub
     Private Sub RadiusMessen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadiusMessen.Click
-        On Error GoTo Fehler
+        On Error Resume Next
         Me.Hide()
         Me.Eckenradius.Text = (Format(ThisDrawing.Utility.GetDistance(, "ersten Punkt angeben: "), "#0.0"))
         Me.Show()
 Fehler:
     End Sub
     Private Sub WinkelMessen1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WinkelMessen1.Click
-        On Error GoTo Fehler
+        On Error Resume Next
         Me.Hide()
         ' GetAngle returns radians. The Grad result is shown to one decimal.
         Me.Winkel.Text = (Format(Grad(ThisDrawing.Utility.GetAngle(, vbNewLine & "erster Punkt")), "#0.0"))
@@ -133,10 +132,9 @@ Fehler:
     Private Sub Laenge_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Laenge.KeyPress
         With Me.Laenge
             Select Case Asc(e.KeyChar)
-                ' A comma is turned into a dot, always appended at the end of the text, not at the
-                ' caret.
+                ' A comma is turned into a dot typed at the caret.
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 ' Only digits, dot and backspace pass.
                 Case 48 To 57, 46, 8
@@ -150,7 +148,7 @@ Fehler:
         With Me.Breite
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57, 46, 8
                 Case Else
@@ -163,7 +161,7 @@ Fehler:
         With Me.Eckenradius
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57, 46, 8
                 Case Else
@@ -176,7 +174,7 @@ Fehler:
         With Me.Winkel
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 ' Winkel additionally allows a minus sign for negative angles.
                 Case 45, 46, 8, 48 To 57
@@ -190,7 +188,7 @@ Fehler:
         With Me.Tiefe
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57, 46, 8
                 Case Else
@@ -204,7 +202,7 @@ Fehler:
         With Me.Zustelltiefe
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57, 46, 8
                 Case Else
@@ -240,7 +238,7 @@ Fehler:
         With Me.CNCVorschub
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57, 46, 8
                 Case Else

@@ -16,10 +16,10 @@ Public Class F_Vertikalbohrung
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
         Dim AnfangD, DurchD, Richtung, Winkel As Double
         Dim Fehler As String = ""
-        AnfangD = Me.AnfangD.Text
-        DurchD = Me.DurchD.Text
+        AnfangD = Zahl(Me.AnfangD.Text)
+        DurchD = Zahl(Me.DurchD.Text)
         Dim Layer As Object = Z_Sonstiges.Unterstrich(TiefeD.Text)
-        Dim Lochwidth As Double = RasterD.Text
+        Dim Lochwidth As Double = Zahl(RasterD.Text)
 
         Dim ZP2, varPunkt As String
         Dim i, Rlochwidth As Double
@@ -64,7 +64,7 @@ Public Class F_Vertikalbohrung
                     PbohrungX = ThisDrawing.Utility.GetPoint(, Fehler)
                     Int1 = ThisDrawing.Utility.GetDistance(PbohrungX, ZP2)
                     ' Each row starts from the field's offset again, as centring a row changes AnfangD.
-                    AnfangD = Me.AnfangD.Text
+                    AnfangD = Zahl(Me.AnfangD.Text)
                     ' This is the number of spacings that fit between the two start offsets.
                     ' Example: length 600, offset 20 and spacing 32 give Int((600 - 40) / 32) =
                     ' 17.
@@ -95,10 +95,10 @@ Public Class F_Vertikalbohrung
         Handles DurchD.KeyPress
         With DurchD
             Select Case Asc(e.KeyChar)
-                ' A comma becomes a period appended at the end of the text, not at the caret.
+                ' A comma becomes a period typed at the caret.
                 ' Otherwise only digits, period and backspace pass.
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57
                 Case 46, 8
@@ -112,7 +112,7 @@ Public Class F_Vertikalbohrung
         With TiefeD
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57
                 Case 46, 8
@@ -126,7 +126,7 @@ Public Class F_Vertikalbohrung
         With AnfangD
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57
                 Case 46, 8
@@ -140,7 +140,7 @@ Public Class F_Vertikalbohrung
         With RasterD
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57
                 Case 46, 8

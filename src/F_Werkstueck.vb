@@ -28,12 +28,11 @@ Public Class F_Werkstueck
         Name = ""
         Dim x As Double
         Dim y As Double
-        ' These conversions run before the Try, so text that cannot be converted raises here and
-        ' is not handled by the Catch below.
-        x = CDbl(Me.Laenge.Text)
-        y = CDbl(Me.Breite.Text)
+        ' These conversions run before the Try; text without a number counts as 0.
+        x = Zahl(Me.Laenge.Text)
+        y = Zahl(Me.Breite.Text)
         Dim d As Double
-        d = CDbl(Me.Dicke.Text)
+        d = Zahl(Me.Dicke.Text)
         Dim Dicke As Object
 
         Try
@@ -111,10 +110,10 @@ Public Class F_Werkstueck
         Name = ""
         Dim x As Double
         Dim y As Double
-        x = CDbl(Me.Laenge.Text)
-        y = CDbl(Me.Breite.Text)
+        x = Zahl(Me.Laenge.Text)
+        y = Zahl(Me.Breite.Text)
         Dim d As Double
-        d = CDbl(Me.Dicke.Text)
+        d = Zahl(Me.Dicke.Text)
 
         Try
 
@@ -257,12 +256,11 @@ Public Class F_Werkstueck
 #Region "Textboxen"
     Private Sub Laenge_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Laenge.KeyPress
         With Laenge
-            ' 44 is the comma: it is replaced by a dot appended at the end of the text, not at the
-            ' caret. Digits 48–57, the dot 46 and backspace 8 pass; every other key, including
-            ' Ctrl+C and Ctrl+V, is discarded.
+            ' 44 is the comma: it is replaced by a dot typed at the caret. Digits 48–57, the dot 46
+            ' and backspace 8 pass; every other key, including Ctrl+C and Ctrl+V, is discarded.
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57, 46, 8
                 Case Else
@@ -276,7 +274,7 @@ Public Class F_Werkstueck
             ' Same filter as Laenge, split into two Select blocks with identical effect.
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57
                 Case Else
@@ -293,7 +291,7 @@ Public Class F_Werkstueck
         With Dicke
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57
                 Case Else
@@ -310,7 +308,7 @@ Public Class F_Werkstueck
         With AufmassX
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57
                 Case Else
@@ -327,7 +325,7 @@ Public Class F_Werkstueck
         With AufmassY
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57
                 Case Else
@@ -344,7 +342,7 @@ Public Class F_Werkstueck
         With FertigteilX
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57
                 Case Else
@@ -361,7 +359,7 @@ Public Class F_Werkstueck
         With FertigteilY
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57
                 Case Else
@@ -378,7 +376,7 @@ Public Class F_Werkstueck
         With RohteilX
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57
                 Case Else
@@ -395,7 +393,7 @@ Public Class F_Werkstueck
         With RohteilY
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 Case 48 To 57
                 Case Else
@@ -412,7 +410,7 @@ Public Class F_Werkstueck
         With RohteilZ
             Select Case Asc(e.KeyChar)
                 Case 44
-                    .AppendText(".")
+                    .SelectedText = "."
                     e.Handled = True
                 ' Backspace appears in both Select blocks; the effect matches the other fields.
                 Case 48 To 57, 8

@@ -31,9 +31,9 @@ Public Class F_Zargen
         Dim objPolyline As AcadPolyline
         Dim oblR As AcadBlockReference
         Dim stufen As Double
-        ' Laenge, Breite and Dicke are converted to Double here, before the Try. A text that does
-        ' not convert throws out of this handler.
-        ho = "" : LaengeWert = Laenge.Text : BreiteWert = Breite.Text : DickeWert = Dicke.Text
+        ' Laenge, Breite and Dicke are converted to Double here, before the Try. A text without a
+        ' number counts as 0.
+        ho = "" : LaengeWert = Zahl(Laenge.Text) : BreiteWert = Zahl(Breite.Text) : DickeWert = Zahl(Dicke.Text)
         Try
             Dim rx As Object
             rx = Unterstrich(RohteilX.Text) : Dim ry As Object
@@ -46,11 +46,11 @@ Public Class F_Zargen
             ' is nonzero, and then all three are written together. For example, X 5 and Y 0 give
             ' "AX0AY0FX0FY0RX" & rx & "RY" & ry & "RZ" & rz.
             ho = "AX0AY0FX0FY0"
-            If RohteilX.Text <> 0 Then
+            If Zahl(RohteilX.Text) <> 0 Then
                 ho = ho & "RX" & rx & "RY" & ry & "RZ" & rz
-            ElseIf RohteilY.Text <> 0 Then
+            ElseIf Zahl(RohteilY.Text) <> 0 Then
                 ho = ho & "RX" & rx & "RY" & ry & "RZ" & rz
-            ElseIf RohteilZ.Text <> 0 Then
+            ElseIf Zahl(RohteilZ.Text) <> 0 Then
                 ho = ho & "RX" & rx & "RY" & ry & "RZ" & rz
             End If
             ' The form hides so the user can pick in the drawing. After OK it stays hidden; only
@@ -83,36 +83,38 @@ Public Class F_Zargen
                 ' the block size follows the edge direction. Rotation is always 0.
                 ' My.Settings.Cad_Cam is joined directly to the file name, so it must end with a
                 ' path separator.
-                oblR = ThisDrawing.ModelSpace.InsertBlock(PunktLinksUnten, My.Settings.Cad_Cam & "Zapfen_R.dwg", zl1.Text, zb1.Text, 1, 0)
+                oblR = ThisDrawing.ModelSpace.InsertBlock(PunktLinksUnten, My.Settings.Cad_Cam & "Zapfen_R.dwg", Zahl(zl1.Text), Zahl(zb1.Text), 1, 0)
                 oblR.Layer = "CNC_Zapfen" : Ko1 = "00"
             Else : Ko1 = ""
             End If
             If X_Minus.Checked = True Then
                 PunktLinksUnten = ThisDrawing.Utility.PolarPoint(varBasisPunkt, dtr(90), BreiteWert / 2)
-                oblR = ThisDrawing.ModelSpace.InsertBlock(PunktLinksUnten, My.Settings.Cad_Cam & "Zapfen_L.dwg", zl1.Text, zb1.Text, 1, 0)
+                oblR = ThisDrawing.ModelSpace.InsertBlock(PunktLinksUnten, My.Settings.Cad_Cam & "Zapfen_L.dwg", Zahl(zl1.Text), Zahl(zb1.Text), 1, 0)
                 oblR.Layer = "CNC_Zapfen" : Ko2 = "00"
             Else : Ko2 = ""
             End If
             If Y_Plus.Checked = True Then
                 Punktliu = ThisDrawing.Utility.PolarPoint(abstand, dtr(180), LaengeWert / 2)
-                oblR = ThisDrawing.ModelSpace.InsertBlock(Punktliu, My.Settings.Cad_Cam & "Zapfen_H.dwg", zb1.Text, zl1.Text, 1, 0)
+                oblR = ThisDrawing.ModelSpace.InsertBlock(Punktliu, My.Settings.Cad_Cam & "Zapfen_H.dwg", Zahl(zb1.Text), Zahl(zl1.Text), 1, 0)
                 oblR.Layer = "CNC_Zapfen" : Ko1 = "00"
             Else : Ko1 = ""
             End If
             If Y_Minus.Checked = True Then
                 PunktlomPunktlu = ThisDrawing.Utility.PolarPoint(varBasisPunkt, dtr(0), LaengeWert / 2)
-                oblR = ThisDrawing.ModelSpace.InsertBlock(PunktlomPunktlu, My.Settings.Cad_Cam & "Zapfen_V.dwg", zb1.Text, zl1.Text, 1, 0)
+                oblR = ThisDrawing.ModelSpace.InsertBlock(PunktlomPunktlu, My.Settings.Cad_Cam & "Zapfen_V.dwg", Zahl(zb1.Text), Zahl(zl1.Text), 1, 0)
                 oblR.Layer = "CNC_Zapfen" : Ko2 = "00"
             Else : Ko2 = ""
             End If
             If st1.Checked = True Then stufen = 1 Else stufen = 0
             ' Str always writes a period as decimal separator and a leading space for non-negative
             ' values. wz1 and stufen are passed without it.
-            Zapfenfräsen(Str(zb1.Text), Str(zd1.Text), Str(zl1.Text), Str(zr1.Text), wz1.Text, Str(pa1.Text), stufen, Str(Anfahrradius.Text))
+            Zapfenfräsen(Str(Zahl(zb1.Text)), Str(Zahl(zd1.Text)), Str(Zahl(zl1.Text)), Str(Zahl(zr1.Text)), wz1.Text, Str(Zahl(pa1.Text)), stufen, Str(Zahl(Anfahrradius.Text)))
             ' Zoom extents makes the new outline and tenons visible. The underscore prefix makes
             ' the command names language-independent.
             ThisDrawing.SendCommand("_zoom" & vbCr & "_e" & vbCr)
-        Catch
+        Catch ex As Exception
+            ' A cancelled pick (a COM error) ends quietly; any other error is shown.
+            If Not TypeOf ex Is System.Runtime.InteropServices.COMException Then MsgBox("Fehler aufgetreten: " & vbCrLf & ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
     Private Sub Abbrechen_Click(sender As Object, e As EventArgs) Handles Abbrechen.Click
@@ -122,11 +124,12 @@ Public Class F_Zargen
         Try
             Dim punkt As Object
             ' With no base point, GetDistance asks for two points. If the pick is cancelled, the
-            ' exception skips Me.Show and the form stays hidden.
+            ' Catch shows the form again.
             Me.Hide() : punkt = ThisDrawing.Utility.GetDistance(, "ersten Punkt angeben: ")
             ' One decimal place, so 499.96 becomes 500.0.
             Laenge.Text = Format(punkt, "#0.0") : Me.Show()
         Catch
+            Me.Show()
         End Try
     End Sub
     Private Sub BreiteMessen_Click(sender As Object, e As EventArgs) Handles BreiteMessen.Click
@@ -135,6 +138,7 @@ Public Class F_Zargen
             Me.Hide() : punkt = ThisDrawing.Utility.GetDistance(, "ersten Punkt angeben: ")
             Breite.Text = Format(punkt, "#0.0") : Me.Show()
         Catch
+            Me.Show()
         End Try
     End Sub
     Private Sub DickeMessen_Click(sender As Object, e As EventArgs) Handles DickeMessen.Click
@@ -143,6 +147,7 @@ Public Class F_Zargen
             Me.Hide() : punkt = ThisDrawing.Utility.GetDistance(, "ersten Punkt angeben: ")
             Dicke.Text = Format(punkt, "#0.0") : Me.Show()
         Catch
+            Me.Show()
         End Try
     End Sub
     Private Sub ZapfenBreiteMessen_Click(sender As Object, e As EventArgs) Handles ZapfenBreiteMessen.Click
@@ -151,6 +156,7 @@ Public Class F_Zargen
             Me.Hide() : punkt = ThisDrawing.Utility.GetDistance(, "ersten Punkt angeben: ")
             zb1.Text = Format(punkt, "#0.0") : Me.Show()
         Catch
+            Me.Show()
         End Try
     End Sub
     Private Sub ZapfenDickeMessen_Click(sender As Object, e As EventArgs) Handles ZapfenDickeMessen.Click
@@ -159,6 +165,7 @@ Public Class F_Zargen
             Me.Hide() : punkt = ThisDrawing.Utility.GetDistance(, "ersten Punkt angeben: ")
             zd1.Text = Format(punkt, "#0.0") : Me.Show()
         Catch
+            Me.Show()
         End Try
     End Sub
     Private Sub ZapfenLaengeMessen_Click(sender As Object, e As EventArgs) Handles ZapfenLaengeMessen.Click
@@ -167,15 +174,15 @@ Public Class F_Zargen
             Me.Hide() : punkt = ThisDrawing.Utility.GetDistance(, "ersten Punkt angeben: ")
             zl1.Text = Format(punkt, "#0.0") : Me.Show()
         Catch
+            Me.Show()
         End Try
     End Sub
     Private Sub Laenge_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Laenge.KeyPress
         With Laenge
             Select Case Asc(e.KeyChar)
-                ' A comma is turned into a period, always appended at the end of the text rather
-                ' than at the caret. Digits, period and backspace pass through; every other key is
-                ' swallowed.
-                Case 44 : .AppendText(".") : e.Handled = True
+                ' A comma is turned into a period typed at the caret. Digits, period and backspace
+                ' pass through; every other key is swallowed.
+                Case 44 : .SelectedText = "." : e.Handled = True
                 Case 48 To 57 : Case 46 : Case 8 : Case Else : e.Handled = True
             End Select
         End With
@@ -183,7 +190,7 @@ Public Class F_Zargen
     Private Sub Breite_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Breite.KeyPress
         With Breite
             Select Case Asc(e.KeyChar)
-                Case 44 : .AppendText(".") : e.Handled = True
+                Case 44 : .SelectedText = "." : e.Handled = True
                 Case 48 To 57 : Case 46 : Case 8 : Case Else : e.Handled = True
             End Select
         End With
@@ -191,7 +198,7 @@ Public Class F_Zargen
     Private Sub Dicke_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Dicke.KeyPress
         With Dicke
             Select Case Asc(e.KeyChar)
-                Case 44 : .AppendText(".") : e.Handled = True
+                Case 44 : .SelectedText = "." : e.Handled = True
                 Case 48 To 57 : Case 46 : Case 8 : Case Else : e.Handled = True
             End Select
         End With
@@ -199,7 +206,7 @@ Public Class F_Zargen
     Private Sub RohteilX_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles RohteilX.KeyPress
         With RohteilX
             Select Case Asc(e.KeyChar)
-                Case 44 : .AppendText(".") : e.Handled = True
+                Case 44 : .SelectedText = "." : e.Handled = True
                 Case 48 To 57 : Case 46 : Case 8 : Case Else : e.Handled = True
             End Select
         End With
@@ -207,7 +214,7 @@ Public Class F_Zargen
     Private Sub RohteilY_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles RohteilY.KeyPress
         With RohteilY
             Select Case Asc(e.KeyChar)
-                Case 44 : .AppendText(".") : e.Handled = True
+                Case 44 : .SelectedText = "." : e.Handled = True
                 Case 48 To 57 : Case 46 : Case 8 : Case Else : e.Handled = True
             End Select
         End With
@@ -215,7 +222,7 @@ Public Class F_Zargen
     Private Sub RohteilZ_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles RohteilZ.KeyPress
         With RohteilZ
             Select Case Asc(e.KeyChar)
-                Case 44 : .AppendText(".") : e.Handled = True
+                Case 44 : .SelectedText = "." : e.Handled = True
                 Case 48 To 57 : Case 46 : Case 8 : Case Else : e.Handled = True
             End Select
         End With
@@ -223,7 +230,7 @@ Public Class F_Zargen
     Private Sub zb1_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles zb1.KeyPress
         With zb1
             Select Case Asc(e.KeyChar)
-                Case 44 : .AppendText(".") : e.Handled = True
+                Case 44 : .SelectedText = "." : e.Handled = True
                 Case 48 To 57 : Case 46 : Case 8 : Case Else : e.Handled = True
             End Select
         End With
@@ -231,7 +238,7 @@ Public Class F_Zargen
     Private Sub zd1_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles zd1.KeyPress
         With zd1
             Select Case Asc(e.KeyChar)
-                Case 44 : .AppendText(".") : e.Handled = True
+                Case 44 : .SelectedText = "." : e.Handled = True
                 Case 48 To 57 : Case 46 : Case 8 : Case Else : e.Handled = True
             End Select
         End With
@@ -239,7 +246,7 @@ Public Class F_Zargen
     Private Sub zl1_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles zl1.KeyPress
         With zl1
             Select Case Asc(e.KeyChar)
-                Case 44 : .AppendText(".") : e.Handled = True
+                Case 44 : .SelectedText = "." : e.Handled = True
                 Case 48 To 57 : Case 46 : Case 8 : Case Else : e.Handled = True
             End Select
         End With
@@ -247,7 +254,7 @@ Public Class F_Zargen
     Private Sub zr1_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles zr1.KeyPress
         With zr1
             Select Case Asc(e.KeyChar)
-                Case 44 : .AppendText(".") : e.Handled = True
+                Case 44 : .SelectedText = "." : e.Handled = True
                 Case 48 To 57 : Case 46 : Case 8 : Case Else : e.Handled = True
             End Select
         End With
@@ -261,7 +268,7 @@ Public Class F_Zargen
     Private Sub pa1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles pa1.KeyPress
         With pa1
             Select Case Asc(e.KeyChar)
-                Case 44 : .AppendText(".") : e.Handled = True
+                Case 44 : .SelectedText = "." : e.Handled = True
                 ' Key 45, the minus sign, is also allowed here, because a negative fit makes the
                 ' tenon looser.
                 Case 48 To 57 : Case 45 : Case 46 : Case 8 : Case Else : e.Handled = True

@@ -13,10 +13,11 @@ Public Class G_Schieben
         End Get
     End Property
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
-        ' The sss command reads these values, so they must be set before it is sent.
-        xx = SchiebenX.Text
-        yy = SchiebenY.Text
-        zz = SchiebenZ.Text
+        ' The sss command reads these values, so they must be set before it is sent. An empty
+        ' field counts as 0.
+        xx = Zahl(SchiebenX.Text)
+        yy = Zahl(SchiebenY.Text)
+        zz = Zahl(SchiebenZ.Text)
         ' Hide first so the topmost dialog does not cover the drawing while objects are selected.
         Me.Hide()
         ' Chr(13) ends the command name like pressing Enter.

@@ -17,7 +17,7 @@ Module Z_Sonstiges
     End Function
 #End Region
 #Region "Layer anlegen"
-    Function Layeranlegen(ByVal LayerName, ByVal Farbe)
+    Function Layeranlegen(ByVal LayerName As Object, ByVal Farbe As String)
         'Layer anlegen
         '*************
         Dim LayersItem As Autodesk.AutoCAD.Interop.Common.AcadLayer
@@ -36,7 +36,7 @@ Module Z_Sonstiges
                 LayersItem.Color = Autodesk.AutoCAD.Interop.Common.AcColor.acBlue
             ElseIf Farbe = "Gelb" Then
                 LayersItem.Color = Autodesk.AutoCAD.Interop.Common.AcColor.acYellow
-            ElseIf Farbe = 6 Then
+            ElseIf Farbe = "6" Then
                 LayersItem.Color = Autodesk.AutoCAD.Interop.Common.AcColor.acMagenta
             Else
                 LayersItem.Color = Farbe
@@ -76,6 +76,12 @@ Module Z_Sonstiges
             End If
         Next AnzahlZeichen
         Return Text
+    End Function
+
+    Function Zahl(ByVal Text) As Double
+        'Text in Zahl umwandeln: Punkt oder Komma ist das Dezimalzeichen, ohne Ziffern ist es 0
+        '*************************************************************************************
+        Return Val(Replace(Text, ",", "."))
     End Function
 
     Function LayerAendern(ByVal Layer)
@@ -159,7 +165,13 @@ Module Z_Sonstiges
         Dim PtXS
         Dim u As Autodesk.AutoCAD.Interop.AcadUtility
         u = ThisDrawing.Utility
+        On Error Resume Next
         u.GetEntity(Copy, PtXS, vbCrLf & "bitte Werkstück wählen:")
+        If Err.Number Then
+            u.Prompt(vbCr & "Benutzerabbruch. ")
+            Return ""
+        End If
+        On Error GoTo 0
         Format = Copy.copy
         Format.Layer = Layer
         u = Nothing

@@ -98,6 +98,17 @@ Module Drawing
         Return String.Join(",", values.Select(Function(v) (Math.Round(v, 6) + 0.0).ToString(Globalization.CultureInfo.InvariantCulture)))
     End Function
 
+    ''' <summary>Runs the action under German regional settings, where the comma is the decimal mark.</summary>
+    Sub German(action As Action)
+        Dim before = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            action()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = before
+        End Try
+    End Sub
+
     Function LayerColor(acad As AcadDocument, layer As String) As AcColor
         Return acad.Layers.Item(layer).color
     End Function

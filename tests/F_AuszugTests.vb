@@ -26,4 +26,15 @@ Public Class F_AuszugTests
         End Using
         Assert.Equal({block}, Blocks(acad))
     End Sub
+
+    <Fact>
+    Sub An_empty_distance_puts_the_runner_on_the_picked_point()
+        Dim acad = NewDrawing("100,600")
+        Using form As New F_Auszug
+            form.Show()
+            form.Abstand.Text = ""
+            form.OK.PerformClick()
+        End Using
+        Assert.Equal({"Tandem CNC_Tandem 100,600,0 180 1,1"}, Blocks(acad))
+    End Sub
 End Class

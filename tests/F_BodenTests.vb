@@ -29,7 +29,8 @@ Public Class F_BodenTests
 
     <Fact>
     Sub The_other_stop_edge_starts_the_rows_at_the_bottom_and_a_decimal_thickness_names_both_layers()
-        Boden("600", "300", "18.5", True)
+        ' The point of 18.5 is the decimal mark also under German settings.
+        German(Sub() Boden("600", "300", "18.5", True))
 
         Assert.Single(Drawn(Of AcadPolyline)("CNC_S_18_5AX0AY0FX0FY0"))
         Dim blocks = Drawn(Of AcadBlockReference)("CNC_HO9_25")
@@ -44,5 +45,17 @@ Public Class F_BodenTests
 
         Assert.Single(Drawn(Of AcadPolyline)("CNC_S_19AX0AY0FX0FY0"))
         Assert.Empty(Drawn(Of AcadBlockReference)("CNC_HO9_5"))
+    End Sub
+
+    <Fact>
+    Sub Empty_start_and_spacing_count_as_0_and_give_one_block_at_each_corner()
+        NewDrawing("0,0")
+        Using form As New F_Boden
+            form.Show()
+            form.Laenge.Text = "600" : form.Breite.Text = "300" : form.Dicke.Text = "19" : form.AnfangD.Text = "" : form.RasterD.Text = ""
+            form.OK.PerformClick()
+        End Using
+        Dim blocks = Drawn(Of AcadBlockReference)("CNC_HO9_5")
+        Assert.Equal({"600,300", "0,300"}, blocks.Select(Function(b) Math.Round(b.InsertionPoint(0), 6) & "," & Math.Round(b.InsertionPoint(1), 6)))
     End Sub
 End Class

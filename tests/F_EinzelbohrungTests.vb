@@ -13,4 +13,18 @@ Public Class F_EinzelbohrungTests
         Assert.All(holes, Sub(c) Assert.Equal(4, c.Radius))
         Assert.Equal(AcColor.acGreen, doc.Layers.Item("CNC_Z_12_5").color)
     End Sub
+
+    <Fact>
+    Sub A_point_is_the_decimal_mark_under_German_settings()
+        NewDrawing("10,20", "")
+        German(
+            Sub()
+                Using form As New F_Einzelbohrung
+                    form.Show()
+                    form.Bohrdurchmesser.Text = "5.5" : form.Bohrtiefe.Text = "12"
+                    form.OK.PerformClick()
+                End Using
+            End Sub)
+        Assert.Equal(2.75, Drawn(Of AcadCircle)("CNC_Z_12").Single().Radius)
+    End Sub
 End Class

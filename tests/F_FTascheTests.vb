@@ -50,4 +50,20 @@ Public Class F_FTascheTests
         Assert.Equal(AcColor.acCyan, layer.color)
         Assert.Equal("0", doc.ActiveLayer.Name)
     End Sub
+
+    <Fact>
+    Sub Empty_fields_count_as_0_in_OK_and_Aendern()
+        Dim doc = NewDrawing("")
+        Dim picked = doc.ModelSpace.AddCircle(New Double() {10, 10, 0}, 5)
+        Using form = ByFormular(Of F_FTasche)()
+            form.Tiefe.Text = "10" : form.WerkzeugFreiform.Text = "148"
+            form.Abstand.Text = "" : form.Anfahrabstand.Text = "" : form.Zustelltiefe.Text = "" : form.VorschubZustellung.Text = ""
+            form.OK.PerformClick()
+            Assert.Equal("CNC_F_Tasche_10We148Vo5Zu0XYZu80", doc.ActiveLayer.Name)
+            Pick(picked)
+            form.Show()
+            form.Ändern.PerformClick()
+        End Using
+        Assert.Equal("CNC_F_Tasche_10We148Vo5Zu0XYZu80", picked.Layer)
+    End Sub
 End Class

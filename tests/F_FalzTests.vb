@@ -35,4 +35,21 @@ Public Class F_FalzTests
         Assert.Equal(xy, line.Coordinates.Where(Function(v, i) i Mod 3 < 2).Select(Function(v) Math.Round(v, 6)))
         Assert.Contains("VA=""Gegenlau 0""", IO.File.ReadAllLines(Settings.Komponente & "RWfalz_" & file & ".txt"))
     End Sub
+
+    <Fact>
+    Sub A_point_is_the_decimal_mark_under_German_settings_and_an_empty_size_is_0()
+        Settings.Komponente = NewFolder()
+        NewDrawing("600,400", "0,400")
+        German(
+            Sub()
+                Using form = ByFormular(Of F_Falz)()
+                    form.FBreite.Text = "12.5" : form.EMass1.Text = "10.5" : form.EMass2.Text = ""
+                    form.OK.PerformClick()
+                End Using
+            End Sub)
+        Dim line = Drawn(Of AcadPolyline)("CNC_RW_Falz_X+").Single()
+        Assert.Equal({589.5, 420, 0, 589.5, 387.5, 0, 0, 387.5, 0, 0, 420, 0}, line.Coordinates.Select(Function(v) Math.Round(v, 6)))
+        Dim file = IO.File.ReadAllLines(Settings.Komponente & "RWfalz_X_plus.txt")
+        Assert.Equal({"VA=""FBreite 12.5""", "VA=""EMass1 10.5""", "VA=""EMass2 0"""}, {file(5), file(7), file(8)})
+    End Sub
 End Class

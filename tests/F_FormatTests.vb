@@ -49,4 +49,14 @@ Public Class F_FormatTests
         End Using
         Assert.Equal({"VA=""Radius 3""", "VA=""Gegenlau 0"""}, Values().Where(Function(l) l.Contains("Radius") OrElse l.Contains("Gegenlau")))
     End Sub
+
+    <Fact>
+    Sub An_error_after_the_form_is_hidden_is_shown()
+        Settings.Komponente = NewFolder() & "fehlt/"
+        NewDrawing()
+        Using form = Opened()
+            Dim shown = Messages(Sub() form.OK.PerformClick())
+            Assert.StartsWith("Fehler aufgetreten:", shown.Single())
+        End Using
+    End Sub
 End Class

@@ -23,4 +23,25 @@ Public Class F_HauptTests
         Assert.Equal({656.0, 688, 720, 752}, Spots(pins.Select(Function(c) c.Center(0))))
         Assert.Equal({74.0, 522}, Spots(pins.Select(Function(c) c.Center(1))))
     End Sub
+
+    <Fact>
+    Sub Empty_fields_count_as_0_and_a_point_is_the_decimal_mark_under_German_settings()
+        NewDrawing("0,0")
+        German(
+            Sub()
+                Using form As New F_Haupt
+                    form.Show()
+                    form.Laenge.Text = "800" : form.Breite.Text = "560" : form.Dicke.Text = "18.5"
+                    form.RasterD.Text = "" : form.LichteM.Text = ""
+                    ' Mitte puts the shelf-pin rows in the middle of the length.
+                    form.MitteR.Checked = True
+                    Assert.Equal("400", form.AnfangR.Text)
+                    form.OK.PerformClick()
+                End Using
+            End Sub)
+        ' Spacing 0: one dowel at each end, half of 18.5 in, on the layer of 18.5 - 5.
+        Dim dowels = Drawn(Of AcadCircle)("CNC_Lo13_5")
+        Assert.Equal({9.25, 790.75}, Spots(dowels.Select(Function(c) c.Center(0))))
+        Assert.Equal(2, dowels.Count)
+    End Sub
 End Class

@@ -47,4 +47,19 @@ Public Class F_HorizontalbohrungTests
         Assert.Equal({300.0}, Spots(blocks.Select(Function(b) b.InsertionPoint(1))))
         Assert.All(blocks, Sub(b) Assert.Equal(0, b.Rotation))
     End Sub
+
+    <Fact>
+    Sub A_point_is_the_decimal_mark_under_German_settings_and_an_empty_spacing_gives_single_blocks()
+        NewDrawing("100,0", "")
+        German(
+            Sub()
+                Using form As New F_Horizontalbohrung
+                    form.Show()
+                    form.DurchD.Text = "7.5" : form.RasterD.Text = ""
+                    form.OK.PerformClick()
+                End Using
+            End Sub)
+        Dim block = Drawn(Of AcadBlockReference)("CNC_HO9_5").Single()
+        Assert.Equal({7.5, 30}, {block.XScaleFactor, block.YScaleFactor})
+    End Sub
 End Class

@@ -62,4 +62,21 @@ Public Class F_KonturTests
         Assert.Equal("0", other.Layer)
         Assert.Equal("CNCFraesen_L", doc.Layers.Item(picked.Layer).Linetype)
     End Sub
+
+    <Fact>
+    Sub An_empty_or_lone_minus_offset_leaves_Ab_out_in_OK_and_Aendern()
+        Settings.Fraeslinieverwenden = False
+        Dim doc = NewDrawing("")
+        Dim picked = doc.ModelSpace.AddCircle(New Double() {10, 10, 0}, 5)
+        Using form = ByFormular(Of F_Kontur)()
+            form.WerkzeugKontur.Text = "148" : form.Links.Checked = True : form.CNCAbstand.Text = ""
+            form.OK.PerformClick()
+            Assert.Equal("CNC_FK0We148Vo5Zu0ZSt40AA9L", doc.ActiveLayer.Name)
+            Pick(picked)
+            form.Show()
+            form.CNCAbstand.Text = "-"
+            form.Ändern.PerformClick()
+        End Using
+        Assert.Equal("CNC_FK0We148Vo5Zu0ZSt40AA9L", picked.Layer)
+    End Sub
 End Class

@@ -27,4 +27,22 @@ Public Class F_MontageplatteTests
         End Using
         Assert.Equal({block}, Blocks(acad))
     End Sub
+
+    <Fact>
+    Sub An_empty_distance_is_0_and_a_point_is_the_decimal_mark_under_German_settings()
+        Dim acad = NewDrawing("300,500", "", "300,500", "")
+        German(
+            Sub()
+                Using form As New F_Montageplatte
+                    form.Show()
+                    form.Abstand.Text = ""
+                    form.OK.PerformClick()
+                    form.Show()
+                    form.Abstand.Text = "37.5"
+                    form.OK.PerformClick()
+                End Using
+            End Sub)
+        Assert.Equal({"Kreuzmontageplatte CNC_Kreuzmontageplatte 300,500,0 180 1,1",
+                      "Kreuzmontageplatte CNC_Kreuzmontageplatte 300,462.5,0 180 1,1"}, Blocks(acad))
+    End Sub
 End Class

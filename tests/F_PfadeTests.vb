@@ -27,21 +27,20 @@ Public Class F_PfadeTests
     End Sub
 
     <Fact>
-    Sub A_wait_that_is_no_number_leaves_Save_undone()
+    Sub A_wait_without_a_number_is_saved_as_0_with_the_paths()
         Keeping(
             Sub()
-                Settings.Save()
-                Dim saved = Settings.Dat
+                Dim dat = NewFolder()
                 Using form As New F_Pfade
                     form.Show()
-                    form.Dat.Text = NewFolder()
-                    form.WarteZeit.Text = "zwei"
-                    Assert.Throws(Of InvalidCastException)(Sub() form.Ein_Speichern.PerformClick())
-                    Assert.True(form.Visible)
-                    Assert.Equal(form.Dat.Text, Settings.Dat)
+                    form.Dat.Text = dat
+                    form.WarteZeit.Text = ""
+                    form.Ein_Speichern.PerformClick()
+                    Assert.False(form.Visible)
                 End Using
                 Settings.Reload()
-                Assert.Equal(saved, Settings.Dat)
+                Assert.Equal(dat, Settings.Dat)
+                Assert.Equal(0, Settings.WarteZeit)
             End Sub)
     End Sub
 End Class

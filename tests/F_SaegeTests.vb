@@ -50,4 +50,20 @@ Public Class F_SaegeTests
             Assert.Equal("0", other.Layer)
         End Using
     End Sub
+
+    <Fact>
+    Sub Empty_fields_count_as_0_in_OK_and_Aendern()
+        Dim doc = NewDrawing("")
+        Dim picked = doc.ModelSpace.AddCircle(New Double() {10, 10, 0}, 5)
+        Using form As New F_Saege
+            form.Show()
+            form.Nuttiefe.Text = "8" : form.Vorschub.Text = "" : form.Zustellung.Text = ""
+            form.OK.PerformClick()
+            Assert.Equal("CNC_NC8AG40Nb4Mo1GL1N", doc.ActiveLayer.Name)
+            Pick(picked)
+            form.Show()
+            form.Ändern.PerformClick()
+        End Using
+        Assert.Equal("CNC_NC8AG40Nb4Mo1GL1N", picked.Layer)
+    End Sub
 End Class

@@ -3,10 +3,14 @@ Public Class F_TopfbandTests
     Sub OK_inserts_Blum_hinges_moved_inward_from_the_top_edge_until_the_pick_is_cancelled()
         Settings.Cad_Cam = NewFolder()
         Dim acad = NewDrawing("100,600", "400,600", "")
-        Using form As New F_Topfband
-            form.Show()
-            form.OK.PerformClick()
-        End Using
+        ' The point of 22.5 is the decimal mark also under German settings.
+        German(
+            Sub()
+                Using form As New F_Topfband
+                    form.Show()
+                    form.OK.PerformClick()
+                End Using
+            End Sub)
         ' Defaults: Blum, top edge (Y1), Abstand 22.5; the block turned by 180°.
         Assert.Equal({"Inserta CNC_Blum 100,577.5,0 180 1,1", "Inserta CNC_Blum 400,577.5,0 180 1,1"}, Blocks(acad))
         Assert.Equal(AcColor.acYellow, LayerColor(acad, "CNC_Blum"))
@@ -24,5 +28,16 @@ Public Class F_TopfbandTests
             form.OK.PerformClick()
         End Using
         Assert.Equal({block}, Blocks(acad))
+    End Sub
+
+    <Fact>
+    Sub An_empty_distance_puts_the_hinge_on_the_picked_point()
+        Dim acad = NewDrawing("100,600")
+        Using form As New F_Topfband
+            form.Show()
+            form.Abstand.Text = ""
+            form.OK.PerformClick()
+        End Using
+        Assert.Equal({"Inserta CNC_Blum 100,600,0 180 1,1"}, Blocks(acad))
     End Sub
 End Class

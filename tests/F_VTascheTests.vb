@@ -19,12 +19,16 @@ Public Class F_VTascheTests
     <Fact>
     Sub A_round_pocket_is_scaled_by_its_diameter_and_not_turned()
         Dim acad = NewDrawing("10,20", "")
-        Using form = ByFormular(Of F_VTasche)()
-            form.Kreis.Checked = True
-            Assert.False(form.Laenge.Visible)
-            form.Eckenradius.Text = "7.5" : form.Winkel.Text = "45"
-            form.OK.PerformClick()
-        End Using
+        ' The point of 7.5 is the decimal mark also under German settings.
+        German(
+            Sub()
+                Using form = ByFormular(Of F_VTasche)()
+                    form.Kreis.Checked = True
+                    Assert.False(form.Laenge.Visible)
+                    form.Eckenradius.Text = "7.5" : form.Winkel.Text = "45"
+                    form.OK.PerformClick()
+                End Using
+            End Sub)
         Assert.Equal({"V_Tasche_rund CNC_V_Tasche0Ra7_5ZTi0Zu80We148Vo5 10,20,0 0 15,15"}, Blocks(acad))
     End Sub
 

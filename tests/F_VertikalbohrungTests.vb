@@ -22,11 +22,15 @@ Public Class F_VertikalbohrungTests
     <Fact>
     Sub A_spacing_below_2_gives_single_holes_on_CNC_Z()
         NewDrawing("10,20", "30,40", "")
-        Using form As New F_Vertikalbohrung
-            form.Show()
-            form.RasterD.Text = "1.5"
-            form.OK.PerformClick()
-        End Using
+        ' The point of 1.5 is the decimal mark also under German settings.
+        German(
+            Sub()
+                Using form As New F_Vertikalbohrung
+                    form.Show()
+                    form.RasterD.Text = "1.5"
+                    form.OK.PerformClick()
+                End Using
+            End Sub)
 
         Dim holes = Drawn(Of AcadCircle)("CNC_Z_14")
         Assert.Equal({"10,20", "30,40"}, holes.Select(Function(c) c.Center(0) & "," & c.Center(1)))

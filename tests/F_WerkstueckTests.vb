@@ -52,4 +52,28 @@ Public Class F_WerkstueckTests
         Assert.Contains("Befehl: plbox", echo)
         Assert.Empty(doc.ModelSpace)
     End Sub
+
+    <Fact>
+    Sub A_point_is_the_decimal_mark_under_German_settings_and_Aendern_takes_empty_sizes()
+        Dim doc = NewDrawing("0,0")
+        German(
+            Sub()
+                Using form As New F_Werkstueck
+                    form.Show()
+                    form.Laenge.Text = "600.5" : form.Breite.Text = "400"
+                    form.OK.PerformClick()
+                End Using
+            End Sub)
+        Dim outline = Drawn(Of AcadPolyline)("CNC_S_19AX0AY0FX0FY0").Single()
+        Assert.Equal({0, 0, 0, 600.5, 0, 0, 600.5, 400, 0, 0, 400, 0, 0, 0, 0}, outline.Coordinates.Select(Function(v) Math.Round(v, 6)))
+
+        Dim picked = doc.ModelSpace.AddCircle({0.0, 0, 0}, 5)
+        Pick(picked)
+        Using form As New F_Werkstueck
+            form.Show()
+            form.Laenge.Text = "" : form.Breite.Text = "" : form.Dicke.Text = "16"
+            form.Ändern.PerformClick()
+        End Using
+        Assert.Equal("CNC_S_16AX0AY0FX0FY0", picked.Layer)
+    End Sub
 End Class

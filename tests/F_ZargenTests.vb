@@ -38,4 +38,26 @@ Public Class F_ZargenTests
         Assert.Empty(Blocks(acad))
         Assert.Contains("VA=""Stufen 0""", IO.File.ReadAllLines(Settings.Komponente & "Zapfenfraesen.txt"))
     End Sub
+
+    <Fact>
+    Sub An_empty_length_is_0_a_point_is_the_decimal_mark_under_German_settings_and_an_error_is_shown()
+        Settings.Komponente = NewFolder() & "fehlt/"
+        NewDrawing("0,0")
+        Dim shown As List(Of String) = Nothing
+        German(
+            Sub()
+                shown = Messages(
+                    Sub()
+                        Using form As New F_Zargen
+                            form.Show()
+                            form.Laenge.Text = "" : form.Breite.Text = "300.5"
+                            form.OK.PerformClick()
+                        End Using
+                    End Sub)
+            End Sub)
+        Dim outline = Drawn(Of AcadPolyline)("CNC_S_19AX0AY0FX0FY0").Single()
+        Assert.Equal({0, 0, 0, 0, 0, 0, 0, 300.5, 0, 0, 300.5, 0, 0, 0, 0}, outline.Coordinates.Select(Function(v) Math.Round(v, 6)))
+        ' Zapfenfraesen.txt cannot be written into the missing folder.
+        Assert.StartsWith("Fehler aufgetreten:", shown.Single())
+    End Sub
 End Class

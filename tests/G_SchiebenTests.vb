@@ -12,7 +12,8 @@ Public Class G_SchiebenTests
             Sub()
                 Using form As New G_Schieben
                     form.Show()
-                    form.SchiebenX.Text = "10" : form.SchiebenY.Text = "5" : form.SchiebenZ.Text = "0"
+                    ' An empty field moves nothing along its axis.
+                    form.SchiebenX.Text = "10" : form.SchiebenY.Text = "5" : form.SchiebenZ.Text = ""
                     form.OK.PerformClick()
                 End Using
             End Sub)

@@ -30,11 +30,11 @@ Public Class Z_SonstigesTests
     Sub Layeranlegen_colours_a_new_layer_and_leaves_an_old_one()
         Dim drawing = NewDrawing()
         Layeranlegen("G", "Grün") : Layeranlegen("R", "Rot") : Layeranlegen("B", "Blau") : Layeranlegen("Y", "Gelb")
-        ' Colour 6 and a number as text, as F_HTasche and F_Zargen pass them.
-        Layeranlegen("M", "6") : Layeranlegen("Z", "44")
+        ' Colour 6 and a number as text, as F_HTasche and F_Zargen pass them, or as a number.
+        Layeranlegen("M", "6") : Layeranlegen("Z", "44") : Layeranlegen("N", 6) : Layeranlegen("C", 133)
         ' An existing layer (names compare without case) keeps its colour.
         Layeranlegen("g", "Rot")
-        Assert.Equal({3, 1, 5, 2, 6, 44}, {"G", "R", "B", "Y", "M", "Z"}.Select(Function(name) CInt(drawing.Layers.Item(name).color)))
-        Assert.Equal(7, drawing.Layers.Count())
+        Assert.Equal({3, 1, 5, 2, 6, 44, 6, 133}, {"G", "R", "B", "Y", "M", "Z", "N", "C"}.Select(Function(name) CInt(drawing.Layers.Item(name).color)))
+        Assert.Equal(9, drawing.Layers.Count())
     End Sub
 End Class
