@@ -83,21 +83,18 @@ ErsterPunkt:
         ' Distance rounded to one decimal. For example, 12.345 becomes 12.3.
         Me.Laenge.Text = (Format(ThisDrawing.Utility.GetDistance(, "ersten Punkt angeben: "), "#0.0"))
         Me.Show()
-Fehler:
     End Sub
     Private Sub BreiteMessen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BreiteMessen.Click
         On Error Resume Next
         Me.Hide()
         Me.Breite.Text = (Format(ThisDrawing.Utility.GetDistance(, "ersten Punkt angeben: "), "#0.0"))
         Me.Show()
-Fehler:
     End Sub
     Private Sub RadiusMessen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadiusMessen.Click
         On Error Resume Next
         Me.Hide()
         Me.Eckenradius.Text = (Format(ThisDrawing.Utility.GetDistance(, "ersten Punkt angeben: "), "#0.0"))
         Me.Show()
-Fehler:
     End Sub
     Private Sub WinkelMessen1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WinkelMessen1.Click
         On Error Resume Next
@@ -105,7 +102,6 @@ Fehler:
         ' GetAngle returns radians. The Grad result is shown to one decimal.
         Me.Winkel.Text = (Format(Grad(ThisDrawing.Utility.GetAngle(, vbNewLine & "erster Punkt")), "#0.0"))
         Me.Show()
-Fehler:
     End Sub
     ''' <summary>
     ''' Circle mode hides length, width and angle. The radius stays visible because it sets the
