@@ -1,4 +1,4 @@
-Module Z_Module1
+Module Z_Kalenderwoche
     Function MoKW(ByVal Jahr As Integer, ByVal KW As Integer) As Date
         'berechnet das Datum des Montags der angegebenen Woche
         Dim dt As Date
