@@ -25,13 +25,12 @@ Module Z_Horizontalfräsen
         Return ""
     End Function
     Function Einlesen(ByVal TempFile, ByVal FileName)
-        Dim RF1L_Stream As New FileStream(TempFile, FileMode.Open)
-        Dim RF1L_Reader As New StreamReader(RF1L_Stream, System.Text.Encoding.Default)
+        Dim TempFileStream As New FileStream(TempFile, FileMode.Open)
+        Dim TempFileStreamReader As New StreamReader(TempFileStream, System.Text.Encoding.Default)
         Dim ReadLine As String
-        Dim Zähler As Double = 1
-        While RF1L_Reader.Peek() <> -1
+        While TempFileStreamReader.Peek() <> -1
 
-            ReadLine = RF1L_Reader.ReadLine()
+            ReadLine = TempFileStreamReader.ReadLine()
 
             If Left(ReadLine, 3) = "LA=" Then 'Länge
                 ' Skips "LA=" and the opening quote and drops the last character, the closing
@@ -61,7 +60,7 @@ Module Z_Horizontalfräsen
         ' Close before Schreiben opens TempFile again. Both open it through FileStream with only a
         ' FileMode, which asks for read/write access and shares only reading. A second open while
         ' this handle is alive would be refused.
-        RF1L_Reader.Close()
+        TempFileStreamReader.Close()
 
         Schreiben(TempFile, FileName)
 
@@ -74,12 +73,12 @@ Module Z_Horizontalfräsen
         Dim Bandauszug As Boolean
         Dim PolyZug As Boolean
         Dim Taschen_Ve As Boolean = False
-        Dim Bohrungen As Boolean = False
+        Dim Bohrungen_Ve As Boolean = False
         Dim Fräsbearbeitung As Boolean = False
         Dim Sägebearbeitung As Boolean
-        Dim Freiform_Ta As Boolean
         Dim Taschen_Ho As Boolean
-        Dim Lesedurchgang As Boolean
+        Dim Bohrungen_Ho As Boolean
+        Dim Freiform_Ta As Boolean
         Dim Dim_Read As Double = 1
         Dim Kontur_Zaehler As Double = 0
 
@@ -179,24 +178,24 @@ Module Z_Horizontalfräsen
 
                 If LayerAbfrage("CNC_RW_Falz_X+") = 0 Then
                 Else
-                    Dim Knotenselect As String = My.Settings.Komponente & "RWfalz_X_plus.txt"
+                    Dim Komponente_Select As String = My.Settings.Komponente & "RWfalz_X_plus.txt"
                     ' X+ and Y+ end with KO="00", X- and Y- with KO="02".
-                    RWFalz(HorizFileWriter, Knotenselect, "KO=""00""", "CadCam/RWfalz_X_plus.mpr")
+                    RWFalz(HorizFileWriter, Komponente_Select, "KO=""00""", "CadCam/RWfalz_X_plus.mpr")
                 End If
                 If LayerAbfrage("CNC_RW_Falz_X-") = 0 Then
                 Else
-                    Dim Knotenselect As String = My.Settings.Komponente & "RWfalz_X_minus.txt"
-                    RWFalz(HorizFileWriter, Knotenselect, "KO=""02""", "CadCam/RWfalz_X_minus.mpr")
+                    Dim Komponente_Select As String = My.Settings.Komponente & "RWfalz_X_minus.txt"
+                    RWFalz(HorizFileWriter, Komponente_Select, "KO=""02""", "CadCam/RWfalz_X_minus.mpr")
                 End If
                 If LayerAbfrage("CNC_RW_Falz_Y+") = 0 Then
                 Else
-                    Dim Knotenselect As String = My.Settings.Komponente & "RWfalz_Y_plus.txt"
-                    RWFalz(HorizFileWriter, Knotenselect, "KO=""00""", "CadCam/RWfalz_Y_plus.mpr")
+                    Dim Komponente_Select As String = My.Settings.Komponente & "RWfalz_Y_plus.txt"
+                    RWFalz(HorizFileWriter, Komponente_Select, "KO=""00""", "CadCam/RWfalz_Y_plus.mpr")
                 End If
                 If LayerAbfrage("CNC_RW_Falz_Y-") = 0 Then
                 Else
-                    Dim Knotenselect As String = My.Settings.Komponente & "RWfalz_Y_minus.txt"
-                    RWFalz(HorizFileWriter, Knotenselect, "KO=""02""", "CadCam/RWfalz_Y_minus.mpr")
+                    Dim Komponente_Select As String = My.Settings.Komponente & "RWfalz_Y_minus.txt"
+                    RWFalz(HorizFileWriter, Komponente_Select, "KO=""02""", "CadCam/RWfalz_Y_minus.mpr")
                 End If
                 HorizFileWriter.WriteLine(ReadLine)
 
@@ -212,7 +211,7 @@ Module Z_Horizontalfräsen
                 ' lines pass through unchanged.
                 Dim_Read = 0
             ElseIf ReadLine = "<102" _
-                    And Bohrungen = False _
+                    And Bohrungen_Ve = False _
                     And BlockBohrungVe = True Then
                 ' Each section code gets one block macro, placed in front of its first occurrence
                 ' only. Every once-flag belongs to a single branch. When the Block switch is off,
@@ -220,7 +219,7 @@ Module Z_Horizontalfräsen
                 Blockmakro(HorizFileWriter, Bohrzaehler, "Bohrungen vertikale")
                 HorizFileWriter.WriteLine(ReadLine)
 
-                Bohrungen = True
+                Bohrungen_Ve = True
             ElseIf ReadLine = "<105" _
                     And Fräsbearbeitung = False _
                     And BlockFraesBe = True Then
@@ -236,12 +235,12 @@ Module Z_Horizontalfräsen
 
                 Taschen_Ve = True
             ElseIf ReadLine = "<103" _
-                    And Taschen_Ho = False _
+                    And Bohrungen_Ho = False _
                     And BlockBohrungHo = True Then
                 Blockmakro(HorizFileWriter, BohrHoZaehler, "Bohrungen horizontale")
                 HorizFileWriter.WriteLine(ReadLine)
 
-                Taschen_Ho = True
+                Bohrungen_Ho = True
             ElseIf ReadLine = "<139" _
                     And Bandauszug = False _
                     And BlockBandAuszug = True Then
@@ -251,12 +250,12 @@ Module Z_Horizontalfräsen
                 Bandauszug = True
 
             ElseIf ReadLine = "<123" _
-                    And Freiform_Ta = False _
+                    And Taschen_Ho = False _
                     And BlockTaschenHo = True Then
                 Blockmakro(HorizFileWriter, TaschenHoZaehler, "Taschen horizontale")
                 HorizFileWriter.WriteLine(ReadLine)
 
-                Freiform_Ta = True
+                Taschen_Ho = True
 
             ElseIf ReadLine = "<109" _
                     And Sägebearbeitung = False _
@@ -267,12 +266,12 @@ Module Z_Horizontalfräsen
                 Sägebearbeitung = True
 
             ElseIf ReadLine = "<181" _
-                    And Lesedurchgang = False _
+                    And Freiform_Ta = False _
                     And BlocktaschenFr = True Then
                 Blockmakro(HorizFileWriter, TaschenFrZaehler, "Freiformtaschen")
                 HorizFileWriter.WriteLine(ReadLine)
 
-                Lesedurchgang = True
+                Freiform_Ta = True
 
             ElseIf ReadLine = "<119" _
                     And PolyZug = False _
@@ -530,22 +529,21 @@ Module Z_Horizontalfräsen
 
     ''' <summary>
     ''' Copies Zapfenfraesen.txt and puts the IN line for the given side directly after its first
-    ''' line; an empty file gives no IN line. The local Beschlag_einbetten hides the module member
-    ''' of the same name and only marks the first line.
+    ''' line; an empty file gives no IN line. The local einbetten only marks the first line.
     ''' </summary>
     Sub Zapfen(ByVal mpr1, ByVal Zapfen_Seite)
         'Zapfen Untermakro schreiben
         Dim Zapfenstream As New FileStream(My.Settings.Komponente & "Zapfenfraesen.txt", FileMode.Open)
         Dim ZapfenReader As New StreamReader(Zapfenstream, System.Text.Encoding.Default)
         Dim readZapfen
-        Dim Beschlag_einbetten As Boolean = True
+        Dim einbetten As Boolean = True
         While ZapfenReader.Peek() <> -1
             readZapfen = ZapfenReader.ReadLine()
             mpr1.WriteLine(readZapfen)
-            If Beschlag_einbetten Then
+            If einbetten Then
                 mpr1.WriteLine("IN=" & """" & Zapfen_Seite & """")
             End If
-            Beschlag_einbetten = False
+            einbetten = False
         End While
         mpr1.WriteLine("KO=" & Chr(34) & "00" & Chr(34))
         mpr1.WriteLine()
