@@ -34,17 +34,17 @@ Public Class F_Grafischer_Kommentar
                 ActionMessage = vbCrLf & "Punkt auf rechter Kante wählen:"
             ElseIf Richtung_X2.Checked = True Then
                 Angle = 180
-                AngleRad = 3.14159265358979
+                AngleRad = pi
                 Winkel = dtr(0)
                 ActionMessage = vbCrLf & "Punkt auf linker Kante wählen:"
             ElseIf Richtung_Y1.Checked = True Then
                 Angle = 90
-                AngleRad = 1.570796326794895
+                AngleRad = pi / 2
                 Winkel = dtr(270)
                 ActionMessage = vbCrLf & "Punkt auf obere Kante wählen:"
             ElseIf Richtung_Y2.Checked = True Then
                 Angle = 270
-                AngleRad = 4.712388980384685
+                AngleRad = 3 * pi / 2
                 Winkel = dtr(90)
                 ActionMessage = vbCrLf & "Punkt auf untere Kante wählen:"
             End If

@@ -36,13 +36,13 @@ Public Class F_Horizontalbohrung
                     ' The insert angle is in radians: 3π/2, π/2, 0 or π, one per edge. Negativ is
                     ' the direction the row runs from the first point: 270° along the X edges,
                     ' 180° along the Y edges.
-                    Winkel = 4.712388980384685
+                    Winkel = 3 * pi / 2
                     Negativ = Z_Sonstiges.dtr(270)
                     Temp_Text = vbCrLf & "Punkt rechts oben wählen:"
                     Temp_TextE = vbCrLf & "Punkt rechts unten wählen:"
                     Temp_Text1 = vbCrLf & "Punkt auf rechter Kante wählen:"
                 ElseIf Richtung_X2.Checked Then
-                    Winkel = 1.570796326794895
+                    Winkel = pi / 2
                     Negativ = Z_Sonstiges.dtr(270)
                     Temp_Text = vbCrLf & "Punkt links oben wählen:"
                     Temp_TextE = vbCrLf & "Punkt links unten wählen:"
@@ -54,7 +54,7 @@ Public Class F_Horizontalbohrung
                     Temp_TextE = vbCrLf & "Punkt links oben wählen:"
                     Temp_Text1 = vbCrLf & "Punkt auf obere Kante wählen:"
                 ElseIf Richtung_Y2.Checked Then
-                    Winkel = 3.14159265358979
+                    Winkel = pi
                     Negativ = Z_Sonstiges.dtr(180)
                     Temp_Text = vbCrLf & "Punkt rechts unten wählen:"
                     Temp_TextE = vbCrLf & "Punkt links unten wählen:"

@@ -38,15 +38,15 @@ Public Class F_Montageplatte
             ' the point prompt, and the Catch below ends the command.
             Do
                 If Richtung_X1.Checked = True Then
-                    Richtung = 1.570796326794895
+                    Richtung = pi / 2
                     Winkel = dtr(180)
                     ausgabetext = vbCrLf & "Punkt auf rechter Kante wählen:"
                 ElseIf Richtung_X2.Checked = True Then
-                    Richtung = 4.712388980384685
+                    Richtung = 3 * pi / 2
                     Winkel = dtr(0)
                     ausgabetext = vbCrLf & "Punkt auf linker Kante wählen:"
                 ElseIf Richtung_Y1.Checked = True Then
-                    Richtung = 3.14159265358979
+                    Richtung = pi
                     Winkel = dtr(270)
                     ausgabetext = vbCrLf & "Punkt auf obere Kante wählen:"
                 ElseIf Richtung_Y2.Checked = True Then

@@ -31,16 +31,16 @@ Public Class F_Schrankverbinder
             Do
                 ' Rotation in radians: π = 180°, 3π/2 = 270°, π/2 = 90°, 0 = 0°.
                 If Richtung_X1.Checked = True Then
-                    Winkel = 3.14159265358979
+                    Winkel = pi
                     Text = vbCrLf & "Punkt auf rechter Kante wählen:"
                 ElseIf Richtung_X2.Checked = True Then
                     Winkel = 0
                     Text = vbCrLf & "Punkt auf linker Kante wählen:"
                 ElseIf Richtung_Y1.Checked = True Then
-                    Winkel = 4.712388980384685
+                    Winkel = 3 * pi / 2
                     Text = vbCrLf & "Punkt auf obere Kante wählen:"
                 ElseIf Richtung_Y2.Checked = True Then
-                    Winkel = 1.570796326794895
+                    Winkel = pi / 2
                     Text = vbCrLf & "Punkt auf untere Kante wählen:"
                 End If
 
