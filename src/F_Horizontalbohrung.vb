@@ -14,7 +14,7 @@ Public Class F_Horizontalbohrung
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
         Dim acadBlockRef1 As AcadBlockReference
         Dim Anfang, Ende, Temp1 As Double
-        Dim Negativ, Winkel, Tiefe, Durchmesser, Laenge, Temp1b, Temp3, ZAchseWert, Rest, Raster As Double
+        Dim Negativ, Winkel, Tiefe, Durchmesser, Temp1b, ZAchseWert, Raster As Double
         Dim Temp_Text As String = ""
         Dim Temp_TextE As String = ""
         Dim Temp_Text1 As String = ""

@@ -19,7 +19,7 @@ Public Class F_Kontur
       Get
          ' Read anew on every access, so it always refers to whichever drawing is active at that
          ' moment.
-         Return CType(Autodesk.AutoCAD.ApplicationServices.Core.Application.DocumentManager.MdiActiveDocument.GetAcadDocument(), Autodesk.AutoCAD.Interop.AcadDocument)
+         Return Autodesk.AutoCAD.ApplicationServices.Core.Application.DocumentManager.MdiActiveDocument.GetAcadDocument()
       End Get
    End Property
 

@@ -14,8 +14,7 @@ Partial Public Class F_VTasche
     End Sub
     Public ReadOnly Property ThisDrawing As Autodesk.AutoCAD.Interop.AcadDocument
         Get
-            Dim doc As Autodesk.AutoCAD.ApplicationServices.Document = acAPPm.DocumentManager.MdiActiveDocument
-            Return doc.GetAcadDocument()
+            Return acAPPm.DocumentManager.MdiActiveDocument.GetAcadDocument()
         End Get
     End Property
 

@@ -22,7 +22,6 @@ Public Class F_Werkstueck
 
     Private Sub Ändern_Click(sender As Object, e As EventArgs) Handles Ändern.Click
 
-        Dim werkstueck As Object
         Dim Versatz(14) As Double
         Dim Name As Object
         Name = ""
@@ -65,11 +64,11 @@ Public Class F_Werkstueck
             ' The three branches append the same text, so the RX/RY/RZ part is added once if any
             ' of the three differs from zero, and omitted when all are zero. Compared with the
             ' string "0" as in OK: a decimal value such as "2_5" is no number.
-            If RX <> CStr("0") Then 'Neuer Layer
+            If RX <> "0" Then 'Neuer Layer
                 Name &= ("RX" & RX & "RY" & RY & "RZ" & RZ)
-            ElseIf RY <> CStr("0") Then 'Neuer Layer
+            ElseIf RY <> "0" Then 'Neuer Layer
                 Name &= ("RX" & RX & "RY" & RY & "RZ" & RZ)
-            ElseIf RZ <> CStr("0") Then 'Neuer Layer
+            ElseIf RZ <> "0" Then 'Neuer Layer
                 Name &= ("RX" & RX & "RY" & RY & "RZ" & RZ)
             End If
 
@@ -104,7 +103,6 @@ Public Class F_Werkstueck
     Private Sub OK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OK.Click
 
 
-        Dim werkstueck As Object
         Dim Versatz(14) As Double
         Dim Name As Object
         Name = ""
@@ -142,11 +140,11 @@ Public Class F_Werkstueck
             Name &= ("FY" & FY)
 
             ' As in Ändern, the values are compared with the string "0".
-            If RX <> CStr("0") Then 'Neuer Layer
+            If RX <> "0" Then 'Neuer Layer
                 Name &= ("RX" & RX & "RY" & RY & "RZ" & RZ)
-            ElseIf RY <> CStr("0") Then 'Neuer Layer
+            ElseIf RY <> "0" Then 'Neuer Layer
                 Name &= ("RX" & RX & "RY" & RY & "RZ" & RZ)
-            ElseIf RZ <> CStr("0") Then 'Neuer Layer
+            ElseIf RZ <> "0" Then 'Neuer Layer
                 Name &= ("RX" & RX & "RY" & RY & "RZ" & RZ)
             End If
 
@@ -156,7 +154,6 @@ Public Class F_Werkstueck
 
             If Me.PLBox.Checked = False Then
 
-                Dim Fertig As Object
                 Dim LinksUnten As Object
                 Dim RechtsOben As Object
 

@@ -71,7 +71,6 @@ Module M_Lesen_Schreiben
     ''' Unten and Oben gives 2.
     ''' </summary>
     Public Function Grafikzaehler()
-        Dim Grafikanzahl
         Dim Grafik
         Dim GrafikANZ As Double
 
@@ -92,8 +91,7 @@ Module M_Lesen_Schreiben
         If Grafik > 0 Then
             GrafikANZ += 1
         End If
-        Grafikanzahl = GrafikANZ
-        Return Grafikanzahl
+        Return GrafikANZ
     End Function
 
 End Module

@@ -17,9 +17,8 @@ Public Class ZZ_DXF_Filter
     Public ReadOnly Property ThisDrawing() As _
            Autodesk.AutoCAD.Interop.AcadDocument
         Get
-            Return CType(Autodesk.AutoCAD.ApplicationServices. _
-               Core.Application.DocumentManager.MdiActiveDocument.GetAcadDocument(), _
-               Autodesk.AutoCAD.Interop.AcadDocument)
+            Return Autodesk.AutoCAD.ApplicationServices. _
+               Core.Application.DocumentManager.MdiActiveDocument.GetAcadDocument()
         End Get
     End Property
 
@@ -81,7 +80,6 @@ Public Class ZZ_DXF_Filter
 
         Dim L1 As Long
 
-        Dim Punkt10(0 To 1) As Double
         Dim Punkt() As Punkttyp
 
         ed = Autodesk.AutoCAD.ApplicationServices. _

@@ -18,7 +18,6 @@ Module Z_Layersuchen
 
         Dim doc As Autodesk.AutoCAD.ApplicationServices.Document = Autodesk.AutoCAD.ApplicationServices.Core.Application.DocumentManager.MdiActiveDocument
         Dim db As Database = doc.Database
-        Dim d As Autodesk.AutoCAD.ApplicationServices.Document = Autodesk.AutoCAD.ApplicationServices.Core.Application.DocumentManager.MdiActiveDocument
 
         Using Tr As Autodesk.AutoCAD.DatabaseServices.Transaction = db.TransactionManager.StartTransaction()
 
@@ -34,7 +33,7 @@ Module Z_Layersuchen
 
                 ' The search runs through the editor of the active document, so it sees only that
                 ' drawing.
-                LaObjs = getObjectsOnLayer(d.Editor, Nothing, LayerName)
+                LaObjs = getObjectsOnLayer(doc.Editor, Nothing, LayerName)
                 If LaObjs IsNot Nothing Then
                     LayerAbfrage = 1
                 Else
@@ -56,7 +55,6 @@ Module Z_Layersuchen
 
         Dim doc As Autodesk.AutoCAD.ApplicationServices.Document = Autodesk.AutoCAD.ApplicationServices.Core.Application.DocumentManager.MdiActiveDocument
         Dim db As Database = doc.Database
-        Dim d As Autodesk.AutoCAD.ApplicationServices.Document = Autodesk.AutoCAD.ApplicationServices.Core.Application.DocumentManager.MdiActiveDocument
 
         Using Tr As Autodesk.AutoCAD.DatabaseServices.Transaction = db.TransactionManager.StartTransaction()
 
@@ -70,7 +68,7 @@ Module Z_Layersuchen
 
             Else
 
-                LaObjs = getObjectsOnBlock(d.Editor, Nothing, strBlockName)
+                LaObjs = getObjectsOnBlock(doc.Editor, Nothing, strBlockName)
                 If LaObjs IsNot Nothing Then
                     Blockabfrage = 1
                 Else

@@ -6,14 +6,10 @@ Module Z_Sonstiges
     End Property
 #Region "Winkelumrechnungen"
     Function dtr(ByVal a As Double) As Double
-        Dim b As Double
-        b = a / 180# * PI
-        Return b
+        Return a / 180# * PI
     End Function
     Function Grad(ByVal a As Double) As Double
-        Dim b As Double
-        b = a * 180 / PI
-        Return b
+        Return a * 180 / PI
     End Function
 #End Region
 #Region "Layer anlegen"
@@ -22,7 +18,7 @@ Module Z_Sonstiges
         '*************
         Dim LayersItem As Autodesk.AutoCAD.Interop.Common.AcadLayer
         Dim LayerObj As Autodesk.AutoCAD.Interop.Common.AcadLayers
-        LayerObj = (ThisDrawing.Layers)
+        LayerObj = ThisDrawing.Layers
         Try
             LayerObj.Item(LayerName)
             LayersItem = LayerObj.Item(LayerName)
@@ -127,8 +123,7 @@ Module Z_Sonstiges
         Dim rX, rY As Double
         rX = Distance * Math.Cos(Angle)
         rY = Distance * Math.Sin(Angle)
-        Dim APoint As Autodesk.AutoCAD.Geometry.Point3d = New Autodesk.AutoCAD.Geometry.Point3d(BasePoint.X + rX, BasePoint.Y + rY, BasePoint.Z)
-        Return APoint
+        Return New Autodesk.AutoCAD.Geometry.Point3d(BasePoint.X + rX, BasePoint.Y + rY, BasePoint.Z)
     End Function
 #End Region
 #Region "Nesting"

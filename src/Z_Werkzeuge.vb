@@ -1,11 +1,11 @@
 Module Z_Werkzeuge
     Public Ausgewählte_Werkzeuge As Double
-    Public WerkzeugPolygon1 As Double = "146"
-    Public WerkzeugTasche1 As Double = "148"
-    Public WerkzeugFalz1 As Double = "148"
-    Public WerkzeugFormat1 As Double = "148"
-    Public WerkzeugKontur1 As Double = "148"
-    Public WerkzeugFreiform1 As Double = "148"
+    Public WerkzeugPolygon1 As Double = 146
+    Public WerkzeugTasche1 As Double = 148
+    Public WerkzeugFalz1 As Double = 148
+    Public WerkzeugFormat1 As Double = 148
+    Public WerkzeugKontur1 As Double = 148
+    Public WerkzeugFreiform1 As Double = 148
     Function WerkzeugWahlVariabel(ByVal Nr)
 
         If Formularwahl = "F_Polygonzug" Then
