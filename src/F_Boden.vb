@@ -18,10 +18,10 @@ Public Class F_Boden
     End Sub
 
     Private Sub OK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OK.Click
-        Dim Werkzeug As Double
-        Dim Blocktext As Object
+        Dim Reihenrichtung As Double
+        Dim AnfangLinks As Object
         Dim Bohrrichtung As Double
-        Dim Schlitzmit As Object
+        Dim AnfangRechts As Object
         Dim punkt() As Double
         Dim Layer As Object
         Dim Z As Double
@@ -37,19 +37,19 @@ Public Class F_Boden
 
         Dim count As Double
         Dim i As Double
-        Dim Pgw As String
-        Dim Pzero As Object
-        Dim Psp As Object
-        Dim Pd As Object
-        Dim Pl As Object
+        Dim Meldung As String
+        Dim LinksUnten As Object
+        Dim RechtsUnten As Object
+        Dim RechtsOben As Object
+        Dim LinksOben As Object
         Dim PolyObj As Autodesk.AutoCAD.Interop.Common.AcadPolyline
 
         ' 5 vertices of x, y, z. The last repeats the first to close the outline, and z is always
         ' 0.
         ReDim punkt(14)
 
-        Schlitzmit = ""
-        Blocktext = ""
+        AnfangRechts = ""
+        AnfangLinks = ""
 
         ' Each field is read as a number, before the Try; a field without one counts as 0.
         dLaenge = Zahl(Laenge.Text)
@@ -73,33 +73,33 @@ Public Class F_Boden
         ' Hidden so the point can be picked in the drawing. OK never shows the form again.
         Me.Hide()
 
-        Pgw = "" & Chr(13) & Chr(10) & "Linke untere Ecke:"
+        Meldung = "" & Chr(13) & Chr(10) & "Linke untere Ecke:"
 
         ' Any error, such as Esc at the prompt, ends silently. Whatever was already added stays in
         ' the drawing.
         Try
-            Pzero = Me.ThisDrawing.Utility.GetPoint(, Pgw)
+            LinksUnten = Me.ThisDrawing.Utility.GetPoint(, Meldung)
 
-            ' Counter-clockwise from the pick: Psp bottom right, Pd top right, Pl top left.
-            Psp = Me.ThisDrawing.Utility.PolarPoint(Pzero, dtr(0), dLaenge)
-            Pd = Me.ThisDrawing.Utility.PolarPoint(Psp, dtr(90), dBreite)
-            Pl = Me.ThisDrawing.Utility.PolarPoint(Pd, dtr(180), dLaenge)
+            ' Counter-clockwise from the picked corner: lower right, upper right, upper left.
+            RechtsUnten = Me.ThisDrawing.Utility.PolarPoint(LinksUnten, dtr(0), dLaenge)
+            RechtsOben = Me.ThisDrawing.Utility.PolarPoint(RechtsUnten, dtr(90), dBreite)
+            LinksOben = Me.ThisDrawing.Utility.PolarPoint(RechtsOben, dtr(180), dLaenge)
 
 
-            punkt(0) = Pzero(0)
-            punkt(1) = Pzero(1)
+            punkt(0) = LinksUnten(0)
+            punkt(1) = LinksUnten(1)
             punkt(2) = 0
-            punkt(3) = Psp(0)
-            punkt(4) = Psp(1)
+            punkt(3) = RechtsUnten(0)
+            punkt(4) = RechtsUnten(1)
             punkt(5) = 0
-            punkt(6) = Pd(0)
-            punkt(7) = Pd(1)
+            punkt(6) = RechtsOben(0)
+            punkt(7) = RechtsOben(1)
             punkt(8) = 0
-            punkt(9) = Pl(0)
-            punkt(10) = Pl(1)
+            punkt(9) = LinksOben(0)
+            punkt(10) = LinksOben(1)
             punkt(11) = 0
-            punkt(12) = Pzero(0)
-            punkt(13) = Pzero(1)
+            punkt(12) = LinksUnten(0)
+            punkt(13) = LinksUnten(1)
             punkt(14) = 0
 
             ' The layer is set up before the entity is moved onto it. Assigning a layer name not
@@ -117,17 +117,17 @@ Public Class F_Boden
             If Hinten.Checked = True Then
 
                 ' Hinten's caption reads "vorne". Rows start at the top corners and run down.
-                Werkzeug = dtr(270)
-                Schlitzmit = Pd
-                Blocktext = Pl
+                Reihenrichtung = dtr(270)
+                AnfangRechts = RechtsOben
+                AnfangLinks = LinksOben
 
 
             ElseIf Vorne.Checked = True Then
 
                 ' Vorne's caption reads "hinten". Rows start at the bottom corners and run up.
-                Werkzeug = dtr(90)
-                Schlitzmit = Psp
-                Blocktext = Pzero
+                Reihenrichtung = dtr(90)
+                AnfangRechts = RechtsUnten
+                AnfangLinks = LinksUnten
 
             End If
 
@@ -140,7 +140,7 @@ Public Class F_Boden
                 Z = i * dRasterD
                 Dim Einf As Object
                 Dim acadBlockRef As Autodesk.AutoCAD.Interop.Common.AcadBlockReference
-                Einf = Me.ThisDrawing.Utility.PolarPoint(Schlitzmit, Werkzeug, dAnfangD + Z)
+                Einf = Me.ThisDrawing.Utility.PolarPoint(AnfangRechts, Reihenrichtung, dAnfangD + Z)
                 ' Diameter and depth go in as X and Y scale factors. Cad_Cam must end with a path
                 ' separator, because the file name is appended directly.
                 acadBlockRef = Me.ThisDrawing.ModelSpace.InsertBlock(Einf, My.Settings.Cad_Cam + "Horiz.dwg", dDurchD, dTiefeD, 1, Bohrrichtung)
@@ -156,7 +156,7 @@ Public Class F_Boden
                 Z = i * dRasterD
                 Dim Einf As Object
                 Dim acadBlockRef As Autodesk.AutoCAD.Interop.Common.AcadBlockReference
-                Einf = Me.ThisDrawing.Utility.PolarPoint(Blocktext, Werkzeug, dAnfangD + Z)
+                Einf = Me.ThisDrawing.Utility.PolarPoint(AnfangLinks, Reihenrichtung, dAnfangD + Z)
                 acadBlockRef = Me.ThisDrawing.ModelSpace.InsertBlock(Einf, My.Settings.Cad_Cam + "Horiz.dwg", dDurchD, dTiefeD, 1, Bohrrichtung)
 
                 acadBlockRef.Layer = "CNC_HO" & Layer

@@ -13,12 +13,12 @@ Public Class F_Horizontalbohrung
 
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
         Dim acadBlockRef1 As AcadBlockReference
-        Dim Anfang, Ende, Temp1 As Double
-        Dim Negativ, Winkel, Tiefe, Durchmesser, Temp1b, ZAchseWert, Raster As Double
+        Dim Anfang, Ende, Anzahl As Double
+        Dim Reihenrichtung, Winkel, Tiefe, Durchmesser, Reihenlaenge, ZAchseWert, Raster As Double
         Dim Temp_Text As String = ""
         Dim Temp_TextE As String = ""
         Dim Temp_Text1 As String = ""
-        Dim Zwischken As Object
+        Dim ZHoehe As Object
         Dim Lochpunkt As Object
         Dim i, j As Double
         Dim Punkt As Object
@@ -27,42 +27,42 @@ Public Class F_Horizontalbohrung
         Tiefe = Z_Sonstiges.Zahl(TiefeD.Text)
         ZAchseWert = Z_Sonstiges.Zahl(ZAchse.Text)
         Raster = Z_Sonstiges.Zahl(RasterD.Text)
-        Zwischken = Z_Sonstiges.Unterstrich(ZAchse.Text)
+        ZHoehe = Z_Sonstiges.Unterstrich(ZAchse.Text)
         ' The form is TopMost, so it is hidden before points are picked in the drawing.
         Me.Hide()
         Try
             Do
                 If Richtung_X1.Checked Then
-                    ' The insert angle is in radians: 3π/2, π/2, 0 or π, one per edge. Negativ is
-                    ' the direction the row runs from the first point: 270° along the X edges,
-                    ' 180° along the Y edges.
+                    ' The insert angle is in radians: 3π/2, π/2, 0 or π, one per edge.
+                    ' Reihenrichtung is the direction the row runs from the first point: 270° along
+                    ' the X edges, 180° along the Y edges.
                     Winkel = 3 * pi / 2
-                    Negativ = Z_Sonstiges.dtr(270)
+                    Reihenrichtung = Z_Sonstiges.dtr(270)
                     Temp_Text = vbCrLf & "Punkt rechts oben wählen:"
                     Temp_TextE = vbCrLf & "Punkt rechts unten wählen:"
                     Temp_Text1 = vbCrLf & "Punkt auf rechter Kante wählen:"
                 ElseIf Richtung_X2.Checked Then
                     Winkel = pi / 2
-                    Negativ = Z_Sonstiges.dtr(270)
+                    Reihenrichtung = Z_Sonstiges.dtr(270)
                     Temp_Text = vbCrLf & "Punkt links oben wählen:"
                     Temp_TextE = vbCrLf & "Punkt links unten wählen:"
                     Temp_Text1 = vbCrLf & "Punkt auf linker Kante wählen:"
                 ElseIf Richtung_Y1.Checked Then
                     Winkel = 0
-                    Negativ = Z_Sonstiges.dtr(180)
+                    Reihenrichtung = Z_Sonstiges.dtr(180)
                     Temp_Text = vbCrLf & "Punkt rechts oben wählen:"
                     Temp_TextE = vbCrLf & "Punkt links oben wählen:"
                     Temp_Text1 = vbCrLf & "Punkt auf obere Kante wählen:"
                 ElseIf Richtung_Y2.Checked Then
                     Winkel = pi
-                    Negativ = Z_Sonstiges.dtr(180)
+                    Reihenrichtung = Z_Sonstiges.dtr(180)
                     Temp_Text = vbCrLf & "Punkt rechts unten wählen:"
                     Temp_TextE = vbCrLf & "Punkt links unten wählen:"
                     Temp_Text1 = vbCrLf & "Punkt auf untere Kante wählen:"
                 End If
                 ' The layer name carries the Z value text, so holes at different heights go on
                 ' separate layers.
-                Z_Sonstiges.Layeranlegen("CNC_HO" & Zwischken, "Rot")
+                Z_Sonstiges.Layeranlegen("CNC_HO" & ZHoehe, "Rot")
 
                 ' Any spacing below 2, not only 0, places single holes. The single-hole branch has
                 ' no Exit Do, so it keeps asking for points until a pick is cancelled and the
@@ -71,26 +71,26 @@ Public Class F_Horizontalbohrung
                     Punkt = ThisDrawing.Utility.GetPoint(, Temp_Text1)
                     ' The block is scaled with X = diameter, Y = depth and Z = 1.
                     acadBlockRef1 = ThisDrawing.ModelSpace.InsertBlock(Punkt, My.Settings.Cad_Cam + "Horiz.dwg", Durchmesser, Tiefe, 1, Winkel)
-                    acadBlockRef1.Layer = "CNC_HO" & Zwischken
+                    acadBlockRef1.Layer = "CNC_HO" & ZHoehe
                 Else
                     Punkt = ThisDrawing.Utility.GetPoint(, Temp_Text)
                     Ende = ThisDrawing.Utility.GetDistance(Punkt, Temp_TextE)
                     ' Number of whole spacings that fit with the start offset kept free at both
                     ' ends. For example, length 500, start 20 and spacing 32 give Int(460 / 32) =
                     ' 14, so 15 holes from 20 to 468.
-                    Temp1 = Int((Ende - Anfang * 2) / Raster)
+                    Anzahl = Int((Ende - Anfang * 2) / Raster)
                     If Mitte.Checked Then
-                        Temp1b = Temp1 * Raster
+                        Reihenlaenge = Anzahl * Raster
                         ' With centring, the leftover length is split evenly between both ends. In
                         ' the example above, (500 - 448) / 2 = 26.
-                        Anfang = (Ende - Temp1b) / 2
+                        Anfang = (Ende - Reihenlaenge) / 2
                     End If
-                    ' Runs from 0 to Temp1 inclusive, so it places Temp1 + 1 holes.
-                    For i = 0 To Temp1
+                    ' Runs from 0 to Anzahl inclusive, so it places Anzahl + 1 holes.
+                    For i = 0 To Anzahl
                         j = i * Raster
-                        Lochpunkt = ThisDrawing.Utility.PolarPoint(Punkt, Negativ, Anfang + j)
+                        Lochpunkt = ThisDrawing.Utility.PolarPoint(Punkt, Reihenrichtung, Anfang + j)
                         acadBlockRef1 = ThisDrawing.ModelSpace.InsertBlock(Lochpunkt, My.Settings.Cad_Cam + "Horiz.dwg", Durchmesser, Tiefe, 1, Winkel)
-                        acadBlockRef1.Layer = "CNC_HO" & Zwischken
+                        acadBlockRef1.Layer = "CNC_HO" & ZHoehe
                     Next
                     Exit Do
                 End If

@@ -14,20 +14,20 @@ Public Class F_Vertikalbohrung
     End Property
 
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
-        Dim AnfangD, DurchD, Richtung, Winkel As Double
-        Dim Fehler As String = ""
+        Dim AnfangD, DurchD, Abstand, Winkel As Double
+        Dim Meldung As String = ""
         AnfangD = Zahl(Me.AnfangD.Text)
         DurchD = Zahl(Me.DurchD.Text)
         Dim Layer As Object = Z_Sonstiges.Unterstrich(TiefeD.Text)
-        Dim Lochwidth As Double = Zahl(RasterD.Text)
+        Dim Raster As Double = Zahl(RasterD.Text)
 
         Dim ZP2, varPunkt As String
-        Dim i, Rlochwidth As Double
+        Dim i, Reihenlaenge As Double
         Dim PunktObj As AcadCircle
         Dim PbohrungX As Object
         Dim Pbohrung As Object
         Dim Kreis As AcadCircle
-        Dim Int1, Int2 As Double
+        Dim Laenge, Anzahl As Double
 
         ' Hidden so the user can pick points in the drawing.
         Me.Hide()
@@ -37,23 +37,23 @@ Public Class F_Vertikalbohrung
             ' run toward 180 degrees.
             If Richtung_X1.Checked = True Then
                 Winkel = dtr(180)
-                Fehler = vbCrLf & "Punkt auf rechter Kante wählen:"
+                Meldung = vbCrLf & "Punkt auf rechter Kante wählen:"
             ElseIf Richtung_X2.Checked = True Then
                 Winkel = dtr(0)
-                Fehler = vbCrLf & "Punkt auf linker Kante wählen:"
+                Meldung = vbCrLf & "Punkt auf linker Kante wählen:"
             ElseIf Richtung_Y1.Checked = True Then
                 Winkel = dtr(270)
-                Fehler = vbCrLf & "Punkt auf obere Kante wählen:"
+                Meldung = vbCrLf & "Punkt auf obere Kante wählen:"
             ElseIf Richtung_Y2.Checked = True Then
                 Winkel = dtr(90)
-                Fehler = vbCrLf & "Punkt auf untere Kante wählen:"
+                Meldung = vbCrLf & "Punkt auf untere Kante wählen:"
             End If
             ' This loop has no exit condition. It ends only when a call inside throws, such as a
             ' cancelled prompt, and the empty Catch then ends the command.
             Do
                 ' A spacing below 2, including the default 0, places single holes instead of a
                 ' row.
-                If Lochwidth < 2 Then
+                If Raster < 2 Then
                     varPunkt = vbCrLf & "Punkt für Einzelbohrung wählen:"
                     Layeranlegen("CNC_Z_" & Layer, "Rot")
                     PbohrungX = ThisDrawing.Utility.GetPoint(, varPunkt)
@@ -61,23 +61,23 @@ Public Class F_Vertikalbohrung
                     PunktObj.Layer = "CNC_Z_" & Layer
                 Else
                     Layeranlegen("CNC_Lo" & Layer, "Rot")
-                    PbohrungX = ThisDrawing.Utility.GetPoint(, Fehler)
-                    Int1 = ThisDrawing.Utility.GetDistance(PbohrungX, ZP2)
+                    PbohrungX = ThisDrawing.Utility.GetPoint(, Meldung)
+                    Laenge = ThisDrawing.Utility.GetDistance(PbohrungX, ZP2)
                     ' Each row starts from the field's offset again, as centring a row changes AnfangD.
                     AnfangD = Zahl(Me.AnfangD.Text)
                     ' This is the number of spacings that fit between the two start offsets.
                     ' Example: length 600, offset 20 and spacing 32 give Int((600 - 40) / 32) =
                     ' 17.
-                    Int2 = Int((Int1 - AnfangD * 2) / Lochwidth)
+                    Anzahl = Int((Laenge - AnfangD * 2) / Raster)
                     ' Centres the row. With 17 * 32 = 544, the offset becomes (600 - 544) / 2 = 28
                     ' at both ends.
-                    If Mitte.Checked = True Then Rlochwidth = Int2 * Lochwidth : AnfangD = (Int1 - Rlochwidth) / 2
+                    If Mitte.Checked = True Then Reihenlaenge = Anzahl * Raster : AnfangD = (Laenge - Reihenlaenge) / 2
 
                     i = 0
-                    ' Runs i from 0 to Int2 inclusive, so a row has Int2 + 1 holes.
-                    Do Until Not i <= Int2
-                        Richtung = i * Lochwidth
-                        Pbohrung = ThisDrawing.Utility.PolarPoint(PbohrungX, Winkel, AnfangD + Richtung)
+                    ' Runs i from 0 to Anzahl inclusive, so a row has Anzahl + 1 holes.
+                    Do Until Not i <= Anzahl
+                        Abstand = i * Raster
+                        Pbohrung = ThisDrawing.Utility.PolarPoint(PbohrungX, Winkel, AnfangD + Abstand)
                         Kreis = ThisDrawing.ModelSpace.AddCircle(Pbohrung, DurchD / 2)
                         Kreis.Layer = "CNC_Lo" & Layer
                         i = i + 1
