@@ -20,13 +20,13 @@ Public Class F_Auszug
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
 
         Dim ZielPunkt As String
-        Dim Blockdatei, Richtung As Object
+        Dim Blockdatei, Layername As Object
         Dim Einfügepunkt, ActiveAngle As Object
         Dim Winkel, Abstand As Double
         Dim Rückgabe As Autodesk.AutoCAD.Interop.Common.AcadBlockReference
 
         ZielPunkt = ""
-        Richtung = ""
+        Layername = ""
         Blockdatei = ""
         ActiveAngle = ""
         Abstand = Zahl(Me.Abstand.Text)
@@ -37,10 +37,10 @@ Public Class F_Auszug
             ' the point pick.
             Do
                 If Blum.Checked = True Then
-                    Richtung = "CNC_Tandem"
+                    Layername = "CNC_Tandem"
                     Blockdatei = "Tandem.dwg"
                 ElseIf Grass.Checked = True Then
-                    Richtung = "CNC_Dynapro"
+                    Layername = "CNC_Dynapro"
                     Blockdatei = "Dynapro.dwg"
                 End If
 
@@ -64,10 +64,10 @@ Public Class F_Auszug
                 Einfügepunkt = ThisDrawing.Utility.GetPoint(, ZielPunkt)
                 Einfügepunkt = ThisDrawing.Utility.PolarPoint(Einfügepunkt, ActiveAngle, Abstand)
 
-                Layeranlegen(Richtung, "Gelb")
+                Layeranlegen(Layername, "Gelb")
 
                 Rückgabe = ThisDrawing.ModelSpace.InsertBlock(Einfügepunkt, My.Settings.Cad_Cam & Blockdatei, 1, 1, 1, Winkel)
-                Rückgabe.Layer = Richtung
+                Rückgabe.Layer = Layername
             Loop
         Catch ex As Exception
         End Try

@@ -79,10 +79,10 @@ Public Class F_Grafischer_Kommentar
             verschiebevektor = ThisDrawing.Utility.PolarPoint(Einfügepunkt, Winkel, AbstandzurKante)
 
             Layeranlegen(Layername, "Gelb")
-            Dim Auflösung As Autodesk.AutoCAD.Interop.Common.AcadBlockReference
+            Dim Kommentarblock As Autodesk.AutoCAD.Interop.Common.AcadBlockReference
             ' Cad_Cam is joined without a separator, so it must end with one.
-            Auflösung = ThisDrawing.ModelSpace.InsertBlock(verschiebevektor, My.Settings.Cad_Cam & GK_Datei, 1.0#, 1.0#, 1.0#, AngleRad)
-            Auflösung.Layer = Layername
+            Kommentarblock = ThisDrawing.ModelSpace.InsertBlock(verschiebevektor, My.Settings.Cad_Cam & GK_Datei, 1.0#, 1.0#, 1.0#, AngleRad)
+            Kommentarblock.Layer = Layername
 
         Catch
         End Try

@@ -21,7 +21,7 @@ Public Class F_Montageplatte
     Private Sub OK_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OK.Click
 
         Dim Richtung As Double
-        Dim prpt_bz_einfuegen As Object
+        Dim Einfügepunkt As Object
         Dim punkt As Object
         Dim ausgabetext As String = ""
         Dim Winkel As Object = ""
@@ -73,11 +73,11 @@ Public Class F_Montageplatte
                 ' Offsets the picked point into the panel by the edge distance, opposite to the
                 ' picked edge. Example: right edge at (500,300), distance 38, angle 180° gives
                 ' (462,300).
-                prpt_bz_einfuegen = ThisDrawing.Utility.PolarPoint(punkt, Winkel, AbstandsMass)
+                Einfügepunkt = ThisDrawing.Utility.PolarPoint(punkt, Winkel, AbstandsMass)
                 Layeranlegen(Montageplatte_Layer, "Gelb")
                 ' The block rotation is in radians, and the file name is appended directly to the
                 ' Cad_Cam setting.
-                With ThisDrawing.ModelSpace.InsertBlock(prpt_bz_einfuegen, My.Settings.Cad_Cam & Platte, 1, 1, 1, Richtung)
+                With ThisDrawing.ModelSpace.InsertBlock(Einfügepunkt, My.Settings.Cad_Cam & Platte, 1, 1, 1, Richtung)
                     .Layer = Montageplatte_Layer
                 End With
             Loop

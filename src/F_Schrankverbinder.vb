@@ -14,7 +14,7 @@ Public Class F_Schrankverbinder
 
     Private Sub OK_Click(sender As Object, e As EventArgs) Handles OK.Click
         Dim Winkel As Double
-        Dim Text As String = ""
+        Dim Meldung As String = ""
         ' The dialog is TopMost, so it is hidden first to keep the drawing free for picking
         ' points.
         Hide()
@@ -23,7 +23,7 @@ Public Class F_Schrankverbinder
         Dim Durchmesser As Object = Unterstrich(Me.Durchmesser.Text)
         Dim Tiefe As Object = Unterstrich(Me.Tiefe.Text)
         Dim ZAchse As Object = Unterstrich(Me.ZAchse.Text)
-        Dim Blockname As String
+        Dim Layername As String
 
         Try
             ' No exit condition: only an exception ends the loop, e.g. when GetPoint is cancelled,
@@ -32,26 +32,26 @@ Public Class F_Schrankverbinder
                 ' Rotation in radians: π = 180°, 3π/2 = 270°, π/2 = 90°, 0 = 0°.
                 If Richtung_X1.Checked = True Then
                     Winkel = pi
-                    Text = vbCrLf & "Punkt auf rechter Kante wählen:"
+                    Meldung = vbCrLf & "Punkt auf rechter Kante wählen:"
                 ElseIf Richtung_X2.Checked = True Then
                     Winkel = 0
-                    Text = vbCrLf & "Punkt auf linker Kante wählen:"
+                    Meldung = vbCrLf & "Punkt auf linker Kante wählen:"
                 ElseIf Richtung_Y1.Checked = True Then
                     Winkel = 3 * pi / 2
-                    Text = vbCrLf & "Punkt auf obere Kante wählen:"
+                    Meldung = vbCrLf & "Punkt auf obere Kante wählen:"
                 ElseIf Richtung_Y2.Checked = True Then
                     Winkel = pi / 2
-                    Text = vbCrLf & "Punkt auf untere Kante wählen:"
+                    Meldung = vbCrLf & "Punkt auf untere Kante wählen:"
                 End If
 
-                Dim Punkt1 As Object = ThisDrawing.Utility.GetPoint(System.Reflection.Missing.Value, Text)
+                Dim Punkt1 As Object = ThisDrawing.Utility.GetPoint(System.Reflection.Missing.Value, Meldung)
                 ' Equal input values give the same layer name, so their blocks share one layer.
-                Blockname = "CNC_Schrankverbinder" & Tiefe & "Ab" & Abstand & "Du" & Durchmesser & "Za" & ZAchse
-                Layeranlegen(Blockname, "Rot")
+                Layername = "CNC_Schrankverbinder" & Tiefe & "Ab" & Abstand & "Du" & Durchmesser & "Za" & ZAchse
+                Layeranlegen(Layername, "Rot")
                 Dim Verbinderblock As Autodesk.AutoCAD.Interop.Common.AcadBlockReference
                 ' Cad_Cam is joined without a separator, so it must end with a path separator.
                 Verbinderblock = ThisDrawing.ModelSpace.InsertBlock(Punkt1, My.Settings.Cad_Cam + "Schrankverbinder.dwg", 1, 1, 1, Winkel)
-                Verbinderblock.Layer = Blockname
+                Verbinderblock.Layer = Layername
             Loop
 
         Catch

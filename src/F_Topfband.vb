@@ -20,13 +20,13 @@ Public Class F_Topfband
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
 
         Dim ZielPunkt As String
-        Dim Blockdatei, Richtung As Object
+        Dim Blockdatei, Layername As Object
         Dim Einfügepunkt, ActiveAngle As Object
         Dim Winkel, Abstand As Double
         Dim Rückgabe As Autodesk.AutoCAD.Interop.Common.AcadBlockReference
 
         ZielPunkt = ""
-        Richtung = ""
+        Layername = ""
         Blockdatei = ""
         ActiveAngle = ""
         ' Read before Hide and outside the Try; an entry without a number counts as 0.
@@ -39,10 +39,10 @@ Public Class F_Topfband
             Do
                 If Blum.Checked = True Then
 
-                    Richtung = "CNC_Blum"
+                    Layername = "CNC_Blum"
                     Blockdatei = "Inserta.dwg"
                 ElseIf Grass.Checked = True Then
-                    Richtung = "CNC_Grass"
+                    Layername = "CNC_Grass"
                     Blockdatei = "Grass.dwg"
                 End If
 
@@ -80,12 +80,12 @@ Public Class F_Topfband
                 Einfügepunkt = ThisDrawing.Utility.PolarPoint(Einfügepunkt, ActiveAngle, Abstand)
 
                 ' The layer must exist before the new block is assigned to it.
-                Layeranlegen(Richtung, "Gelb")
+                Layeranlegen(Layername, "Gelb")
 
                 ' Cad_Cam is joined directly to the file name, so it must end with a path
                 ' separator.
                 Rückgabe = ThisDrawing.ModelSpace.InsertBlock(Einfügepunkt, My.Settings.Cad_Cam & Blockdatei, 1, 1, 1, Winkel)
-                Rückgabe.Layer = Richtung
+                Rückgabe.Layer = Layername
             Loop
         Catch ex As Exception
         End Try
