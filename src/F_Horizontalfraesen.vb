@@ -23,8 +23,8 @@ Public Class F_Horizontalfraesen
         '++++++++++++++++++++++++++++ Layerdaten ++++++++++++++++++++++++++++++++++++++++
         Dim Layername
         Dim Layer As AcadLayer, ZeichenLayer As AcadLayers
-        Dim fffmmm As Double
-        fffmmm = 133
+        Dim Farbe As Double
+        Farbe = 133
         Layername = "CNC_KONTUR"
         '--------------------------------------------------------------------------------- 
         Call Horizontalbearbeitung()
@@ -38,7 +38,7 @@ Public Class F_Horizontalfraesen
             ' the layer instead.
             ZeichenLayer.Item(Layername)
             Layer = ZeichenLayer.Item(Layername)
-            Layer.Color = fffmmm
+            Layer.Color = Farbe
 
             If My.Settings.Fraeslinieverwenden = True Then
                 If Links.Checked = True Then
@@ -60,7 +60,7 @@ Public Class F_Horizontalfraesen
             Layer.Linetype = "CONTINUOUS"
         Catch
             Layer = ZeichenLayer.Add(Layername)
-            Layer.Color = fffmmm
+            Layer.Color = Farbe
             ' Setting a linetype that is not loaded in the drawing throws, so the new layer falls
             ' back to CONTINUOUS.
             Try
@@ -101,8 +101,8 @@ Public Class F_Horizontalfraesen
         Me.Hide()
         Dim Layername
         Dim Layer As AcadLayer, ZeichenLayer As AcadLayers
-        Dim fffmmm As Double
-        fffmmm = 133
+        Dim Farbe As Double
+        Farbe = 133
         Layername = "CNC_KONTUR"
         '--------------------------------------------------------------------------------- 
         Call Horizontalbearbeitung()
@@ -113,7 +113,7 @@ Public Class F_Horizontalfraesen
         Try
             ZeichenLayer.Item(Layername)
             Layer = ZeichenLayer.Item(Layername)
-            Layer.Color = fffmmm
+            Layer.Color = Farbe
 
             If My.Settings.Fraeslinieverwenden = True Then
                 If Links.Checked = True Then
@@ -133,7 +133,7 @@ Public Class F_Horizontalfraesen
             Layer.Linetype = "CONTINUOUS"
         Catch
             Layer = ZeichenLayer.Add(Layername)
-            Layer.Color = fffmmm
+            Layer.Color = Farbe
             Try
                 If My.Settings.Fraeslinieverwenden = True Then
                     If Links.Checked = True Then

@@ -44,7 +44,7 @@ Public Class F_Kontur
       Dim Anfahren As Object
       Dim eingefahrenfliegend, stufenweise As Object
       Dim AktuellLayer As Object
-      Dim Vergleich As Double
+      Dim Farbe As Double
       Dim zachse As Object
 
       AktuellLayer = ""
@@ -70,36 +70,36 @@ Public Class F_Kontur
          stufenweise = 0
       End If
 
-      ' Each approach/exit pair maps to a code from 1 to 9, and Vergleich is code × 10 + 1, which
-      ' becomes the layer colour. For example, side approach with top exit gives 6 and colour 61.
+      ' Each approach/exit pair maps to a code from 1 to 9, and the layer colour Farbe is code ×
+      ' 10 + 1. For example, side approach with top exit gives 6 and colour 61.
       ' With the default checks (top/top) the result is 9 and 91.
       If TanAnfahren.Checked = True And TanAbfahren.Checked = True Then
          Anfahren = 1
-         Vergleich = 11
+         Farbe = 11
       ElseIf TanAnfahren.Checked = True And SeiAbfahren.Checked = True Then
          Anfahren = 2
-         Vergleich = 21
+         Farbe = 21
       ElseIf TanAnfahren.Checked = True And ObenAbfahren.Checked = True Then
          Anfahren = 3
-         Vergleich = 31
+         Farbe = 31
       ElseIf SeiAnfahren.Checked = True And TanAbfahren.Checked = True Then
          Anfahren = 4
-         Vergleich = 41
+         Farbe = 41
       ElseIf SeiAnfahren.Checked = True And SeiAbfahren.Checked = True Then
          Anfahren = 5
-         Vergleich = 51
+         Farbe = 51
       ElseIf SeiAnfahren.Checked = True And ObenAbfahren.Checked = True Then
          Anfahren = 6
-         Vergleich = 61
+         Farbe = 61
       ElseIf ObenAnfahren.Checked = True And TanAbfahren.Checked = True Then
          Anfahren = 7
-         Vergleich = 71
+         Farbe = 71
       ElseIf ObenAnfahren.Checked = True And SeiAbfahren.Checked = True Then
          Anfahren = 8
-         Vergleich = 81
+         Farbe = 81
       ElseIf ObenAnfahren.Checked = True And ObenAbfahren.Checked = True Then
          Anfahren = 9
-         Vergleich = 91
+         Farbe = 91
       End If
 
       zachse = Unterstrich(CNCZAchse.Text)
@@ -152,7 +152,7 @@ Public Class F_Kontur
          ' control to the Add branch.
          layercontcnc.Item(layername)
          LayerCNC = layercontcnc.Item(layername)
-         LayerCNC.color = CType(CInt(Vergleich), AcColor)
+         LayerCNC.color = CType(CInt(Farbe), AcColor)
          ' GoTo skips the CONTINUOUS fallback. The custom linetypes must already be loaded in the
          ' drawing for this assignment to succeed.
          If My.Settings.Fraeslinieverwenden = True And Links.Checked = True Then LayerCNC.Linetype = "CNCFraesen_L" : GoTo LinieOK
@@ -161,7 +161,7 @@ Public Class F_Kontur
          LayerCNC.Linetype = "CONTINUOUS"
       Catch exp As System.Exception
          LayerCNC = layercontcnc.Add(layername)
-         LayerCNC.color = CType(CInt(Vergleich), AcColor)
+         LayerCNC.color = CType(CInt(Farbe), AcColor)
          Try
             If My.Settings.Fraeslinieverwenden = True And Links.Checked = True Then LayerCNC.Linetype = "CNCFraesen_L" : GoTo LinieOK
             If My.Settings.Fraeslinieverwenden = True And Mitte.Checked = True Then LayerCNC.Linetype = "CNCFraesen" : GoTo LinieOK
@@ -188,7 +188,7 @@ LinieOK:
       Dim Anfahren As Object
       Dim eingefahrenfliegend, stufenweise As Object
       Dim AktuellLayer As Object
-      Dim Vergleich As Double
+      Dim Farbe As Double
       Dim zachse As Object
 
       ' Hidden first so the TopMost dialog is out of the way of the command sent at the end.
@@ -219,31 +219,31 @@ LinieOK:
 
       If TanAnfahren.Checked = True And TanAbfahren.Checked = True Then
          Anfahren = 1
-         Vergleich = 11
+         Farbe = 11
       ElseIf TanAnfahren.Checked = True And SeiAbfahren.Checked = True Then
          Anfahren = 2
-         Vergleich = 21
+         Farbe = 21
       ElseIf TanAnfahren.Checked = True And ObenAbfahren.Checked = True Then
          Anfahren = 3
-         Vergleich = 31
+         Farbe = 31
       ElseIf SeiAnfahren.Checked = True And TanAbfahren.Checked = True Then
          Anfahren = 4
-         Vergleich = 41
+         Farbe = 41
       ElseIf SeiAnfahren.Checked = True And SeiAbfahren.Checked = True Then
          Anfahren = 5
-         Vergleich = 51
+         Farbe = 51
       ElseIf SeiAnfahren.Checked = True And ObenAbfahren.Checked = True Then
          Anfahren = 6
-         Vergleich = 61
+         Farbe = 61
       ElseIf ObenAnfahren.Checked = True And TanAbfahren.Checked = True Then
          Anfahren = 7
-         Vergleich = 71
+         Farbe = 71
       ElseIf ObenAnfahren.Checked = True And SeiAbfahren.Checked = True Then
          Anfahren = 8
-         Vergleich = 81
+         Farbe = 81
       ElseIf ObenAnfahren.Checked = True And ObenAbfahren.Checked = True Then
          Anfahren = 9
-         Vergleich = 91
+         Farbe = 91
       End If
 
       zachse = Unterstrich(CNCZAchse.Text)
@@ -288,14 +288,14 @@ LinieOK:
       Try
          layercontcnc.Item(layername)
          LayerCNC = layercontcnc.Item(layername)
-         LayerCNC.color = CType(CInt(Vergleich), AcColor)
+         LayerCNC.color = CType(CInt(Farbe), AcColor)
          If My.Settings.Fraeslinieverwenden = True And Links.Checked = True Then LayerCNC.Linetype = "CNCFraesen_L" : GoTo LinieOK
          If My.Settings.Fraeslinieverwenden = True And Mitte.Checked = True Then LayerCNC.Linetype = "CNCFraesen" : GoTo LinieOK
          If My.Settings.Fraeslinieverwenden = True And Rechts.Checked = True Then LayerCNC.Linetype = "CNCFraesen_R" : GoTo LinieOK
          LayerCNC.Linetype = "CONTINUOUS"
       Catch exp As System.Exception
          LayerCNC = layercontcnc.Add(layername)
-         LayerCNC.color = CType(CInt(Vergleich), AcColor)
+         LayerCNC.color = CType(CInt(Farbe), AcColor)
          Try
             If My.Settings.Fraeslinieverwenden = True And Links.Checked = True Then LayerCNC.Linetype = "CNCFraesen_L" : GoTo LinieOK
             If My.Settings.Fraeslinieverwenden = True And Mitte.Checked = True Then LayerCNC.Linetype = "CNCFraesen" : GoTo LinieOK

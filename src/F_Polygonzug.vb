@@ -44,7 +44,7 @@ Public Class F_Polygonzug
 
 #Region "Deklaration"
 
-        Dim Unterstrich As Object
+        Dim Tiefe As Object
         Dim Radiuskorrektur As String = ""
 
         Dim NeueGruppeFräsen As Object
@@ -59,12 +59,12 @@ Public Class F_Polygonzug
             Radiuskorrektur = "R"
         End If
 
-        Unterstrich = Z_Sonstiges.Unterstrich(CNCTiefe.Text)
+        Tiefe = Z_Sonstiges.Unterstrich(CNCTiefe.Text)
 
         ' The layer name encodes all inputs. For example, tool 3, feed 5, name 12 and Mitte give
-        ' "CNC_Fp" & Unterstrich & "We3Vo5Na12N". Radiuskorrektur stays empty if no radio button
+        ' "CNC_Fp" & Tiefe & "We3Vo5Na12N". Radiuskorrektur stays empty if no radio button
         ' is checked.
-        NeueGruppeFräsen = "CNC_Fp" & Unterstrich & "We" & WerkzeugPolygon.Text & "Vo" & CNCVorschub.Text & "Na" & CNCName.Text & Radiuskorrektur
+        NeueGruppeFräsen = "CNC_Fp" & Tiefe & "We" & WerkzeugPolygon.Text & "Vo" & CNCVorschub.Text & "Na" & CNCName.Text & Radiuskorrektur
 
         Dim curAcadLayers As Autodesk.AutoCAD.Interop.Common.AcadLayers
         Dim curActLayer As Autodesk.AutoCAD.Interop.Common.AcadLayer
@@ -96,7 +96,7 @@ Public Class F_Polygonzug
 
 #Region "Deklaration"
 
-        Dim Unterstrich As Object
+        Dim Tiefe As Object
         Dim Radiuskorrektur As String
         Dim NeueGruppeFräsen As Object
 
@@ -113,9 +113,9 @@ Public Class F_Polygonzug
             Radiuskorrektur = "R"
         End If
 
-        Unterstrich = Z_Sonstiges.Unterstrich(CNCTiefe.Text)
+        Tiefe = Z_Sonstiges.Unterstrich(CNCTiefe.Text)
 
-        NeueGruppeFräsen = "CNC_Fp" & Unterstrich & "We" & WerkzeugPolygon.Text & "Vo" & CNCVorschub.Text & "Na" & CNCName.Text & Radiuskorrektur
+        NeueGruppeFräsen = "CNC_Fp" & Tiefe & "We" & WerkzeugPolygon.Text & "Vo" & CNCVorschub.Text & "Na" & CNCName.Text & Radiuskorrektur
 
         Dim curAcadLayers As Autodesk.AutoCAD.Interop.Common.AcadLayers
         Dim curActLayer As Autodesk.AutoCAD.Interop.Common.AcadLayer

@@ -30,11 +30,11 @@ Public Class F_Saege
         Dim layers As AcadLayers
         Dim Abstand, Nutbreite, Nuttiefe, Vorritztiefe
         Dim Art As String = ""
-        Dim Earth As Object = "", Gefahr As Object = "", Verfahren As Object = "", Layername As Object = "", Moserie As Object
+        Dim Farbe As Object = "", Laufrichtung As Object = "", Verfahren As Object = "", Layername As Object = "", Vorschub As Object
         Dim Radstufe As Object = ""
 
 
-        Moserie = Z_Sonstiges.Unterstrich(Me.Vorschub.Text)
+        Vorschub = Z_Sonstiges.Unterstrich(Me.Vorschub.Text)
         Nutbreite = Z_Sonstiges.Unterstrich(Me.Nutbreite.Text)
         Vorritztiefe = Z_Sonstiges.Unterstrich(Me.Vorritztiefe.Text)
         Nuttiefe = Z_Sonstiges.Unterstrich(Me.Nuttiefe.Text)
@@ -55,28 +55,28 @@ Public Class F_Saege
             Radstufe = 2
         End If
 
-        ' Each box has one button checked by default, so one branch matches. Earth is the colour
-        ' for a new layer and Gefahr the GL code; the pair goes 30/1, 40/2, 50/3, 60/4.
+        ' Each box has one button checked by default, so one branch matches. Farbe is the colour
+        ' for a new layer and Laufrichtung the GL code; the pair goes 30/1, 40/2, 50/3, 60/4.
         If Me.VorGleichlauf.Checked = True And Me.NutenGleichlauf.Checked = True Then
-            Earth = 30
-            Gefahr = 1
+            Farbe = 30
+            Laufrichtung = 1
         ElseIf Me.VorGleichlauf.Checked = True And Me.NutenGegenlauf.Checked = True Then
-            Earth = 40
-            Gefahr = 2
+            Farbe = 40
+            Laufrichtung = 2
         ElseIf Me.VorGegenlauf.Checked = True And Me.NutenGleichlauf.Checked = True Then
-            Earth = 50
-            Gefahr = 3
+            Farbe = 50
+            Laufrichtung = 3
         ElseIf Me.VorGegenlauf.Checked = True And Me.NutenGegenlauf.Checked = True Then
-            Earth = 60
-            Gefahr = 4
+            Farbe = 60
+            Laufrichtung = 4
         End If
-        If Z_Sonstiges.Zahl(Me.Vorschub.Text) <> 0 Then Verfahren = Verfahren & "Vo" & Moserie
+        If Z_Sonstiges.Zahl(Me.Vorschub.Text) <> 0 Then Verfahren = Verfahren & "Vo" & Vorschub
         If Z_Sonstiges.Zahl(Me.Nutbreite.Text) <> 0 Then Verfahren = Verfahren & "Nb" & Nutbreite
         If Z_Sonstiges.Zahl(Me.Vorritztiefe.Text) <> 0 Then Verfahren = Verfahren & "VTi" & Vorritztiefe
         If Z_Sonstiges.Zahl(Me.Zustellung.Text) <> 0 Then Verfahren = Verfahren & "Zu" & Me.Zustellung.Text
         If Z_Sonstiges.Zahl(Me.Abstand.Text) <> 0 Then Verfahren = Verfahren & "Ab" & Abstand
 
-        Layername = "CNC_NC" & Nuttiefe & "AG" & Me.Aggregat.Text & Verfahren & "Mo" & Radstufe & "GL" & Gefahr & Art
+        Layername = "CNC_NC" & Nuttiefe & "AG" & Me.Aggregat.Text & Verfahren & "Mo" & Radstufe & "GL" & Laufrichtung & Art
 
         layers = ThisDrawing.Layers
         ' Item raises an error for an unknown name, which leads to Add. The colour is set only on
@@ -86,7 +86,7 @@ Public Class F_Saege
             layobj = layers.Item(Layername)
         Catch
             layobj = layers.Add(Layername)
-            layobj.color = Earth
+            layobj.color = Farbe
         End Try
         ' The form is TopMost, so it is hidden first to keep it off the drawing while the layer
         ' change runs.
@@ -99,12 +99,12 @@ Public Class F_Saege
         Dim layers As AcadLayers
         Dim Abstand, Nutbreite, Nuttiefe, Vorritztiefe
         Dim Art As String = ""
-        Dim Earth As Object = "", Gefahr As Object = "", Verfahren As Object = "", Layername As Object, Moserie As Object
+        Dim Farbe As Object = "", Laufrichtung As Object = "", Verfahren As Object = "", Layername As Object, Vorschub As Object
         Dim Radstufe As Object = ""
 
         Me.Hide()
 
-        Moserie = Z_Sonstiges.Unterstrich(Me.Vorschub.Text)
+        Vorschub = Z_Sonstiges.Unterstrich(Me.Vorschub.Text)
         Nutbreite = Z_Sonstiges.Unterstrich(Me.Nutbreite.Text)
         Vorritztiefe = Z_Sonstiges.Unterstrich(Me.Vorritztiefe.Text)
         Nuttiefe = Z_Sonstiges.Unterstrich(Me.Nuttiefe.Text)
@@ -126,22 +126,22 @@ Public Class F_Saege
         End If
 
         If Me.VorGleichlauf.Checked = True And Me.NutenGleichlauf.Checked = True Then
-            Earth = 30
-            Gefahr = 1
+            Farbe = 30
+            Laufrichtung = 1
         ElseIf Me.VorGleichlauf.Checked = True And Me.NutenGegenlauf.Checked = True Then
-            Earth = 40
-            Gefahr = 2
+            Farbe = 40
+            Laufrichtung = 2
         ElseIf Me.VorGegenlauf.Checked = True And Me.NutenGleichlauf.Checked = True Then
-            Earth = 50
-            Gefahr = 3
+            Farbe = 50
+            Laufrichtung = 3
         ElseIf Me.VorGegenlauf.Checked = True And Me.NutenGegenlauf.Checked = True Then
-            Earth = 60
-            Gefahr = 4
+            Farbe = 60
+            Laufrichtung = 4
         End If
 
         ' Each tag is added only when its field is not 0, in the fixed order Vo, Nb, VTi, Zu, Ab.
         ' An empty field counts as 0.
-        If Z_Sonstiges.Zahl(Me.Vorschub.Text) <> 0 Then Verfahren = Verfahren & "Vo" & Moserie
+        If Z_Sonstiges.Zahl(Me.Vorschub.Text) <> 0 Then Verfahren = Verfahren & "Vo" & Vorschub
         If Z_Sonstiges.Zahl(Me.Nutbreite.Text) <> 0 Then Verfahren = Verfahren & "Nb" & Nutbreite
         If Z_Sonstiges.Zahl(Me.Vorritztiefe.Text) <> 0 Then Verfahren = Verfahren & "VTi" & Vorritztiefe
         If Z_Sonstiges.Zahl(Me.Zustellung.Text) <> 0 Then Verfahren = Verfahren & "Zu" & Me.Zustellung.Text
@@ -149,7 +149,7 @@ Public Class F_Saege
         ' With the defaults (Vorschub 5, Nutbreite 4, Zustellung 80, Aggregat 40, Modus 1, both
         ' Gleichlauf, Mitte), the name reads CNC_NC, then Nuttiefe, then AG40, Vo, Nb and Zu80
         ' tags, then Mo1GL1N.
-        Layername = "CNC_NC" & Nuttiefe & "AG" & Me.Aggregat.Text & Verfahren & "Mo" & Radstufe & "GL" & Gefahr & Art
+        Layername = "CNC_NC" & Nuttiefe & "AG" & Me.Aggregat.Text & Verfahren & "Mo" & Radstufe & "GL" & Laufrichtung & Art
 
         layers = ThisDrawing.Layers
         Try
@@ -157,7 +157,7 @@ Public Class F_Saege
             layobj = layers.Item(Layername)
         Catch
             layobj = layers.Add(Layername)
-            layobj.color = Earth
+            layobj.color = Farbe
         End Try
         ' Lines and polylines are drawn on the active layer, so it must be set before the command
         ' starts.

@@ -24,7 +24,7 @@ Partial Public Class F_VTasche
             Dim Laenge1 As Double
             Dim Breite1 As Double
             Dim WinkelRad As Object
-            Dim CNC_Dreieck As String
+            Dim Blockdatei As String
             If RechteckQuadrat.Checked = True Then
                 ' Text without a number counts as 0.
                 Laenge1 = Zahl(Laenge.Text)
@@ -33,7 +33,7 @@ Partial Public Class F_VTasche
                 ' Shifts the typed angle by 180° and converts it to radians. Winkel 0 gives -π,
                 ' and Winkel 90 gives -π/2.
                 WinkelRad = (Winkel1 - 180) * Math.PI / 180
-                CNC_Dreieck = "V_Tasche.dwg"
+                Blockdatei = "V_Tasche.dwg"
                 ' Clamping runs before Eckenradius is read into the layer name, so the layer
                 ' carries the clamped radius. Example: Länge 40, Breite 30, radius 20 gives 20,
                 ' then 15.
@@ -44,7 +44,7 @@ Partial Public Class F_VTasche
                 Laenge1 = Zahl(Eckenradius.Text) * 2
                 Breite1 = Zahl(Eckenradius.Text) * 2
                 WinkelRad = 0
-                CNC_Dreieck = "V_Tasche_rund.dwg"
+                Blockdatei = "V_Tasche_rund.dwg"
             End If
 
             Dim Tiefe1 As Object = Unterstrich(Me.Tiefe.Text)
@@ -59,7 +59,7 @@ ErsterPunkt:
             Dim Einfuege As Object = ThisDrawing.Utility.GetPoint(, "Einfügepunkt")
             ' The pocket size comes only from the X and Y scale factors, with Z at 1. The block
             ' file is found by joining My.Settings.Cad_Cam directly with the file name.
-            Dim objBlockRef As Autodesk.AutoCAD.Interop.Common.AcadBlockReference = ThisDrawing.ModelSpace.InsertBlock(Einfuege, My.Settings.Cad_Cam & CNC_Dreieck, Laenge1, Breite1, 1, WinkelRad)
+            Dim objBlockRef As Autodesk.AutoCAD.Interop.Common.AcadBlockReference = ThisDrawing.ModelSpace.InsertBlock(Einfuege, My.Settings.Cad_Cam & Blockdatei, Laenge1, Breite1, 1, WinkelRad)
             ' Must stay character for character equal to the name passed to Layeranlegen above, or
             ' blocks land on a layer that was never created.
             objBlockRef.Layer = "CNC_V_Tasche" & Tiefe1 & "Ra" & Eckenradius1 & "ZTi" & Zustelltiefe1 & "Zu" & Zustellung.Text & "We" & WerkzeugTasche.Text & "Vo" & CNCVorschub1
