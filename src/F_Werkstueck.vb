@@ -22,7 +22,7 @@ Public Class F_Werkstueck
 
     Private Sub Ändern_Click(sender As Object, e As EventArgs) Handles Ändern.Click
 
-        Dim Versatz(14) As Double
+        Dim Punkte(14) As Double
         Dim Name As Object
         Name = ""
         Dim x As Double
@@ -103,7 +103,7 @@ Public Class F_Werkstueck
     Private Sub OK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OK.Click
 
 
-        Dim Versatz(14) As Double
+        Dim Punkte(14) As Double
         Dim Name As Object
         Name = ""
         Dim x As Double
@@ -170,50 +170,50 @@ Public Class F_Werkstueck
                     prmptTxt2 = vbCrLf & "Rechte obere Ecke:"
                     RechtsOben = ThisDrawing.Utility.GetCorner(LinksUnten, prmptTxt2)
 
-                    ' Versatz holds five x,y,z vertices; the fifth repeats the first so the
+                    ' Punkte holds five x,y,z vertices; the fifth repeats the first so the
                     ' outline closes. Z is forced to 0 whatever the picked points' Z is.
-                    Versatz(0) = LinksUnten(0)
-                    Versatz(1) = LinksUnten(1)
-                    Versatz(2) = 0.0
-                    Versatz(3) = RechtsOben(0)
-                    Versatz(4) = LinksUnten(1)
-                    Versatz(5) = 0.0
-                    Versatz(6) = RechtsOben(0)
-                    Versatz(7) = RechtsOben(1)
-                    Versatz(8) = 0.0
-                    Versatz(9) = LinksUnten(0)
-                    Versatz(10) = RechtsOben(1)
-                    Versatz(11) = 0.0
-                    Versatz(12) = LinksUnten(0)
-                    Versatz(13) = LinksUnten(1)
-                    Versatz(14) = 0.0
+                    Punkte(0) = LinksUnten(0)
+                    Punkte(1) = LinksUnten(1)
+                    Punkte(2) = 0.0
+                    Punkte(3) = RechtsOben(0)
+                    Punkte(4) = LinksUnten(1)
+                    Punkte(5) = 0.0
+                    Punkte(6) = RechtsOben(0)
+                    Punkte(7) = RechtsOben(1)
+                    Punkte(8) = 0.0
+                    Punkte(9) = LinksUnten(0)
+                    Punkte(10) = RechtsOben(1)
+                    Punkte(11) = 0.0
+                    Punkte(12) = LinksUnten(0)
+                    Punkte(13) = LinksUnten(1)
+                    Punkte(14) = 0.0
                 Else
-                    Dim Fertigteil As Object
-                    Dim Links_Oben As Object
+                    Dim Rechts_Unten As Object
                     Dim Rechts_Oben As Object
+                    Dim Links_Oben As Object
 
                     ' Corners walk from LinksUnten with angles 0, 90 and 180 passed through dtr.
                     ' Taking those as right, up and left, LinksUnten (10,20) with x=600 and y=400
                     ' gives (610,20), (610,420), (10,420).
-                    Fertigteil = ThisDrawing.Utility.PolarPoint(LinksUnten, dtr(0), x)
-                    Links_Oben = ThisDrawing.Utility.PolarPoint(Fertigteil, dtr(90), y)
-                    Rechts_Oben = ThisDrawing.Utility.PolarPoint(Links_Oben, dtr(180), x)
+                    Rechts_Unten = ThisDrawing.Utility.PolarPoint(LinksUnten, dtr(0), x)
+                    Rechts_Oben = ThisDrawing.Utility.PolarPoint(Rechts_Unten, dtr(90), y)
+                    Links_Oben = ThisDrawing.Utility.PolarPoint(Rechts_Oben, dtr(180), x)
 
-                    Versatz(0) = LinksUnten(0)
-                    Versatz(1) = LinksUnten(1)
-                    Versatz(2) = 0.0
-                    Versatz(3) = Fertigteil(0)
-                    Versatz(4) = Fertigteil(1)
-                    Versatz(5) = 0.0
-                    Versatz(6) = Links_Oben(0)
-                    Versatz(7) = Links_Oben(1)
-                    Versatz(8) = 0.0
-                    Versatz(9) = Rechts_Oben(0)
-                    Versatz(10) = Rechts_Oben(1)
-                    Versatz(11) = 0.0
-                    Versatz(12) = LinksUnten(0)
-                    Versatz(13) = LinksUnten(1)
-                    Versatz(14) = 0.0
+                    Punkte(0) = LinksUnten(0)
+                    Punkte(1) = LinksUnten(1)
+                    Punkte(2) = 0.0
+                    Punkte(3) = Rechts_Unten(0)
+                    Punkte(4) = Rechts_Unten(1)
+                    Punkte(5) = 0.0
+                    Punkte(6) = Rechts_Oben(0)
+                    Punkte(7) = Rechts_Oben(1)
+                    Punkte(8) = 0.0
+                    Punkte(9) = Links_Oben(0)
+                    Punkte(10) = Links_Oben(1)
+                    Punkte(11) = 0.0
+                    Punkte(12) = LinksUnten(0)
+                    Punkte(13) = LinksUnten(1)
+                    Punkte(14) = 0.0
                 End If
                 ' The layer must exist before the polyline is assigned to it; assigning an unknown
                 ' layer name raises.
@@ -222,7 +222,7 @@ Public Class F_Werkstueck
                 'Layer Rechteck erzeugen
                 Dim rechteck As AcadPolyline
                 ' AddPolyline takes a flat Double array whose length is a multiple of three.
-                rechteck = ThisDrawing.ModelSpace.AddPolyline(Versatz)
+                rechteck = ThisDrawing.ModelSpace.AddPolyline(Punkte)
                 rechteck.Layer = "CNC_S_" & Dicke & Name
 
                 ThisDrawing.SendCommand("_zoom" & vbCr & "_e" & vbCr)

@@ -22,10 +22,10 @@ Public Class F_Zargen
         ToolTip_Zarge.Active = My.Settings.Hilfeverwenden
     End Sub
     Private Sub OK_Click(sender As Object, e As EventArgs) Handles OK.Click
-        Dim varBasisPunkt, LunteneckePunkt As Object
+        Dim varBasisPunkt, RechtsUnten As Object
         Dim BreiteWert, LaengeWert, DickeWert As Double
-        Dim abstand, abs1 As Object
-        Dim PunktLinksUnten, Punktliu, PunktlomPunktlu As Object
+        Dim RechtsOben, LinksOben As Object
+        Dim MitteSeite, MitteHinten, MitteVorne As Object
         Dim P(0 To 14) As Double
         Dim ho As Object
         Dim objPolyline As AcadPolyline
@@ -62,15 +62,15 @@ Public Class F_Zargen
             varBasisPunkt = ThisDrawing.Utility.GetPoint(, BASIS)
             ' Corners run counter-clockwise from the picked point. Base (0,0), length 500 and
             ' width 300 give (500,0), (500,300) and (0,300).
-            LunteneckePunkt = ThisDrawing.Utility.PolarPoint(varBasisPunkt, dtr(0), LaengeWert)
-            abstand = ThisDrawing.Utility.PolarPoint(LunteneckePunkt, dtr(90), BreiteWert)
-            abs1 = ThisDrawing.Utility.PolarPoint(abstand, dtr(180), LaengeWert)
+            RechtsUnten = ThisDrawing.Utility.PolarPoint(varBasisPunkt, dtr(0), LaengeWert)
+            RechtsOben = ThisDrawing.Utility.PolarPoint(RechtsUnten, dtr(90), BreiteWert)
+            LinksOben = ThisDrawing.Utility.PolarPoint(RechtsOben, dtr(180), LaengeWert)
             ' Five xyz vertices are flattened into 15 doubles, with the last equal to the first to
             ' close the outline. Z is always 0, whatever Z was picked.
             P(0) = varBasisPunkt(0) : P(1) = varBasisPunkt(1) : P(2) = 0
-            P(3) = LunteneckePunkt(0) : P(4) = LunteneckePunkt(1)
-            P(5) = 0 : P(6) = abstand(0) : P(7) = abstand(1) : P(8) = 0
-            P(9) = abs1(0) : P(10) = abs1(1)
+            P(3) = RechtsUnten(0) : P(4) = RechtsUnten(1)
+            P(5) = 0 : P(6) = RechtsOben(0) : P(7) = RechtsOben(1) : P(8) = 0
+            P(9) = LinksOben(0) : P(10) = LinksOben(1)
             P(11) = 0 : P(12) = varBasisPunkt(0) : P(13) = varBasisPunkt(1) : P(14) = 0
             ' The layer is created before the polyline is assigned to it.
             Layeranlegen("CNC_S_" & dp & ho, "Grün") : objPolyline = ThisDrawing.ModelSpace.AddPolyline(P) : objPolyline.Layer = "CNC_S_" & dp & ho
@@ -78,30 +78,30 @@ Public Class F_Zargen
             If X_Plus.Checked = True Then
                 ' Each tenon is placed at the midpoint of its edge: X_Plus right, X_Minus left,
                 ' Y_Plus top, Y_Minus bottom.
-                PunktLinksUnten = ThisDrawing.Utility.PolarPoint(LunteneckePunkt, dtr(90), BreiteWert / 2)
+                MitteSeite = ThisDrawing.Utility.PolarPoint(RechtsUnten, dtr(90), BreiteWert / 2)
                 ' The X sides pass zl1 as X scale and zb1 as Y scale. The Y sides swap them, so
                 ' the block size follows the edge direction. Rotation is always 0.
                 ' My.Settings.Cad_Cam is joined directly to the file name, so it must end with a
                 ' path separator.
-                oblR = ThisDrawing.ModelSpace.InsertBlock(PunktLinksUnten, My.Settings.Cad_Cam & "Zapfen_R.dwg", Zahl(zl1.Text), Zahl(zb1.Text), 1, 0)
+                oblR = ThisDrawing.ModelSpace.InsertBlock(MitteSeite, My.Settings.Cad_Cam & "Zapfen_R.dwg", Zahl(zl1.Text), Zahl(zb1.Text), 1, 0)
                 oblR.Layer = "CNC_Zapfen" : Ko1 = "00"
             Else : Ko1 = ""
             End If
             If X_Minus.Checked = True Then
-                PunktLinksUnten = ThisDrawing.Utility.PolarPoint(varBasisPunkt, dtr(90), BreiteWert / 2)
-                oblR = ThisDrawing.ModelSpace.InsertBlock(PunktLinksUnten, My.Settings.Cad_Cam & "Zapfen_L.dwg", Zahl(zl1.Text), Zahl(zb1.Text), 1, 0)
+                MitteSeite = ThisDrawing.Utility.PolarPoint(varBasisPunkt, dtr(90), BreiteWert / 2)
+                oblR = ThisDrawing.ModelSpace.InsertBlock(MitteSeite, My.Settings.Cad_Cam & "Zapfen_L.dwg", Zahl(zl1.Text), Zahl(zb1.Text), 1, 0)
                 oblR.Layer = "CNC_Zapfen" : Ko2 = "00"
             Else : Ko2 = ""
             End If
             If Y_Plus.Checked = True Then
-                Punktliu = ThisDrawing.Utility.PolarPoint(abstand, dtr(180), LaengeWert / 2)
-                oblR = ThisDrawing.ModelSpace.InsertBlock(Punktliu, My.Settings.Cad_Cam & "Zapfen_H.dwg", Zahl(zb1.Text), Zahl(zl1.Text), 1, 0)
+                MitteHinten = ThisDrawing.Utility.PolarPoint(RechtsOben, dtr(180), LaengeWert / 2)
+                oblR = ThisDrawing.ModelSpace.InsertBlock(MitteHinten, My.Settings.Cad_Cam & "Zapfen_H.dwg", Zahl(zb1.Text), Zahl(zl1.Text), 1, 0)
                 oblR.Layer = "CNC_Zapfen" : Ko1 = "00"
             Else : Ko1 = ""
             End If
             If Y_Minus.Checked = True Then
-                PunktlomPunktlu = ThisDrawing.Utility.PolarPoint(varBasisPunkt, dtr(0), LaengeWert / 2)
-                oblR = ThisDrawing.ModelSpace.InsertBlock(PunktlomPunktlu, My.Settings.Cad_Cam & "Zapfen_V.dwg", Zahl(zb1.Text), Zahl(zl1.Text), 1, 0)
+                MitteVorne = ThisDrawing.Utility.PolarPoint(varBasisPunkt, dtr(0), LaengeWert / 2)
+                oblR = ThisDrawing.ModelSpace.InsertBlock(MitteVorne, My.Settings.Cad_Cam & "Zapfen_V.dwg", Zahl(zb1.Text), Zahl(zl1.Text), 1, 0)
                 oblR.Layer = "CNC_Zapfen" : Ko2 = "00"
             Else : Ko2 = ""
             End If
