@@ -98,7 +98,7 @@ Public Class ThisDrawing
     ''' renaming the method does not change what users type.
     ''' </summary>
     <CommandMethod("VBohrung")>
-    Public Sub VBorhung()
+    Public Sub Vertikalbohrung()
         If Berechtigung() Then
             If Me_VBohrung Is Nothing Then Me_VBohrung = New F_Vertikalbohrung
             Me_VBohrung.Show()
