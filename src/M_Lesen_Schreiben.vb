@@ -25,7 +25,7 @@ Module M_Lesen_Schreiben
         Taschenzaehler = 0
         PolygonzugZaehler = 0
         TaschenHoZaehler = 0
-        BandAuszugZahler = 0
+        BandAuszugZaehler = 0
         TaschenFrZaehler = 0
 
         While r.Peek <> -1
@@ -54,7 +54,7 @@ Module M_Lesen_Schreiben
                 TaschenHoZaehler = TaschenHoZaehler + 1
             End If
             If VVWnr = "<139" Then
-                BandAuszugZahler = BandAuszugZahler + 1
+                BandAuszugZaehler = BandAuszugZaehler + 1
             End If
             If VVWnr = "<181" Then
                 TaschenFrZaehler = TaschenFrZaehler + 1

@@ -244,7 +244,7 @@ Module Z_Horizontalfräsen
             ElseIf ReadLine = "<139" _
                     And Bandauszug = False _
                     And BlockBandAuszug = True Then
-                Blockmakro(HorizFileWriter, BandAuszugZahler, "Baender Auszuege")
+                Blockmakro(HorizFileWriter, BandAuszugZaehler, "Baender Auszuege")
                 HorizFileWriter.WriteLine(ReadLine)
 
                 Bandauszug = True

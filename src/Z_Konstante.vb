@@ -56,7 +56,7 @@ Module Z_Konstante
     Public SaegeZaehler As Double
     Public TaschenHoZaehler As Double
     Public TaschenFrZaehler As Double
-    Public BandAuszugZahler As Double
+    Public BandAuszugZaehler As Double
     Public GK_Unten As Double
     Public GK_Oben As Double
     Public GK_Vorne As Double

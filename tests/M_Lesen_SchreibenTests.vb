@@ -9,7 +9,7 @@ Public Class M_Lesen_SchreibenTests
         Bohrzaehler = 5 : TaschenFrZaehler = 5
         Bearbeitung_Zaehler(program)
         Assert.Equal({1.0, 2, 3, 4, 5, 6, 7, 8, 9}, {Bohrzaehler, BohrHoZaehler, Fraeszaehler, SaegeZaehler, Taschenzaehler,
-                     PolygonzugZaehler, TaschenHoZaehler, BandAuszugZahler, TaschenFrZaehler})
+                     PolygonzugZaehler, TaschenHoZaehler, BandAuszugZaehler, TaschenFrZaehler})
     End Sub
 
     <Fact>
