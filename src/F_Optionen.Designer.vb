@@ -23,23 +23,23 @@ Partial Class F_Optionen
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Me.Fo_Tolltip = New System.Windows.Forms.CheckBox()
+        Me.Fo_Tooltip = New System.Windows.Forms.CheckBox()
         Me.Fo_Fraeslinie = New System.Windows.Forms.CheckBox()
         Me.OK = New System.Windows.Forms.Button()
         Me.Abbrechen = New System.Windows.Forms.Button()
         Me.ToolTip_Opti = New System.Windows.Forms.ToolTip(Me.components)
         Me.SuspendLayout()
         '
-        'Fo_Tolltip
+        'Fo_Tooltip
         '
-        Me.Fo_Tolltip.AutoSize = True
-        Me.Fo_Tolltip.Location = New System.Drawing.Point(12, 12)
-        Me.Fo_Tolltip.Name = "Fo_Tolltip"
-        Me.Fo_Tolltip.Size = New System.Drawing.Size(142, 23)
-        Me.Fo_Tolltip.TabIndex = 0
-        Me.Fo_Tolltip.Text = "Hilfe verwenden"
-        Me.ToolTip_Opti.SetToolTip(Me.Fo_Tolltip, "Zeigt bei den einzelnen Eingabefeldern" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "eine Hilfe an.")
-        Me.Fo_Tolltip.UseVisualStyleBackColor = True
+        Me.Fo_Tooltip.AutoSize = True
+        Me.Fo_Tooltip.Location = New System.Drawing.Point(12, 12)
+        Me.Fo_Tooltip.Name = "Fo_Tooltip"
+        Me.Fo_Tooltip.Size = New System.Drawing.Size(142, 23)
+        Me.Fo_Tooltip.TabIndex = 0
+        Me.Fo_Tooltip.Text = "Hilfe verwenden"
+        Me.ToolTip_Opti.SetToolTip(Me.Fo_Tooltip, "Zeigt bei den einzelnen Eingabefeldern" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "eine Hilfe an.")
+        Me.Fo_Tooltip.UseVisualStyleBackColor = True
         '
         'Fo_Fraeslinie
         '
@@ -90,7 +90,7 @@ Partial Class F_Optionen
         Me.Controls.Add(Me.OK)
         Me.Controls.Add(Me.Abbrechen)
         Me.Controls.Add(Me.Fo_Fraeslinie)
-        Me.Controls.Add(Me.Fo_Tolltip)
+        Me.Controls.Add(Me.Fo_Tooltip)
         Me.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.MaximizeBox = False
@@ -103,7 +103,7 @@ Partial Class F_Optionen
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents Fo_Tolltip As System.Windows.Forms.CheckBox
+    Friend WithEvents Fo_Tooltip As System.Windows.Forms.CheckBox
     Friend WithEvents Fo_Fraeslinie As System.Windows.Forms.CheckBox
     Friend WithEvents OK As System.Windows.Forms.Button
     Friend WithEvents Abbrechen As System.Windows.Forms.Button

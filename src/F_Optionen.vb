@@ -3,9 +3,9 @@ Public Class F_Optionen
     Private Sub UserForm_Initialize(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             If My.Settings.Hilfeverwenden = True Then
-                Fo_Tolltip.Checked = True
+                Fo_Tooltip.Checked = True
             Else
-                Fo_Tolltip.Checked = False
+                Fo_Tooltip.Checked = False
             End If
 
             If My.Settings.Fraeslinieverwenden = True Then
@@ -28,7 +28,7 @@ Public Class F_Optionen
     End Sub
 
     Private Sub OK_Click(sender As Object, e As EventArgs) Handles OK.Click
-        If Fo_Tolltip.Checked = True Then
+        If Fo_Tooltip.Checked = True Then
             My.Settings.Hilfeverwenden = True
         Else
             My.Settings.Hilfeverwenden = False

@@ -6,8 +6,8 @@ Public Class F_OptionenTests
                 Settings.Hilfeverwenden = True : Settings.Fraeslinieverwenden = False : Settings.Save()
                 Using form As New F_Optionen
                     form.Show()
-                    Assert.Equal({True, False}, {form.Fo_Tolltip.Checked, form.Fo_Fraeslinie.Checked})
-                    form.Fo_Tolltip.Checked = False : form.Fo_Fraeslinie.Checked = True
+                    Assert.Equal({True, False}, {form.Fo_Tooltip.Checked, form.Fo_Fraeslinie.Checked})
+                    form.Fo_Tooltip.Checked = False : form.Fo_Fraeslinie.Checked = True
                     form.OK.PerformClick()
                     Assert.False(form.Visible)
                 End Using
