@@ -107,8 +107,8 @@ Module Z_Layersuchen
         Dim selectedObjects As SelectionSet = Nothing
         ' DXF group code 2 on inserted objects is the block name, so this finds block references
         ' rather than the definition.
-        Dim dxfLayer As New TypedValue(2, BlockName)
-        Dim filterType As SelectionFilter = New SelectionFilter(New TypedValue() {dxfLayer})
+        Dim dxfBlock As New TypedValue(2, BlockName)
+        Dim filterType As SelectionFilter = New SelectionFilter(New TypedValue() {dxfBlock})
         Try
             Dim result As PromptSelectionResult = Ed.SelectAll(filterType)
             If result.Status = PromptStatus.OK Then
