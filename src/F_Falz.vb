@@ -37,8 +37,8 @@ Public Class F_Falz
         Dim EMass1da As Double
         Dim EMass2da As Double
         Dim FalzBreitede As Double
-        Dim Startpunktx
-        Dim Startpunktrwz
+        Dim Endpunkt
+        Dim Startpunkt
 
         Dim Lay As AcadLayer
         Dim Lays As AcadLayers
@@ -114,8 +114,8 @@ Public Class F_Falz
 
         ' The first pick is the start corner and the second the end corner, as named in the
         ' prompts above. Each result is indexed (0) for X and (1) for Y further down.
-        Startpunktrwz = ThisDrawing.Utility.GetPoint(, Startpunktbez)
-        Startpunktx = ThisDrawing.Utility.GetPoint(, Endpunktbez)
+        Startpunkt = ThisDrawing.Utility.GetPoint(, Startpunktbez)
+        Endpunkt = ThisDrawing.Utility.GetPoint(, Endpunktbez)
 
         ' *******************************************************************************************************
         '   X Rechts  ( In Draw Falz )
@@ -128,9 +128,9 @@ Public Class F_Falz
         If Richtung_X1.Checked = True Then
 
             ' X= Rückwand X Kante Rechts - EMass1
-            RueckwandFalzXRechts(0) = Startpunktrwz(0) - EMass1da
+            RueckwandFalzXRechts(0) = Startpunkt(0) - EMass1da
             ' Y= Rückwand Y Kante Unten + 20 = Start der Findung des Falztiefe
-            RueckwandFalzXRechts(1) = Startpunktrwz(1) + 20
+            RueckwandFalzXRechts(1) = Startpunkt(1) + 20
 
             ' Z=
             RueckwandFalzXRechts(2) = 0
@@ -138,9 +138,9 @@ Public Class F_Falz
             '  Pfeil 2 ( Punktübertragen)
 
             ' X= Rückwand X Kante Rechts - EMass1
-            RueckwandFalzXRechts(3) = Startpunktrwz(0) - EMass1da
+            RueckwandFalzXRechts(3) = Startpunkt(0) - EMass1da
             ' Y= Rückwand Y Kante Unten - Falz Breite = Start Punkt für Falz Tiefe
-            RueckwandFalzXRechts(4) = Startpunktrwz(1) - FalzBreitede
+            RueckwandFalzXRechts(4) = Startpunkt(1) - FalzBreitede
 
             ' Z=
             RueckwandFalzXRechts(5) = 0
@@ -149,9 +149,9 @@ Public Class F_Falz
             '  Pfeil 3 ( Von Falzfindung umgekehrt) 
 
             ' X= Rückwand Oben Y Achse Links und nach rechts immer weiter bis man die Distance findet
-            RueckwandFalzXRechts(6) = Startpunktx(0) + EMass2da
+            RueckwandFalzXRechts(6) = Endpunkt(0) + EMass2da
             ' Y= Rückwand Y Kante - Falz Breite = Start Punkt für Falz Tiefe = Eingabe
-            RueckwandFalzXRechts(7) = Startpunktrwz(1) - FalzBreitede
+            RueckwandFalzXRechts(7) = Startpunkt(1) - FalzBreitede
 
             ' Z=
             RueckwandFalzXRechts(8) = 0
@@ -160,9 +160,9 @@ Public Class F_Falz
             '  Pfeil 4 ( Von Falzfindung umgekehrt)
 
             ' X= Rückwand Oben Y Achse Links und nach rechts immer weiter bis man die Distance findet
-            RueckwandFalzXRechts(9) = Startpunktx(0) + EMass2da
+            RueckwandFalzXRechts(9) = Endpunkt(0) + EMass2da
             ' Y= Rückwand Y Kante Oben + 20 = Start der Findung des Falztiefe 
-            RueckwandFalzXRechts(10) = Startpunktx(1) + 20
+            RueckwandFalzXRechts(10) = Endpunkt(1) + 20
 
             ' Z=
             RueckwandFalzXRechts(11) = 0
@@ -177,9 +177,9 @@ Public Class F_Falz
             '  Pfeil 1 Oberkannte Y Links Oben
 
             ' X= Rückwand Oben aus Eingabe entnommen
-            RueckwandFalzXRechts(0) = Startpunktrwz(0) + EMass1da
+            RueckwandFalzXRechts(0) = Startpunkt(0) + EMass1da
             ' Y= Rückwand Y Kante - 20 = Start der Findung des Falztiefe
-            RueckwandFalzXRechts(1) = Startpunktrwz(1) - 20
+            RueckwandFalzXRechts(1) = Startpunkt(1) - 20
 
             ' Z=
             RueckwandFalzXRechts(2) = 0
@@ -187,9 +187,9 @@ Public Class F_Falz
             '  Pfeil 2 ( Punktübertragen)
 
             ' X= Rückwand X Kante + EMass1
-            RueckwandFalzXRechts(3) = Startpunktrwz(0) + EMass1da
+            RueckwandFalzXRechts(3) = Startpunkt(0) + EMass1da
             ' Y= Rückwand Y Kante + Falz Breite = Start Punkt für Falz Tiefe
-            RueckwandFalzXRechts(4) = Startpunktrwz(1) + FalzBreitede
+            RueckwandFalzXRechts(4) = Startpunkt(1) + FalzBreitede
 
             ' Z=
             RueckwandFalzXRechts(5) = 0
@@ -197,9 +197,9 @@ Public Class F_Falz
             '  Pfeil 3 ( Von Falzfindung umgekehrt) 
 
             ' X= Rückwand Oben Y Achse Links und nach rechts immer weiter bis man die Distance findet
-            RueckwandFalzXRechts(6) = Startpunktx(0) - EMass2da
+            RueckwandFalzXRechts(6) = Endpunkt(0) - EMass2da
             ' Y= Rückwand Y Kante + Falz Breite = Start Punkt für Falz Tiefe = Eingabe
-            RueckwandFalzXRechts(7) = Startpunktrwz(1) + FalzBreitede
+            RueckwandFalzXRechts(7) = Startpunkt(1) + FalzBreitede
 
             ' Z=
             RueckwandFalzXRechts(8) = 0
@@ -208,9 +208,9 @@ Public Class F_Falz
             '  Pfeil 4 ( Von Falzfindung umgekehrt)
 
             ' X= Rückwand Oben Y Achse Links und nach rechts immer weiter bis man die Distance findet
-            RueckwandFalzXRechts(9) = Startpunktx(0) - EMass2da
+            RueckwandFalzXRechts(9) = Endpunkt(0) - EMass2da
             ' Y= Rückwand Y Kante - 20 = Start der Findung des Falztiefe 
-            RueckwandFalzXRechts(10) = Startpunktx(1) - 20
+            RueckwandFalzXRechts(10) = Endpunkt(1) - 20
 
             ' Z=
             RueckwandFalzXRechts(11) = 0
@@ -224,9 +224,9 @@ Public Class F_Falz
         ElseIf Richtung_Y1.Checked = True Then
 
             ' X= Rückwand Rechts Unten links nach rechts immer weiter bis man die Distance findet
-            RueckwandFalzXRechts(0) = Startpunktrwz(0) + 20
+            RueckwandFalzXRechts(0) = Startpunkt(0) + 20
             ' Y= Rückwand Y Kante Unten + EMass1 = Start der Findung des Falztiefe
-            RueckwandFalzXRechts(1) = Startpunktrwz(1) + EMass1da
+            RueckwandFalzXRechts(1) = Startpunkt(1) + EMass1da
 
             ' Z=
             RueckwandFalzXRechts(2) = 0
@@ -234,9 +234,9 @@ Public Class F_Falz
             '  Pfeil 2 ( Punktübertragen)
 
             ' X= Rückwand Y Kante Rechts - Falz Breite = Start Punkt für Falz Tiefe
-            RueckwandFalzXRechts(3) = Startpunktrwz(0) - FalzBreitede
+            RueckwandFalzXRechts(3) = Startpunkt(0) - FalzBreitede
             ' Y= Rückwand X Kante Unten + EMass1 = Start Punkt für Falz Tiefe = Eingabe
-            RueckwandFalzXRechts(4) = Startpunktrwz(1) + EMass1da
+            RueckwandFalzXRechts(4) = Startpunkt(1) + EMass1da
 
             ' Z=
             RueckwandFalzXRechts(5) = 0
@@ -245,9 +245,9 @@ Public Class F_Falz
             '  Pfeil 3 ( Von Falzfindung umgekehrt)
 
             ' X= Rückwand Y Kante Rechts - Falz Breite = Start Punkt für Falz Tiefe
-            RueckwandFalzXRechts(6) = Startpunktx(0) - FalzBreitede
+            RueckwandFalzXRechts(6) = Endpunkt(0) - FalzBreitede
             ' Y= Rückwand Rechts Oben + EMass 2 links nach rechts immer weiter bis man die Distance findet 
-            RueckwandFalzXRechts(7) = Startpunktx(1) - EMass2da
+            RueckwandFalzXRechts(7) = Endpunkt(1) - EMass2da
 
             ' Z=
             RueckwandFalzXRechts(8) = 0
@@ -256,9 +256,9 @@ Public Class F_Falz
             '  Pfeil 4 ( Von Falzfindung umgekehrt)
 
             ' X= Rückwand Rechts Oben links nach rechts immer weiter bis man die Distance findet 
-            RueckwandFalzXRechts(9) = Startpunktx(0) + 20
+            RueckwandFalzXRechts(9) = Endpunkt(0) + 20
             ' Y= Rückwand Rechts Oben + EMass 2 links nach rechts immer weiter bis man die Distance findet
-            RueckwandFalzXRechts(10) = Startpunktx(1) - EMass2da
+            RueckwandFalzXRechts(10) = Endpunkt(1) - EMass2da
 
             ' Z=
             RueckwandFalzXRechts(11) = 0
@@ -273,9 +273,9 @@ Public Class F_Falz
 
 
             ' X= Rückwand Links Unten links nach rechts immer weiter bis man die Distance findet
-            RueckwandFalzXRechts(0) = Startpunktrwz(0) - 20
+            RueckwandFalzXRechts(0) = Startpunkt(0) - 20
             ' Y= Rückwand Y Kante Unten + EMass1 = Start der Findung des Falztiefe
-            RueckwandFalzXRechts(1) = Startpunktrwz(1) - EMass1da
+            RueckwandFalzXRechts(1) = Startpunkt(1) - EMass1da
 
             ' Z=
             RueckwandFalzXRechts(2) = 0
@@ -283,9 +283,9 @@ Public Class F_Falz
             '  Pfeil 2 ( Punktübertragen)
 
             ' X= Rückwand Y Kante Links + Falz Breite = Start Punkt für Falz Tiefe
-            RueckwandFalzXRechts(3) = Startpunktrwz(0) + FalzBreitede
+            RueckwandFalzXRechts(3) = Startpunkt(0) + FalzBreitede
             ' Y= Rückwand X Kante Unten + EMass1 = Start Punkt für Falz Tiefe = Eingabe
-            RueckwandFalzXRechts(4) = Startpunktrwz(1) - EMass1da
+            RueckwandFalzXRechts(4) = Startpunkt(1) - EMass1da
 
             ' Z=
             RueckwandFalzXRechts(5) = 0
@@ -294,9 +294,9 @@ Public Class F_Falz
             '  Pfeil 3 ( Von Falzfindung umgekehrt)
 
             ' X= Rückwand Y Kante Links + Falz Breite = Start Punkt für Falz Tiefe
-            RueckwandFalzXRechts(6) = Startpunktx(0) + FalzBreitede
+            RueckwandFalzXRechts(6) = Endpunkt(0) + FalzBreitede
             ' Y= Rückwand Links Oben + EMass 2 links nach rechts immer weiter bis man die Distance findet 
-            RueckwandFalzXRechts(7) = Startpunktx(1) + EMass2da
+            RueckwandFalzXRechts(7) = Endpunkt(1) + EMass2da
 
             ' Z=
             RueckwandFalzXRechts(8) = 0
@@ -305,9 +305,9 @@ Public Class F_Falz
             '  Pfeil 4 ( Von Falzfindung umgekehrt)
 
             ' X= Rückwand Links Oben links nach rechts immer weiter bis man die Distance findet 
-            RueckwandFalzXRechts(9) = Startpunktx(0) - 20
+            RueckwandFalzXRechts(9) = Endpunkt(0) - 20
             ' Y= Rückwand Links Oben + EMass 2 links nach rechts immer weiter bis man die Distance findet
-            RueckwandFalzXRechts(10) = Startpunktx(1) + EMass2da
+            RueckwandFalzXRechts(10) = Endpunkt(1) + EMass2da
 
             ' Z=
             RueckwandFalzXRechts(11) = 0

@@ -29,7 +29,7 @@ Public Class F_HTasche
         Dim Zustellungen
         Dim Tiefe As Double
         Dim Winkel As Double
-        Dim Haupttext, ZHoehe
+        Dim Layername, ZHoehe
         Dim Einfuegepunkt
         Dim HTaschenblock As AcadBlockReference
 
@@ -53,10 +53,10 @@ Public Class F_HTasche
 
             ' Every entered value goes into the layer name, so inserts with identical values share
             ' one layer. Werkzeug is taken as typed, without Unterstrich.
-            Haupttext = "CNC_H_Tasche" & ZHoehe & "H" & HTaschenhoehe & "ZTi" & Zustellungen & "ER" & Eckenradius & "We" & Me.Werkzeug.Text & "Vo" & Vorschub & "AA" & Anfahrabstand
+            Layername = "CNC_H_Tasche" & ZHoehe & "H" & HTaschenhoehe & "ZTi" & Zustellungen & "ER" & Eckenradius & "We" & Me.Werkzeug.Text & "Vo" & Vorschub & "AA" & Anfahrabstand
 
             ' Layer anlegen
-            Layeranlegen(Haupttext, "6")
+            Layeranlegen(Layername, "6")
 
 NeuanfangHTasche:
 
@@ -68,7 +68,7 @@ NeuanfangHTasche:
             HTaschenblock = ThisDrawing.ModelSpace.InsertBlock(Einfuegepunkt, My.Settings.Cad_Cam & "H_Tasche.dwg", Tiefe, Laenge, 1, RadHTasche)
 
             ' Layer zuweisen
-            HTaschenblock.Layer = Haupttext
+            HTaschenblock.Layer = Layername
 
             ' This loop has no exit of its own: it ends only when a call in the Try throws, for
             ' example when GetPoint is cancelled, and the empty Catch then returns quietly.

@@ -25,10 +25,10 @@ Public Class F_Werkzeug
 
         Try
             If Z_Konstante.Werkzeugwahlansicht > 5 Then
-                Dim walternative As String
+                Dim Werkzeugnummer As String
                 Dim lb As Integer
-                walternative = Z_Konstante.Werkzeugwahlansicht
-                lb = Me.ListBox1.FindString(walternative)
+                Werkzeugnummer = Z_Konstante.Werkzeugwahlansicht
+                lb = Me.ListBox1.FindString(Werkzeugnummer)
                 ' FindString returns -1 when no line matches, and the empty Catch then leaves
                 ' nothing preselected.
                 Me.ListBox1.SetSelected(lb, True)
