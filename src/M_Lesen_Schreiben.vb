@@ -12,7 +12,7 @@ Module M_Lesen_Schreiben
     ''' shared counters, and the return value is always an empty string.
     ''' </summary>
     Public Function Bearbeitung_Zaehler(ByVal TempFile)
-        Dim VVWnr As String
+        Dim Zeile As String
 
         ' FileMode.Open throws if the file does not exist.
         Dim fs As New FileStream(TempFile, FileMode.Open)
@@ -29,34 +29,34 @@ Module M_Lesen_Schreiben
         TaschenFrZaehler = 0
 
         While r.Peek <> -1
-            VVWnr = r.ReadLine
+            Zeile = r.ReadLine
             ' Only lines that match exactly are counted, so extra spaces or text on the line are
             ' not.
-            If VVWnr = "<102" Then
+            If Zeile = "<102" Then
                 Bohrzaehler = Bohrzaehler + 1
             End If
-            If VVWnr = "<103" Then
+            If Zeile = "<103" Then
                 BohrHoZaehler = BohrHoZaehler + 1
             End If
-            If VVWnr = "<105" Then
+            If Zeile = "<105" Then
                 Fraeszaehler = Fraeszaehler + 1
             End If
-            If VVWnr = "<109" Then
+            If Zeile = "<109" Then
                 SaegeZaehler = SaegeZaehler + 1
             End If
-            If VVWnr = "<112" Then
+            If Zeile = "<112" Then
                 Taschenzaehler = Taschenzaehler + 1
             End If
-            If VVWnr = "<119" Then
+            If Zeile = "<119" Then
                 PolygonzugZaehler = PolygonzugZaehler + 1
             End If
-            If VVWnr = "<123" Then
+            If Zeile = "<123" Then
                 TaschenHoZaehler = TaschenHoZaehler + 1
             End If
-            If VVWnr = "<139" Then
+            If Zeile = "<139" Then
                 BandAuszugZaehler = BandAuszugZaehler + 1
             End If
-            If VVWnr = "<181" Then
+            If Zeile = "<181" Then
                 TaschenFrZaehler = TaschenFrZaehler + 1
             End If
         End While

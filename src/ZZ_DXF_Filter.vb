@@ -139,9 +139,9 @@ Schliessen:
         Throw Err.GetException()
 
     End Sub
-    Function Textschreiben(ByVal text1, ByVal Koordinaten)
+    Function Textschreiben(ByVal sw, ByVal Koordinatentext)
 
-        text1.WriteLine(Koordinaten)
+        sw.WriteLine(Koordinatentext)
         Textschreiben = ""
 
     End Function

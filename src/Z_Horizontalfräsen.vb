@@ -555,13 +555,13 @@ Module Z_Horizontalfräsen
     ''' </summary>
     Sub RWFalz(ByVal mpr1, ByVal Pfad, ByVal Koordinaten, ByVal RWFalz_Seite)
         'RWFalz Untermakro schreiben
-        Dim Zapfenstream As New FileStream(Pfad, FileMode.Open)
-        Dim ZapfenReader As New StreamReader(Zapfenstream, System.Text.Encoding.Default)
-        Dim readZapfen
+        Dim Falzstream As New FileStream(Pfad, FileMode.Open)
+        Dim FalzReader As New StreamReader(Falzstream, System.Text.Encoding.Default)
+        Dim readFalz
         Dim einbetten As Boolean = True
-        While ZapfenReader.Peek() <> -1
-            readZapfen = ZapfenReader.ReadLine()
-            mpr1.WriteLine(readZapfen)
+        While FalzReader.Peek() <> -1
+            readFalz = FalzReader.ReadLine()
+            mpr1.WriteLine(readFalz)
             If einbetten Then
                 mpr1.WriteLine("IN=" & """" & RWFalz_Seite & """")
             End If
@@ -569,44 +569,44 @@ Module Z_Horizontalfräsen
         End While
         mpr1.WriteLine(Koordinaten)
         mpr1.WriteLine()
-        ZapfenReader.Close()
+        FalzReader.Close()
     End Sub
 
     Sub Format_Komponente(ByVal mpr1, ByVal Pfad)
 
-        Dim HorizFormatKomp As New FileStream(Pfad, FileMode.Open)
-        Dim HorizFormatKompReader As New StreamReader(HorizFormatKomp, System.Text.Encoding.Default)
-        Dim readZapfen
-        While HorizFormatKompReader.Peek() <> -1
-            readZapfen = HorizFormatKompReader.ReadLine()
-            mpr1.WriteLine(readZapfen)
+        Dim KomponenteStream As New FileStream(Pfad, FileMode.Open)
+        Dim KomponenteReader As New StreamReader(KomponenteStream, System.Text.Encoding.Default)
+        Dim readKomponente
+        While KomponenteReader.Peek() <> -1
+            readKomponente = KomponenteReader.ReadLine()
+            mpr1.WriteLine(readKomponente)
 
         End While
-        HorizFormatKompReader.Close()
+        KomponenteReader.Close()
     End Sub
     Sub Zapfen_Komponente(ByVal mpr1, ByVal Pfad)
 
-        Dim HorizFormatKomp As New FileStream(Pfad, FileMode.Open)
-        Dim HorizFormatKompReader As New StreamReader(HorizFormatKomp, System.Text.Encoding.Default)
-        Dim readZapfen
-        While HorizFormatKompReader.Peek() <> -1
-            readZapfen = HorizFormatKompReader.ReadLine()
-            mpr1.WriteLine(readZapfen)
+        Dim KomponenteStream As New FileStream(Pfad, FileMode.Open)
+        Dim KomponenteReader As New StreamReader(KomponenteStream, System.Text.Encoding.Default)
+        Dim readKomponente
+        While KomponenteReader.Peek() <> -1
+            readKomponente = KomponenteReader.ReadLine()
+            mpr1.WriteLine(readKomponente)
 
         End While
-        HorizFormatKompReader.Close()
+        KomponenteReader.Close()
     End Sub
     Sub RWFalz_Komponente(ByVal mpr1, ByVal Pfad)
 
-        Dim HorizFormatKomp As New FileStream(Pfad, FileMode.Open)
-        Dim HorizFormatKompReader As New StreamReader(HorizFormatKomp, System.Text.Encoding.Default)
-        Dim readZapfen
-        While HorizFormatKompReader.Peek() <> -1
-            readZapfen = HorizFormatKompReader.ReadLine()
-            mpr1.WriteLine(readZapfen)
+        Dim KomponenteStream As New FileStream(Pfad, FileMode.Open)
+        Dim KomponenteReader As New StreamReader(KomponenteStream, System.Text.Encoding.Default)
+        Dim readKomponente
+        While KomponenteReader.Peek() <> -1
+            readKomponente = KomponenteReader.ReadLine()
+            mpr1.WriteLine(readKomponente)
 
         End While
-        HorizFormatKompReader.Close()
+        KomponenteReader.Close()
     End Sub
     ''' <summary>
     ''' Writes only the head of a block macro; the caller writes the section line right after it.
